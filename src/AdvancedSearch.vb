@@ -47,7 +47,7 @@ Partial Public Class AdvancedSearch
         Dim sqlStatement As String
         Dim flagSuccess As Boolean
 
-        sqlStatement = queryBuild()
+        sqlStatement = modAdvancedCriteria.queryBuild()
 
         ' queryBuild returns the literal "CANCEL" when no query should run.
         If sqlStatement = "CANCEL" Then
@@ -82,7 +82,7 @@ Partial Public Class AdvancedSearch
 
         Dim flagSuccess As Boolean
         Dim sqlStatement As String
-        sqlStatement = queryBuild()
+        sqlStatement = modAdvancedCriteria.queryBuild()
 
         If sqlStatement = "CANCEL" Then
             Exit Sub

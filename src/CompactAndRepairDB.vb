@@ -86,7 +86,7 @@ Public Module CompactAndRepairDB
         'must always remove temp file here in case one of the above loops got aborted somehow (formClosing event, etc).
         Try
             If My.Computer.FileSystem.FileExists(tempPath) Then
-                My.Computer.FileSystem.DeleteFile(tempPath, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(tempPath)
             End If
         Catch ex As Exception
 
@@ -154,9 +154,9 @@ Public Module CompactAndRepairDB
             ' tempPath is assigned here, and CompactMyDB depends on that.
             tempPath = myFiles.GetAppDataDir & "UI.ForCompacting.mdb"
             fn = tempPath
-            If My.Computer.FileSystem.FileExists(fn) Then My.Computer.FileSystem.DeleteFile(fn, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            If My.Computer.FileSystem.FileExists(fn) Then My.Computer.FileSystem.DeleteFile(fn)
             fn = myFiles.GetAppDataDir & "UI.NewForeclosures.mdb"
-            If My.Computer.FileSystem.FileExists(fn) Then My.Computer.FileSystem.DeleteFile(fn, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            If My.Computer.FileSystem.FileExists(fn) Then My.Computer.FileSystem.DeleteFile(fn)
 
 
         Catch ex As Exception

@@ -417,3 +417,8 @@ Public Class MDIForm
     End Sub
 
 End Class
+
+' Menu sets of MDIForm.ResetMenus, named by the form that shows them.
+Public Enum formsLoadedArrayIndices
+    DataGridView = 4
+End Enum

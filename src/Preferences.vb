@@ -303,7 +303,7 @@ Public Class Preferences
                 On Error GoTo errHandler
                 ' True overwrites an existing file at the chosen destination.
                 My.Computer.FileSystem.CopyFile(strSourceFile, strDestination, True)
-                My.Settings.LastImportFolder = My.Computer.FileSystem.GetParentPath(strSaveTo)
+                My.Settings.LastBackupDBFolder = My.Computer.FileSystem.GetParentPath(strSaveTo)
                 My.Settings.Save()
             End If
 

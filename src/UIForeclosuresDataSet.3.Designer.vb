@@ -7,6 +7,716 @@ Partial Public Class UIForeclosuresDataSet
     Partial Public Class InputTableDataTable
         Inherits Global.System.Data.TypedTableBase(Of InputTableRow)
         
+        Private columnStatus As Global.System.Data.DataColumn
+        
+        Private columnReportDate As Global.System.Data.DataColumn
+        
+        Private columnCounty As Global.System.Data.DataColumn
+        
+        Private columnFileDate As Global.System.Data.DataColumn
+        
+        Private columnFileNumber As Global.System.Data.DataColumn
+        
+        Private columnParcel As Global.System.Data.DataColumn
+        
+        Private columnParcelCount As Global.System.Data.DataColumn
+        
+        Private columnMultiParcels As Global.System.Data.DataColumn
+        
+        Private columnPropertyType As Global.System.Data.DataColumn
+        
+        Private columnMortgageDate As Global.System.Data.DataColumn
+        
+        Private columnMortgageFileNumber As Global.System.Data.DataColumn
+        
+        Private columnMortgageAmount As Global.System.Data.DataColumn
+        
+        Private columnFhaVa As Global.System.Data.DataColumn
+        
+        Private columnTrustorLast As Global.System.Data.DataColumn
+        
+        Private columnTrustorFirst As Global.System.Data.DataColumn
+        
+        Private columnCurrentOwnerLast As Global.System.Data.DataColumn
+        
+        Private columnCurrentOwnerFirst As Global.System.Data.DataColumn
+        
+        Private columnPropertyAddress As Global.System.Data.DataColumn
+        
+        Private columnPropertyCity As Global.System.Data.DataColumn
+        
+        Private columnPropertyState As Global.System.Data.DataColumn
+        
+        Private columnPropertyZip As Global.System.Data.DataColumn
+        
+        Private columnPropertyPlus4 As Global.System.Data.DataColumn
+        
+        Private columnMailingAddress As Global.System.Data.DataColumn
+        
+        Private columnMailingCity As Global.System.Data.DataColumn
+        
+        Private columnMailingState As Global.System.Data.DataColumn
+        
+        Private columnMailingZip As Global.System.Data.DataColumn
+        
+        Private columnMailingPlus4 As Global.System.Data.DataColumn
+        
+        Private columnBeneficiary As Global.System.Data.DataColumn
+        
+        Private columnBeneficiaryAddress As Global.System.Data.DataColumn
+        
+        Private columnBeneficiaryCity As Global.System.Data.DataColumn
+        
+        Private columnBeneficiaryState As Global.System.Data.DataColumn
+        
+        Private columnBeneficiaryZip As Global.System.Data.DataColumn
+        
+        Private columnTrusteeSaleNumber As Global.System.Data.DataColumn
+        
+        Private columnTrustee As Global.System.Data.DataColumn
+        
+        Private columnTrusteePhone As Global.System.Data.DataColumn
+        
+        Private columnTrusteeAddress As Global.System.Data.DataColumn
+        
+        Private columnTrusteeCity As Global.System.Data.DataColumn
+        
+        Private columnTrusteeState As Global.System.Data.DataColumn
+        
+        Private columnTrusteeZip As Global.System.Data.DataColumn
+        
+        Private columnTrusteePlus4 As Global.System.Data.DataColumn
+        
+        Private columnSubdivision As Global.System.Data.DataColumn
+        
+        Private columnLot As Global.System.Data.DataColumn
+        
+        Private columnMCRNum As Global.System.Data.DataColumn
+        
+        Private columnSaleDate As Global.System.Data.DataColumn
+        
+        Private columnSaleTime As Global.System.Data.DataColumn
+        
+        Private columnSalePlace As Global.System.Data.DataColumn
+        
+        Private columnPropertyUseCode As Global.System.Data.DataColumn
+        
+        Private columnDeedDate As Global.System.Data.DataColumn
+        
+        Private columnDeedFileNumber As Global.System.Data.DataColumn
+        
+        Private columnDeedSalePrice As Global.System.Data.DataColumn
+        
+        Private columnAssessorFCV As Global.System.Data.DataColumn
+        
+        Private columnBldgSquareFeet As Global.System.Data.DataColumn
+        
+        Private columnPool As Global.System.Data.DataColumn
+        
+        Private columnYearBuilt As Global.System.Data.DataColumn
+        
+        Private columnTaxYear As Global.System.Data.DataColumn
+        
+        Private columnLotSquareFeet As Global.System.Data.DataColumn
+        
+        Private columnLotAcres As Global.System.Data.DataColumn
+        
+        Private columnCompValue As Global.System.Data.DataColumn
+        
+        Private columnEstEquity As Global.System.Data.DataColumn
+        
+        Private columnEquityPercent As Global.System.Data.DataColumn
+        
+        Private columnActionDate As Global.System.Data.DataColumn
+        
+        Private columnInterested As Global.System.Data.DataColumn
+        
+        Private columnMailTo As Global.System.Data.DataColumn
+        
+        Private columnComments As Global.System.Data.DataColumn
+        
+        Private columnPType As Global.System.Data.DataColumn
+        
+        Private columnPCode As Global.System.Data.DataColumn
+        
+        Private columnCancelDate As Global.System.Data.DataColumn
+        
+        Private columnCancelFileNumber As Global.System.Data.DataColumn
+        
+        Private columnLatitude As Global.System.Data.DataColumn
+        
+        Private columnLongitude As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "InputTable"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ReportDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReportDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CountyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCounty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FileDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFileDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FileNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFileNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ParcelColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnParcel
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ParcelCountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnParcelCount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MultiParcelsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMultiParcels
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PropertyTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPropertyType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MortgageDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMortgageDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MortgageFileNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMortgageFileNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MortgageAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMortgageAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FhaVaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFhaVa
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TrustorLastColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrustorLast
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TrustorFirstColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrustorFirst
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CurrentOwnerLastColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCurrentOwnerLast
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CurrentOwnerFirstColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCurrentOwnerFirst
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PropertyAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPropertyAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PropertyCityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPropertyCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PropertyStateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPropertyState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PropertyZipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPropertyZip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PropertyPlus4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPropertyPlus4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MailingAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMailingAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MailingCityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMailingCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MailingStateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMailingState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MailingZipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMailingZip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MailingPlus4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMailingPlus4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BeneficiaryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeneficiary
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BeneficiaryAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeneficiaryAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BeneficiaryCityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeneficiaryCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BeneficiaryStateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeneficiaryState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BeneficiaryZipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeneficiaryZip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TrusteeSaleNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrusteeSaleNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TrusteeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrustee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TrusteePhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrusteePhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TrusteeAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrusteeAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TrusteeCityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrusteeCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TrusteeStateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrusteeState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TrusteeZipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrusteeZip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TrusteePlus4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrusteePlus4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SubdivisionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubdivision
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LotColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLot
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MCRNumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMCRNum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SaleDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSaleDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SaleTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSaleTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SalePlaceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalePlace
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PropertyUseCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPropertyUseCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DeedDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeedDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DeedFileNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeedFileNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DeedSalePriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeedSalePrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AssessorFCVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAssessorFCV
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BldgSquareFeetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBldgSquareFeet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PoolColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPool
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property YearBuiltColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYearBuilt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TaxYearColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaxYear
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LotSquareFeetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLotSquareFeet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LotAcresColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLotAcres
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CompValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property EstEquityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEstEquity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property EquityPercentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEquityPercent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ActionDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActionDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property InterestedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInterested
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MailToColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMailTo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CommentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CancelDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCancelDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CancelFileNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCancelFileNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LatitudeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLatitude
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LongitudeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLongitude
+            End Get
+        End Property
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event InputTableRowChanging As InputTableRowChangeEventHandler
         

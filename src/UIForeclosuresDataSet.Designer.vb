@@ -4,6 +4,50 @@ Option Explicit On
 Partial Public Class UIForeclosuresDataSet
     Inherits Global.System.Data.DataSet
     
+    Private tableInputTable As InputTableDataTable
+    
+    Private tableMailingLabels As MailingLabelsDataTable
+    
+    Private tableReportConfig As ReportConfigDataTable
+    
+    Private tableSavedSearches As SavedSearchesDataTable
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "UIForeclosuresDataSet"
+        Me.Namespace = "http://tempuri.org/UIForeclosuresDataSet.xsd"
+        Me.tableInputTable = New InputTableDataTable()
+        MyBase.Tables.Add(Me.tableInputTable)
+        Me.tableMailingLabels = New MailingLabelsDataTable()
+        MyBase.Tables.Add(Me.tableMailingLabels)
+        Me.tableReportConfig = New ReportConfigDataTable()
+        MyBase.Tables.Add(Me.tableReportConfig)
+        Me.tableSavedSearches = New SavedSearchesDataTable()
+        MyBase.Tables.Add(Me.tableSavedSearches)
+    End Sub
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub InputTableRowChangeEventHandler(ByVal sender As Object, ByVal e As InputTableRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub MailingLabelsRowChangeEventHandler(ByVal sender As Object, ByVal e As MailingLabelsRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub ReportConfigRowChangeEventHandler(ByVal sender As Object, ByVal e As ReportConfigRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub SavedSearchesRowChangeEventHandler(ByVal sender As Object, ByVal e As SavedSearchesRowChangeEvent)
+    
     Partial Public Class MailingLabelsDataTable
         Inherits Global.System.Data.TypedTableBase(Of MailingLabelsRow)
         
@@ -32,6 +76,120 @@ Partial Public Class UIForeclosuresDataSet
         Private column3rdAddress As Global.System.Data.DataColumn
         
         Private column3rdCSZip As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "MailingLabels"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _1stBarCodedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column1stBarCoded
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _1stNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column1stName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _1stAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column1stAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _1stCSZipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column1stCSZip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _2ndBarCodedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column2ndBarCoded
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _2ndNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column2ndName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _2ndAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column2ndAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _2ndCSZipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column2ndCSZip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _3rdBarCodedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column3rdBarCoded
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _3rdNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column3rdName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _3rdAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column3rdAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property _3rdCSZipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.column3rdCSZip
+            End Get
+        End Property
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event MailingLabelsRowChanging As MailingLabelsRowChangeEventHandler

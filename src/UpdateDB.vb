@@ -237,7 +237,7 @@ Module UpdateDB
         OutRow("TrusteeCity") = getValue(inRow, "TrusteeCity")
         OutRow("TrusteeState") = getValue(inRow, "TrusteeState")
         OutRow("TrusteeZip") = getValue(inRow, "TrusteeZip")
-        OutRow("TrusteePlus4") = getValue(inRow, "TrustePlus4")
+        OutRow("TrusteePlus4") = getValue(inRow, "TrusteePlus4")
         OutRow("Subdivision") = getValue(inRow, "Subdivision")
         OutRow("Lot") = getValue(inRow, "Lot")
         OutRow("MCRNum") = getValue(inRow, "MCRNum")
@@ -346,7 +346,7 @@ Module UpdateDB
     Private Function MakeNewRow_SavedSearches(ByVal inRow As DataRow, ByRef outTable As DataTable) As DataRow
         Dim OutRow As System.Data.DataRow = outTable.NewRow()
         OutRow("NameOfSearch") = getValue(inRow, "NameOfSearch", "")
-        OutRow("SavedSearch") = getValue(inRow, "SavedSearches", "")
+        OutRow("SavedSearch") = getValue(inRow, "SavedSearch", "")
         OutRow("Counties") = getValue(inRow, "Counties", "")
         OutRow("Selections") = getValue(inRow, "Selections", "")
         OutRow("PropType") = getValue(inRow, "PropType", "")

@@ -134,7 +134,7 @@ Friend Class formCriteria
         ' next view is opening.
         flagLoadingRecView = True
         'build the query based on what options have been changed
-        strSQL = queryBuild()
+        strSQL = modCriteria.queryBuild()
 
         'execute the query and sort it by the property address
         debugWrap(strSQL)
@@ -164,7 +164,7 @@ Friend Class formCriteria
         Me.Cursor = Cursors.WaitCursor
         flagLoadingRecView = True
         'build the query based on what options have been changed
-        strSQL = queryBuild()
+        strSQL = modCriteria.queryBuild()
 
         'execute the query and sort it by the property address
         debugWrap(strSQL)
@@ -366,7 +366,7 @@ Friend Class formCriteria
     Private Sub btnShowQuery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowQuery.Click
         Dim mystring As String
 
-        mystring = queryBuild()
+        mystring = modCriteria.queryBuild()
         formShowQuery.Show()
         formShowQuery.SetText(mystring)
 

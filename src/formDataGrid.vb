@@ -191,7 +191,7 @@ Public Class formDataGrid
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub SaveToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SaveToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveToolStripButton1.Click
         SaveToDB()
     End Sub
 

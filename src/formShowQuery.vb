@@ -13,7 +13,7 @@ Public Class formShowQuery
 
     Private Sub btnRefresh_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRefresh.Click
         Dim qStr As String
-        qStr = queryBuild()
+        qStr = modCriteria.queryBuild()
 
         ' InStr matches "formcriteria" anywhere in formsLoaded. When it is absent, the queryBuild
         ' result is discarded and the global criteria query is shown instead.

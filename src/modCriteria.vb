@@ -481,9 +481,7 @@ Module modCriteria
         Dim pf As String = GetAppDataDir() & "LastQueryRan.txt"
 
         If My.Computer.FileSystem.FileExists(pf) Then
-            My.Computer.FileSystem.DeleteFile(pf, _
-                            Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, _
-                            Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(pf)
         End If
 
         ' Only the latest query is kept; each call replaces the file.

@@ -893,9 +893,9 @@ ImportCancelled:
             Next
 
 
-            ' This writes the last, partly filled row; nothing reaches the database until the
-            ' Update call.
-            mailingLabelsWriteRecord(mailingLabelsTable, valsToAdd)
+            ' This writes the last, partly filled row, if there is one; nothing reaches the
+            ' database until the Update call.
+            If myTextField > 1 Then mailingLabelsWriteRecord(mailingLabelsTable, valsToAdd)
             myMailingAdapter.Update(mailingLabelsTable)
             isFilled = True
         End If

@@ -7,8 +7,11 @@ Module myFuncs
         Alias "FindWindowA" _
         (ByVal lpClassName As String, _
          ByVal lpWindowName As String) As IntPtr
-    Public Declare Function BringWindowToTop Lib "user32" _
-        (ByVal hwnd As IntPtr) As Boolean
+    ' user32 cannot be loaded under Mono, so the window of the handle is brought to the front here.
+    Public Function BringWindowToTop(ByVal hwnd As IntPtr) As Boolean
+        Control.FromHandle(hwnd).BringToFront()
+        Return True
+    End Function
 
     Public Declare Function EnumWindows Lib "user32" _
         (ByVal lpEnumFunc As EnumFuncDeleg, _
