@@ -57,10 +57,13 @@ Public Module CompactAndRepairDB
             destStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=""" & tempPath & """;" & "Jet OLEDB:Engine Type=5;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
             flagCompactFailed = False
             ccompact_thread = New System.Threading.Thread(AddressOf ActuallyCompactDB)
+            ' Set before the thread starts, so DoMeter cannot miss a compact that ends at once.
+            flagCompacting = True
             ccompact_thread.Start()
             ' Pumps messages on this thread until the compact ends, fails or the meter dialog is
-            ' hidden. It does not wait for the thread itself.
+            ' hidden, then waits for the thread, so the copy below reads a finished file.
             DoMeter()
+            ccompact_thread.Join()
             MeterDialogBox.SetMeter(MeterDialogBox.myMaxMeter, "", "")
             If flagCancelled Or flagCompactFailed Then
                 MeterDialogBox.CallMeterFinished("Compact " & IIf(flagCancelled, "Cancelled", "Failed") & ". Original DB will be left intact. Press 'Ok' to continue.")
@@ -118,11 +121,11 @@ Public Module CompactAndRepairDB
     Private Sub DoMeter()
 
         Dim fsize As Double = 0
-        ' First wait for the temp file to appear while the compact is running, returning early on
+        ' First wait for the temp file to appear or the compact to end, returning early on
         ' failure.
         Do : My.Application.DoEvents()
             If flagCompactFailed Then Return
-        Loop Until My.Computer.FileSystem.FileExists(tempPath) And flagCompacting = True
+        Loop Until My.Computer.FileSystem.FileExists(tempPath) Or flagCompacting = False
         'watch progress of UI.ForCompacting File and update the meter whenever something has changed.
         Do
             My.Application.DoEvents()
