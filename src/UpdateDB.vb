@@ -356,6 +356,7 @@ Module UpdateDB
         Dim datevar As Date
         OutRow("SaleFrom") = getValue(inRow, "SaleFrom", datevar)
         OutRow("SaleTo") = getValue(inRow, "SaleTo", datevar)
+        OutRow("ActionSelected") = getValue(inRow, "ActionSelected", False)
         OutRow("ActionFrom") = getValue(inRow, "ActionFrom", datevar)
         OutRow("ActionTo") = getValue(inRow, "ActionTo", datevar)
         OutRow("ValueFrom") = getValue(inRow, "ValueFrom", 0)

@@ -367,7 +367,7 @@ Module myFuncs
         If Len(tstr) = 9 Then
             tyr = Mid(recNum, 1, 2)
             tyr = IIf(CInt(tyr) < 50, "20", "19")
-            recNum = tyr & Mid(recNum, 3)
+            recNum = tyr & recNum
         End If
         Return recNum
     End Function

@@ -1,0 +1,40 @@
+Public Class UpgradeTests
+
+    ''' <summary>
+    ''' Turns the installed database into an older one: no CurrentVersion table, no Latitude and
+    ''' Longitude yet, holding a record, a user's saved search and a user's report configuration.
+    ''' </summary>
+    Private Sub MakeOlderDatabase()
+        FreshInstall()
+        For Each statement As String In {"Drop Table CurrentVersion;",
+                         "Alter Table InputTable Drop Column Latitude;", "Alter Table InputTable Drop Column Longitude;",
+                         "Insert Into InputTable (County, FileNumber, TrusteePlus4, SaleDate, Interested) Values ('Maricopa', '20260001111', '1234', #12/30/2026#, True);",
+                         "Insert Into SavedSearches (NameOfSearch, DefaultSearch, SavedSearch, Counties, ActionSelected) Values ('My Search', False, 'Select * From InputTable', 'Maricopa', True);",
+                         "Insert Into ReportConfig (ConfigName, SelectedFields, FlagDefault) Values ('My Report', 'County|MailingCityStateZip', False);"}
+            HelpDB.doQueryCmdUsingConnection(statement)
+        Next
+        mydb.CloseOleDBConnection()
+    End Sub
+
+    Private Function Scalar(sql As String) As String
+        Return HelpDB.GetScalarUsingConnection(sql)
+    End Function
+
+    ''' <summary>The start's setup upgrades an older database and keeps the user's data.</summary>
+    <Fact>
+    Public Sub StartUpgradesAnOlderDatabaseKeepingTheUsersData()
+        MakeOlderDatabase()
+        Assert.True(UpdateDB.DoesDBNeedUpdate())
+        UpdateOnInstall.IsUserInstalled()
+        Assert.Equal("Finished upgrading DB to new version! 1 Records Added. 0 Records could not be Added.", Forms.MeterDialogBox.lblMessage.Text)
+        Forms.MeterDialogBox.OK_Button.PerformClick()
+        Assert.False(UpdateDB.DoesDBNeedUpdate())
+        Assert.Equal("1234|True", Scalar("Select TrusteePlus4 From InputTable Where FileNumber = '20260001111';") & "|" & CBool(Scalar("Select Interested From InputTable;")))
+        Assert.Equal("Select * From InputTable|Maricopa|True", Scalar("Select SavedSearch & '|' & Counties From SavedSearches Where NameOfSearch = 'My Search';") & "|" & CBool(Scalar("Select ActionSelected From SavedSearches Where NameOfSearch = 'My Search';")))
+        Assert.Equal("County|MailingAddress2", Scalar("Select SelectedFields From ReportConfig Where ConfigName = 'My Report';"))
+        Assert.Equal("2|2", Scalar("Select Count(*) From SavedSearches;") & "|" & Scalar("Select Count(*) From ReportConfig;"))
+        Assert.Single(Directory.GetFiles(AppDataDir(), "*UI.OutDated.mdb"))
+        mydb.CloseOleDBConnection()
+    End Sub
+
+End Class
