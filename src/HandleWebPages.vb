@@ -68,7 +68,9 @@ Module HandleWebPages
         Dim zPath As String
         Dim aFile As Bitmap
 
-        zPath = myFiles.getTempFolderPath
+        ' Bitmap.Save hands the path to GDI+ as written; under Mono that skips MONO_IOMAP, so the
+        ' folder separators are made the platform's own.
+        zPath = myFiles.getTempFolderPath.Replace("\", IO.Path.DirectorySeparatorChar)
 
         'The "marker" for the geo point on the map.
         aFile = My.Resources.house_map_marker
@@ -99,9 +101,10 @@ Module HandleWebPages
         'Load the picture (converted from a resource object to the image file.
         LoadWebPictures()
 
-        zIndexFile = myFiles.getTempFolderPath & "Index.htm"
+        ' The name LoadWebPages writes.
+        zIndexFile = myFiles.getTempFolderPath & "index.htm"
 
-        Process.Start(zIndexFile)
+        myFiles.OpenDocument(zIndexFile)
 
     End Sub
     Public Sub LoadWebPages(ByVal htmlTable As String, ByRef zFields() As String)
@@ -159,7 +162,7 @@ Module HandleWebPages
         ' save embedded images (Sorting Arrows and Report Logo) to the harddisk
         Dim zPath As String
         Dim aFile As Bitmap
-        zPath = myFiles.getTempFolderPath
+        zPath = myFiles.getTempFolderPath.Replace("\", IO.Path.DirectorySeparatorChar)
 
         'report logo
         aFile = My.Resources.web_reportlogo

@@ -62,10 +62,10 @@ Public Class formPrint
     ''' <summary>
     ''' These radio buttons have AutoCheck off, so each click handler keeps the pair exclusive by
     ''' hand. Clicking the checked one moves the check to its partner, so a click always flips the
-    ''' pair.
+    ''' pair. Each reads its partner, as Mono flips the clicked one before Click is raised.
     ''' </summary>
     Private Sub btnUseSRVReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUseSRVReport.Click
-        If btnUseSRVReport.Checked Then
+        If Not btnUseCustomReport.Checked Then
             btnUseSRVReport.Checked = False
             btnUseCustomReport.Checked = True
         Else
@@ -76,7 +76,7 @@ Public Class formPrint
     End Sub
 
     Private Sub btnUseCustomReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUseCustomReport.Click
-        If btnUseCustomReport.Checked Then
+        If Not btnUseSRVReport.Checked Then
             btnUseCustomReport.Checked = False
             btnUseSRVReport.Checked = True
         Else
@@ -159,7 +159,7 @@ Public Class formPrint
     Private Sub btnAllSelectedData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAllSelectedData.Click
 
         ' And we don't allow choosefields when Mailing Options are used, but we allow them to fiddle with it
-        If btnAllSelectedData.Checked Then
+        If Not btnUseMailingOptions.Checked Then
             btnUseMailingOptions.Checked = True
             EnableCSVChooseFields(False)
             btnAllSelectedData.Checked = False
@@ -173,7 +173,7 @@ Public Class formPrint
     Private Sub btnUseMailingOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUseMailingOptions.Click
 
         ' And we don't allow choosefields when Mailing Options are used, but we allow them to fiddle with it
-        If btnUseMailingOptions.Checked Then
+        If Not btnAllSelectedData.Checked Then
             btnUseMailingOptions.Checked = False
             EnableCSVChooseFields(True)
             btnAllSelectedData.Checked = True
@@ -216,7 +216,7 @@ Public Class formPrint
     End Sub
 
     Private Sub btnUseCurrentOwner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUseCurrentOwner.Click
-        If btnUseCurrentOwner.Checked Then
+        If Not btnUseOriginalTrustor.Checked Then
             btnUseOriginalTrustor.Checked = True
             btnUseCurrentOwner.Checked = False
 
@@ -227,7 +227,7 @@ Public Class formPrint
     End Sub
 
     Private Sub btnUseOriginalTrustor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUseOriginalTrustor.Click
-        If btnUseOriginalTrustor.Checked Then
+        If Not btnUseCurrentOwner.Checked Then
             btnUseOriginalTrustor.Checked = False
             btnUseCurrentOwner.Checked = True
         Else
@@ -237,7 +237,7 @@ Public Class formPrint
     End Sub
 
     Private Sub btnUsePropertyAddress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUsePropertyAddress.Click
-        If btnUsePropertyAddress.Checked Then
+        If Not btnUseMailingAddress.Checked Then
             btnUseMailingAddress.Checked = True
             btnUsePropertyAddress.Checked = False
         Else
@@ -247,7 +247,7 @@ Public Class formPrint
     End Sub
 
     Private Sub btnUseMailingAddress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUseMailingAddress.Click
-        If btnUseMailingAddress.Checked Then
+        If Not btnUsePropertyAddress.Checked Then
             btnUseMailingAddress.Checked = False
             btnUsePropertyAddress.Checked = True
         Else

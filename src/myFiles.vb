@@ -128,7 +128,9 @@ Module myFiles
     ''' </summary>
     Function OpenDocument(ByVal DocName As String) As Boolean
         Try
-            Process.Start(DocName)
+            ' Mono does not pass a document on to the desktop's opener (it reports Access denied),
+            ' so there the opener, xdg-open, is started with the file itself.
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", """" & DocName.Replace("\", "/") & """") Else Process.Start(DocName)
             OpenDocument = True
         Catch
             OpenDocument = False
