@@ -785,6 +785,8 @@ insertSearch:
         'only removes searches that are not system searches
 
         If Response = Windows.Forms.DialogResult.Yes Then
+            'start the connection so fillSavedSearches can query it
+            InitOleDBConnection()
             'delete this sucka!
             Dim TheRecordsAffected As Long = deleteSavedSearchByName(thisSearch, True)
 
@@ -952,7 +954,7 @@ insertSearch:
         fldMinLot.Text = FormatNumber(LotMinSqFeet, 0)
 
         'select the date
-        If (SavedSearch = cSavedFormSearch Or SavedSearch = cNoSearchSelected) And IsDate(repDate) Then
+        If (searchName = cSavedFormSearch Or SavedSearch = cNoSearchSelected) And IsDate(repDate) Then
             repDate = formatDate(repDate)
             ' FindString matches by prefix and returns -1 when nothing matches, which leaves no
             ' report selected.
