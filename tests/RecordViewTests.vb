@@ -1,0 +1,58 @@
+Public Class RecordViewTests
+
+    Private ReadOnly Property View As SingleRecView
+        Get
+            Return Forms.SingleRecView
+        End Get
+    End Property
+
+    <Fact>
+    Public Sub ShowsAndSavesARecordWithAnEmptyDate()
+        InstallWithRecords()
+        OpenRecord("2014012345")
+        Assert.Equal(DBNull.Value, View.dtDeedDate.Value)
+        View.fldTrustorLast.Focus()
+        View.fldTrustorLast.Text = "EDITED"
+        View.fldTrustorFirst.Focus()
+        View.btnSave.PerformClick()
+        Assert.Equal("EDITED", Stored("TrustorLast", "2014012345"))
+        Assert.Equal("1", GetScalarUsingConnection("Select Count(*) From InputTable Where [FileNumber] = '2014012345' And [DeedDate] Is Null"))
+        View.BindingNavigatorMoveNextItem1.PerformClick()
+        Assert.Equal(#7/8/2004#, CDate(View.dtDeedDate.Value))
+        GoHome()
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAsksFirstAndRemovesTheRecord()
+        InstallWithRecords()
+        Global.ObviZa.My.Settings.prefNoConfirmDelRec = False
+        OpenRecord("2014012345")
+        AnswerNextDialog("No")
+        View.btnDelete.PerformClick()
+        Assert.Equal("2014012345", View.fldFileNumber.Text)
+        AnswerNextDialog("Yes")
+        View.btnDelete.PerformClick()
+        Assert.NotEqual("2014012345", View.fldFileNumber.Text)
+        GoHome()
+        Assert.Null(Stored("FileNumber", "2014012345"))
+    End Sub
+
+    <Fact>
+    Public Sub PrintThisRecordPrintsItsReport()
+        InstallWithRecords()
+        OpenRecord("20150040001")
+        Dim printed As New StringWriter()
+        Dim stdout = Console.Out
+        Console.SetOut(printed)
+        Try
+            View.btnPrintForm.PerformClick()
+        Finally
+            Console.SetOut(stdout)
+        End Try
+        Assert.Contains("Printed page: ", printed.ToString())
+        Dim page As String = printed.ToString().Split({"Printed page: "}, StringSplitOptions.None)(1).Trim()
+        Assert.Contains("20150040001", File.ReadAllText(New Uri(page).LocalPath))
+        GoHome()
+    End Sub
+
+End Class
