@@ -421,6 +421,7 @@ Partial Public Class SingleRecView
             If .DialogResult = Windows.Forms.DialogResult.OK Then
                 If .gSaleDate <> dtSaleDate.Value Then
                     dtSaleDate.Value = .gSaleDate
+                    dtSaleDate.DataBindings("Value").WriteValue()
                 End If
 
                 If .gSaleTime <> dtSaleTime.Value Then
@@ -452,6 +453,11 @@ Partial Public Class SingleRecView
 
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        ' The Save button takes no focus, and Mono's EndEdit does not read the fields, so each
+        ' field writes its value first; one that does not parse keeps the stored value.
+        For Each fieldBinding As Binding In BindingContext(myBinding).Bindings
+            Try : fieldBinding.WriteValue() : Catch : End Try
+        Next
         SaveToDB()
     End Sub
 

@@ -11,14 +11,27 @@ Public Class RecordViewTests
         InstallWithRecords()
         OpenRecord("2014012345")
         Assert.Equal(DBNull.Value, View.dtDeedDate.Value)
+        ' Typed and saved with the cursor still in the field, as the Save button takes no focus.
         View.fldTrustorLast.Focus()
         View.fldTrustorLast.Text = "EDITED"
-        View.fldTrustorFirst.Focus()
         View.btnSave.PerformClick()
         Assert.Equal("EDITED", Stored("TrustorLast", "2014012345"))
         Assert.Equal("1", GetScalarUsingConnection("Select Count(*) From InputTable Where [FileNumber] = '2014012345' And [DeedDate] Is Null"))
         View.BindingNavigatorMoveNextItem1.PerformClick()
         Assert.Equal(#7/8/2004#, CDate(View.dtDeedDate.Value))
+        GoHome()
+    End Sub
+
+    <Fact>
+    Public Sub PostponedStoresTheNewSaleDate()
+        InstallWithRecords()
+        OpenRecord("20150040001")
+        Dim newDate As Date = CDate(View.dtSaleDate.Value).AddDays(14)
+        AddHandler Forms.formPostponed.Shown, Sub() Forms.formPostponed.dtPostponed.Value = newDate
+        AnswerNextDialog("OK")
+        View.btnPostponed.PerformClick()
+        View.btnSave.PerformClick()
+        Assert.Equal(newDate.Date, CDate(Stored("SaleDate", "20150040001")).Date)
         GoHome()
     End Sub
 
