@@ -379,6 +379,17 @@ Public Class formDataGrid
 
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid raises no cell double-click on a row header, so there the row header's
+    ''' double-click is handed to the handler below as Windows raises it.
+    ''' </summary>
+    Private Sub mydatagrid_MouseDoubleClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles mydatagrid.MouseDoubleClick
+        Dim hit As DataGridView.HitTestInfo = mydatagrid.HitTest(e.X, e.Y)
+        If hit.Type = DataGridViewHitTestType.RowHeader And Type.GetType("Mono.Runtime") IsNot Nothing Then
+            mydatagrid_CellDoubleMouseClick(sender, New DataGridViewCellMouseEventArgs(-1, hit.RowIndex, e.X, e.Y, e))
+        End If
+    End Sub
+
     Private Sub mydatagrid_CellDoubleMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles mydatagrid.CellMouseDoubleClick
         Dim cellContents As String, colName As String, recCounty As String, recFileNum As String, recParcel As String
         Dim taxYear As Object, webYear As String

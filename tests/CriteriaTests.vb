@@ -69,9 +69,7 @@ Public Class CriteriaTests
         Forms.formCriteria.btnSingleRecView.PerformClick()
         Assert.Equal("singlerecview", Forms.MDIForm.formLoadedInForm)
         Assert.Equal("20141002", FoundFileNumbers())
-        ' The record view cancels its own Close under Mono (a validation of its fields fails), so
-        ' it is let go here for the tests that follow.
-        Forms.SingleRecView.Dispose()
+        Forms.MDIForm.mnuBtnMain.PerformClick()
     End Sub
 
     <Fact>

@@ -84,6 +84,19 @@ Public Class GridTests
     End Sub
 
     <Fact>
+    Public Sub RowHeaderDoubleClickOpensThatRecordAndClosingReturnsToTheGrid()
+        InstallWithRecords()
+        OpenFromCriteria()
+        Dim header = Grid.GetRowDisplayRectangle(GridRowOf("FileNumber", "2014012345"), False)
+        Grid.GetType().GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New MouseEventArgs(MouseButtons.Left, 2, header.Left + 5, header.Top + 5, 0)})
+        Assert.Equal("singlerecview", Forms.MDIForm.formLoadedInForm)
+        Assert.Equal("2014012345", Forms.SingleRecView.fldFileNumber.Text)
+        Forms.SingleRecView.Close()
+        Assert.Equal("formdatagrid", Forms.MDIForm.formLoadedInForm)
+        GoHome()
+    End Sub
+
+    <Fact>
     Public Sub DeleteAsksFirstAndDeletesOnlyOnYes()
         InstallWithRecords()
         Global.ObviZa.My.Settings.prefNoConfirmDelRec = False
