@@ -47,6 +47,8 @@ Public Class MDIForm
             importAllCSVs(sArgs)
         End If
         Me.Show()
+        ' Mono lays the panel out only once the window shows, so the splash screen is centered again.
+        CenterInnerForm()
     End Sub
     ''' <summary>
     ''' End stops the process at once, so the database must be closed before it.
