@@ -14,20 +14,10 @@ Namespace Global.System.Data.OleDb
     Public Enum OleDbType
         SmallInt = 2
         [Integer] = 3
-        [Single] = 4
         [Double] = 5
         Currency = 6
         [Date] = 7
         [Boolean] = 11
-        [Decimal] = 14
-        TinyInt = 16
-        BigInt = 20
-        [Char] = 129
-        WChar = 130
-        Numeric = 131
-        DBDate = 133
-        VarChar = 200
-        LongVarChar = 201
         VarWChar = 202
         LongVarWChar = 203
     End Enum
@@ -194,10 +184,6 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(cmdText As String)
-            mCommandText = cmdText
-        End Sub
-
         Public Sub New(cmdText As String, connection As OleDbConnection)
             mCommandText = cmdText
             mConnection = connection
@@ -338,13 +324,9 @@ Namespace Global.System.Data.OleDb
             OleDbType = dataType
         End Sub
 
-        Public Sub New(name As String, dataType As OleDbType, size As Integer)
-            Me.New(name, dataType)
-            Me.Size = size
-        End Sub
-
         Public Sub New(parameterName As String, dbType As OleDbType, size As Integer, direction As ParameterDirection, precision As Byte, scale As Byte, sourceColumn As String, sourceVersion As DataRowVersion, sourceColumnNullMapping As Boolean, value As Object)
-            Me.New(parameterName, dbType, size)
+            Me.New(parameterName, dbType)
+            Me.Size = size
             Me.Direction = direction
             Me.SourceColumn = sourceColumn
             Me.SourceVersion = sourceVersion
@@ -665,14 +647,6 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(selectCommand As OleDbCommand)
-            Me.SelectCommand = selectCommand
-        End Sub
-
-        Public Sub New(selectCommandText As String, selectConnection As OleDbConnection)
-            SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
-        End Sub
-
         Public Sub New(selectCommandText As String, selectConnectionString As String)
             SelectCommand = New OleDbCommand(selectCommandText, New OleDbConnection(selectConnectionString))
         End Sub
@@ -701,15 +675,6 @@ Namespace Global.System.Data.OleDb
             End Get
             Set(value As OleDbCommand)
                 MyBase.UpdateCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property DeleteCommand As OleDbCommand
-            Get
-                Return CType(MyBase.DeleteCommand, OleDbCommand)
-            End Get
-            Set(value As OleDbCommand)
-                MyBase.DeleteCommand = value
             End Set
         End Property
 

@@ -4,7 +4,6 @@
 ' side by side and the text boxes of each rectangle one under the other.
 
 Imports System.ComponentModel
-Imports System.Reflection
 Imports System.Text
 Imports System.Text.RegularExpressions
 
@@ -19,14 +18,9 @@ Namespace Global.Microsoft.Reporting.WinForms
         Public Property Value As Object
     End Class
 
+    ''' <summary>The mailing labels definition shows no parameter, so none is kept.</summary>
     Public Class ReportParameter
-        Public Property Name As String
-        Public Property Values As New List(Of String)
-
-        ' There is no parameter area here, so visible is not kept.
         Public Sub New(ByVal name As String, ByVal value As String, ByVal visible As Boolean)
-            Me.Name = name
-            Values.Add(value)
         End Sub
     End Class
 
@@ -35,26 +29,17 @@ Namespace Global.Microsoft.Reporting.WinForms
 
         Public Property ReportEmbeddedResource As String
         Public ReadOnly Property DataSources As New List(Of ReportDataSource)
-        ' Kept for the report; the mailing labels definition shows none of them.
-        Friend ReadOnly Parameters As New Dictionary(Of String, List(Of String))
-
         Public Sub SetParameters(ByVal reportParameters As IEnumerable(Of ReportParameter))
-            For Each p As ReportParameter In reportParameters
-                Parameters(p.Name) = p.Values
-            Next
         End Sub
 
         ''' <summary>
-        ''' The definition is looked up in the program's manifest resources (the entry assembly, or
-        ''' the one holding this stand-in); a name not there throws, as the real viewer fails.
+        ''' The definition is looked up in the program's manifest resources (this stand-in is built
+        ''' into the program); a name not there throws, as the real viewer fails.
         ''' </summary>
         Private Function LoadDefinition() As XElement
-            For Each asm As Assembly In {Assembly.GetEntryAssembly(), GetType(LocalReport).Assembly}
-                If asm Is Nothing Then Continue For
-                Using s As IO.Stream = asm.GetManifestResourceStream(ReportEmbeddedResource)
-                    If s IsNot Nothing Then Return XDocument.Load(s).Root
-                End Using
-            Next
+            Using s As IO.Stream = GetType(LocalReport).Assembly.GetManifestResourceStream(ReportEmbeddedResource)
+                If s IsNot Nothing Then Return XDocument.Load(s).Root
+            End Using
             Throw New InvalidOperationException("The report definition for report '" & ReportEmbeddedResource & "' has not been specified.")
         End Function
 

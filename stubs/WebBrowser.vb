@@ -22,8 +22,6 @@ Namespace Global.System.Windows.Forms
         Private myLoadNumber As Integer
         Private myPrintText As String
 
-        Public Event DocumentCompleted As WebBrowserDocumentCompletedEventHandler
-
         Public Sub New()
             txtPage.Multiline = True
             txtPage.ReadOnly = True
@@ -137,7 +135,6 @@ Namespace Global.System.Windows.Forms
             txtPage.Text = myDocument.Body.InnerText.Replace(vbLf, vbCrLf)
             myIsBusy = False
             myReadyState = WebBrowserReadyState.Complete
-            RaiseEvent DocumentCompleted(Me, New WebBrowserDocumentCompletedEventArgs(pageUrl))
         End Sub
 
         Private Shared Function MessagePage(ByVal title As String, ByVal address As String, ByVal reason As String) As String
@@ -441,18 +438,6 @@ Namespace Global.System.Windows.Forms
         Friend Sub New(ByVal items As IEnumerable(Of HtmlElement))
             myItems = items.ToList()
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return myItems.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As HtmlElement
-            Get
-                Return myItems(index)
-            End Get
-        End Property
 
         ''' <summary>
         ''' The first element with that id or name; Nothing when there is none.

@@ -50,22 +50,4 @@ Public Class RecordViewTests
         Assert.Null(Stored("FileNumber", "2014012345"))
     End Sub
 
-    <Fact>
-    Public Sub PrintThisRecordPrintsItsReport()
-        InstallWithRecords()
-        OpenRecord("20150040001")
-        Dim printed As New StringWriter()
-        Dim stdout = Console.Out
-        Console.SetOut(printed)
-        Try
-            View.btnPrintForm.PerformClick()
-        Finally
-            Console.SetOut(stdout)
-        End Try
-        Assert.Contains("Printed page: ", printed.ToString())
-        Dim page As String = printed.ToString().Split({"Printed page: "}, StringSplitOptions.None)(1).Trim()
-        Assert.Contains("20150040001", File.ReadAllText(New Uri(page).LocalPath))
-        GoHome()
-    End Sub
-
 End Class

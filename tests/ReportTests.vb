@@ -17,14 +17,6 @@ Public Class ReportTests
         Return notes
     End Function
 
-    ''' <summary>
-    ''' The test host has no app.config, so under Mono a setting not read before a Save is saved
-    ''' empty; ReportSetup reads this one as a Boolean.
-    ''' </summary>
-    Private Sub UnemptySettings()
-        Global.ObviZa.My.Settings.ReportSelectedAlphabetical = "False"
-    End Sub
-
     Friend Shared Function WaitForLines(ByVal notes As String) As String()
         Dim deadline As Date = Now.AddSeconds(10)
         Do Until File.Exists(notes) OrElse Now > deadline
@@ -37,7 +29,6 @@ Public Class ReportTests
     Public Sub CustomReportWritesTheRecordsTableAndOpensIt()
         PrintTests.OpenPrintMenu("", {"FileNumber=14-3001", "CurrentOwnerLast=ALPHA"}, {"FileNumber=14-3002", "CurrentOwnerLast=BETA"})
         Dim notes As String = FakeOpener()
-        UnemptySettings()
         Forms.formPrint.btnUseCustomReport.PerformClick()
         AnswerNextDialog("Ok")
         Forms.formPrint.btnPrintReport.PerformClick()
@@ -56,7 +47,6 @@ Public Class ReportTests
     <Fact>
     Public Sub ReportSetupSavesSelectionAndConfigurations()
         FreshInstall()
-        UnemptySettings()
         Dim setup = Forms.ReportSetup
         ' Shown as a plain window: its buttons only click while it is on screen.
         setup.Show()
