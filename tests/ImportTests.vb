@@ -17,10 +17,6 @@ Public Class ImportTests
         Return ion
     End Function
 
-    Private Function Scalar(sql As String) As String
-        Return HelpDB.GetScalarUsingConnection(sql)
-    End Function
-
     ''' <summary>A fresh database and the import preferences at their defaults.</summary>
     Private Sub Prepare()
         FreshInstall()
@@ -42,7 +38,7 @@ Public Class ImportTests
         Assert.Equal("Imported 2 Files!", Forms.MeterDialogBox.lblNumFiles.Text)
         Assert.True(Forms.MeterDialogBox.OK_Button.Enabled)
         Forms.MeterDialogBox.OK_Button.PerformClick()
-        Assert.Equal("3", Scalar("Select Count(*) From InputTable;"))
+        Assert.Equal("3", GetScalarUsingConnection("Select Count(*) From InputTable;"))
     End Sub
 
     ''' <summary>Codes become words, two-digit-year file numbers get their century, equity is computed.</summary>
@@ -52,10 +48,10 @@ Public Class ImportTests
         mydb.importAllCSVs({MakeIon("codes", Header, Row("ACTIVE", "26-0001111", "R", "12/30/2026"), Row("ACTIVE", "26-0002222", "C", "12/31/2026"))})
         Forms.MeterDialogBox.OK_Button.PerformClick()
         Assert.Equal("RESIDENTIAL|TRUSTEES OFFICE|FHA|20061234567B|20050123456|50000",
-                     Scalar("Select PType & '|' & SalePlace & '|' & FhaVa & '|' & MortgageFileNumber & '|' & DeedFileNumber & '|' & EstEquity From InputTable Where FileNumber = '20260001111';"))
-        Assert.Equal(50.0, CDbl(Scalar("Select EquityPercent From InputTable Where FileNumber = '20260001111';")))
-        Assert.Equal("COMMERCIAL", Scalar("Select PType From InputTable Where FileNumber = '20260002222';"))
-        Assert.Equal(#12/28/2026#, CDate(Scalar("Select ActionDate From InputTable Where FileNumber = '20260001111';")))
+                     GetScalarUsingConnection("Select PType & '|' & SalePlace & '|' & FhaVa & '|' & MortgageFileNumber & '|' & DeedFileNumber & '|' & EstEquity From InputTable Where FileNumber = '20260001111';"))
+        Assert.Equal(50.0, CDbl(GetScalarUsingConnection("Select EquityPercent From InputTable Where FileNumber = '20260001111';")))
+        Assert.Equal("COMMERCIAL", GetScalarUsingConnection("Select PType From InputTable Where FileNumber = '20260002222';"))
+        Assert.Equal(#12/28/2026#, CDate(GetScalarUsingConnection("Select ActionDate From InputTable Where FileNumber = '20260001111';")))
         Assert.Equal("20141234567B", myFuncs.fixMediumFee("141234567B"))
         Assert.Equal("19871234567", myFuncs.fixMediumFee("871234567"))
     End Sub
@@ -70,8 +66,8 @@ Public Class ImportTests
                                     Row("CANCELLED", "26-0004444", "R", "12/30/2026", "12/11/2026"), Row("ACTIVE", "26-0005555", "R", "12/30/2026"))})
         Assert.Equal("File Successfully Imported! 1 Records Added. 2 Records were Cancellations. 0 Records could not be Added. 1 Records were Duplicates.", Forms.MeterDialogBox.lblMessage.Text)
         Forms.MeterDialogBox.OK_Button.PerformClick()
-        Assert.Equal("CANCELLED|26-0009999|12/10/2026", Scalar("Select Status & '|' & CancelFileNumber From InputTable Where FileNumber = '20260001111';") & "|" & Format(CDate(Scalar("Select CancelDate From InputTable Where FileNumber = '20260001111';")), "MM/dd/yyyy"))
-        Assert.Equal("3", Scalar("Select Count(*) From InputTable;"))
+        Assert.Equal("CANCELLED|26-0009999|12/10/2026", GetScalarUsingConnection("Select Status & '|' & CancelFileNumber From InputTable Where FileNumber = '20260001111';") & "|" & Format(CDate(GetScalarUsingConnection("Select CancelDate From InputTable Where FileNumber = '20260001111';")), "MM/dd/yyyy"))
+        Assert.Equal("3", GetScalarUsingConnection("Select Count(*) From InputTable;"))
     End Sub
 
     ''' <summary>PCode comes from PropTypes; old sales go when the preference says so; unwanted types are skipped.</summary>
@@ -86,8 +82,8 @@ Public Class ImportTests
         Dim recent As String = Format(Date.Today.AddDays(-10), "MM/dd/yyyy")
         mydb.importAllCSVs({MakeIon("mixed", Header, Row("ACTIVE", "26-0001111", "R", old), Row("ACTIVE", "26-0002222", "R", recent), Row("ACTIVE", "26-0003333", "C", recent))})
         Forms.MeterDialogBox.OK_Button.PerformClick()
-        Assert.Equal("1", Scalar("Select Count(*) From InputTable;"))
-        Assert.Equal("S", Scalar("Select PCode From InputTable Where FileNumber = '20260002222';"))
+        Assert.Equal("1", GetScalarUsingConnection("Select Count(*) From InputTable;"))
+        Assert.Equal("S", GetScalarUsingConnection("Select PCode From InputTable Where FileNumber = '20260002222';"))
     End Sub
 
     <Fact>
@@ -98,7 +94,7 @@ Public Class ImportTests
         Dim shown = AnswerNextDialog("Ok")
         mydb.importAllCSVs({csv})
         Assert.Contains("Invalid File Format!", shown)
-        Assert.Equal("0", Scalar("Select Count(*) From InputTable;"))
+        Assert.Equal("0", GetScalarUsingConnection("Select Count(*) From InputTable;"))
     End Sub
 
 End Class

@@ -1,9 +1,5 @@
 Public Class PreferencesTests
 
-    Private Function Scalar(sql As String) As String
-        Return HelpDB.GetScalarUsingConnection(sql)
-    End Function
-
     ''' <summary>
     ''' A fresh install holding records of two reports (one of them cancelled on the later date),
     ''' and an empty folder where the dialogs open.
@@ -63,13 +59,13 @@ Public Class PreferencesTests
         Forms.Preferences.fldReports.SetSelected(1, True)
         Forms.Preferences.btnRemoveReport.PerformClick()
         Assert.Equal({"12/01/2026"}, Forms.Preferences.fldReports.Items.Cast(Of String)().ToArray())
-        Assert.Equal("1", Scalar("Select FileNumber From InputTable;"))
+        Assert.Equal("1", GetScalarUsingConnection("Select FileNumber From InputTable;"))
 
         AnswerNextDialog("Yes")
         Dim count = AnswerNextDialog("OK")
         Forms.Preferences.btnRemoveAllData.PerformClick()
         Assert.Contains("VelriTix's Foreclosure Update Pro", count)
-        Assert.Equal("0", Scalar("Select Count(*) From InputTable;"))
+        Assert.Equal("0", GetScalarUsingConnection("Select Count(*) From InputTable;"))
         Forms.Preferences.Close()
     End Sub
 
@@ -106,7 +102,7 @@ Public Class PreferencesTests
         Forms.MeterDialogBox.OK_Button.PerformClick()
         Assert.True(File.Exists(AppDataDir() & "Backup.UI.Foreclosures.mdb"))
         Assert.False(UpdateDB.DoesDBNeedUpdate())
-        Assert.Equal("2", Scalar("Select Count(*) From InputTable;"))
+        Assert.Equal("2", GetScalarUsingConnection("Select Count(*) From InputTable;"))
         mydb.CloseOleDBConnection()
     End Sub
 
@@ -139,7 +135,7 @@ Public Class PreferencesTests
         Forms.MeterDialogBox.OK_Button.PerformClick()
         CompactAndRepairDB.CompactMyDB(True)
         Assert.False(Forms.MeterDialogBox.Visible)
-        Assert.Equal("3", Scalar("Select Count(*) From InputTable;"))
+        Assert.Equal("3", GetScalarUsingConnection("Select Count(*) From InputTable;"))
         Assert.False(File.Exists(AppDataDir() & "UI.ForCompacting.mdb"))
         mydb.CloseOleDBConnection()
     End Sub

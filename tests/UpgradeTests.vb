@@ -16,10 +16,6 @@ Public Class UpgradeTests
         mydb.CloseOleDBConnection()
     End Sub
 
-    Private Function Scalar(sql As String) As String
-        Return HelpDB.GetScalarUsingConnection(sql)
-    End Function
-
     ''' <summary>The start's setup upgrades an older database and keeps the user's data.</summary>
     <Fact>
     Public Sub StartUpgradesAnOlderDatabaseKeepingTheUsersData()
@@ -29,10 +25,10 @@ Public Class UpgradeTests
         Assert.Equal("Finished upgrading DB to new version! 1 Records Added. 0 Records could not be Added.", Forms.MeterDialogBox.lblMessage.Text)
         Forms.MeterDialogBox.OK_Button.PerformClick()
         Assert.False(UpdateDB.DoesDBNeedUpdate())
-        Assert.Equal("1234|True", Scalar("Select TrusteePlus4 From InputTable Where FileNumber = '20260001111';") & "|" & CBool(Scalar("Select Interested From InputTable;")))
-        Assert.Equal("Select * From InputTable|Maricopa|True", Scalar("Select SavedSearch & '|' & Counties From SavedSearches Where NameOfSearch = 'My Search';") & "|" & CBool(Scalar("Select ActionSelected From SavedSearches Where NameOfSearch = 'My Search';")))
-        Assert.Equal("County|MailingAddress2", Scalar("Select SelectedFields From ReportConfig Where ConfigName = 'My Report';"))
-        Assert.Equal("2|2", Scalar("Select Count(*) From SavedSearches;") & "|" & Scalar("Select Count(*) From ReportConfig;"))
+        Assert.Equal("1234|True", GetScalarUsingConnection("Select TrusteePlus4 From InputTable Where FileNumber = '20260001111';") & "|" & CBool(GetScalarUsingConnection("Select Interested From InputTable;")))
+        Assert.Equal("Select * From InputTable|Maricopa|True", GetScalarUsingConnection("Select SavedSearch & '|' & Counties From SavedSearches Where NameOfSearch = 'My Search';") & "|" & CBool(GetScalarUsingConnection("Select ActionSelected From SavedSearches Where NameOfSearch = 'My Search';")))
+        Assert.Equal("County|MailingAddress2", GetScalarUsingConnection("Select SelectedFields From ReportConfig Where ConfigName = 'My Report';"))
+        Assert.Equal("2|2", GetScalarUsingConnection("Select Count(*) From SavedSearches;") & "|" & GetScalarUsingConnection("Select Count(*) From ReportConfig;"))
         Assert.Single(Directory.GetFiles(AppDataDir(), "*UI.OutDated.mdb"))
         mydb.CloseOleDBConnection()
     End Sub
