@@ -6,10 +6,7 @@ Public Class CriteriaTests
 
     ''' <summary>Main window, menu Criteria.</summary>
     Friend Shared Sub OpenCriteria()
-        ' The main window's first Load imports its command line, here the test runner's, and
-        ' alerts that it is no .ion file.
-        If Not Forms.MDIForm.Created Then AnswerNextDialog("Ok")
-        Forms.MDIForm.Show()
+        ShowMainWindow()
         Forms.MDIForm.mnuChooseCriteria.PerformClick()
     End Sub
 

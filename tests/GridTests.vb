@@ -18,10 +18,7 @@ Module GridRecords
 
     ''' <summary>Menu Criteria, then the criteria form's Show In Datagrid (or the given) button.</summary>
     Sub OpenFromCriteria(Optional ByVal singleRecord As Boolean = False)
-        ' The main window's first Load imports the command line, which here is the test runner's.
-        If Not Forms.MDIForm.Created Then AnswerNextDialog("Ok")
-        Forms.MDIForm.Show()
-        Forms.MDIForm.mnuChooseCriteria.PerformClick()
+        CriteriaTests.OpenCriteria()
         Forms.formCriteria.btnClearForm.PerformClick()
         If singleRecord Then Forms.formCriteria.btnSingleRecView.PerformClick() Else Forms.formCriteria.btnDatagrid.PerformClick()
     End Sub

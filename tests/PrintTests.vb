@@ -12,9 +12,7 @@ Public Class PrintTests
         ImportRecords(records)
         If afterImport <> "" Then HelpDB.doQueryCmdMakeConnection(afterImport)
         mydb.make3rdTable("Select * From [InputTable] Order By [FileNumber]")
-        ' The main window's first Load imports its command line: the runner's, which is no .ion.
-        If Not Forms.MDIForm.Visible Then AnswerNextDialog("Ok")
-        Forms.MDIForm.Show()
+        ShowMainWindow()
         ' A print menu left open by an earlier test keeps its choices, so a new one is opened.
         Forms.formPrint.Close()
         Forms.MDIForm.OpenNewForm(Forms.formPrint)

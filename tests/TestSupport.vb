@@ -19,6 +19,15 @@ Module TestSupport
     End Sub
 
     ''' <summary>
+    ''' Shows the main window. Its first Load imports the command line, here the test runner's, and
+    ''' alerts that it is no .ion file: that alert is answered.
+    ''' </summary>
+    Sub ShowMainWindow()
+        If Not Forms.MDIForm.Created Then AnswerNextDialog("Ok")
+        Forms.MDIForm.Show()
+    End Sub
+
+    ''' <summary>
     ''' Clicks the button showing buttonText on the next modal dialog (CustomDialogBox, a message
     ''' box) that opens on this thread, and returns the texts that dialog showed.
     ''' </summary>
