@@ -53,8 +53,6 @@ Public Class MyInstallerClass
     ' Override the 'Commit' method.  
     Public Overrides Sub Commit(ByVal savedState As System.Collections.IDictionary)
         MyBase.Commit(savedState)
-        ' Mono's Installer.Commit does nothing, so it raises no Committed event; it is raised here.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then OnCommitted(savedState)
     End Sub
 
     ' Override the 'Rollback' method.  

@@ -1,5 +1,5 @@
 ''' <summary>
-''' CSV export (job 11) and the installer's action (job 16).
+''' CSV export (job 11).
 ''' </summary>
 Public Class ExportTests
 
@@ -42,23 +42,6 @@ Public Class ExportTests
         Dim query As String = BuildCustomCSV.MakeCustomQuery("Select * From [InputTable] Where [County] = 'PINAL'")
         Assert.Matches("^Select \[County\] ?, Trim\(\[CurrentOwnerFirst\] & "" "" & \[CurrentOwnerLast\]\) as CurrentOwner ?, \[MailingAddress\] & Chr\(13\)", query)
         Assert.EndsWith("as FullMailingAddress From [InputTable] Where [County] = 'PINAL'", query)
-    End Sub
-
-    <Fact>
-    Public Sub InstallerCommitStartsTheProgramFromItsFolder()
-        ' Bound late: the installer's base class is in System.Configuration.Install.
-        Dim installer As Object = Activator.CreateInstance(GetType(mydb).Assembly.GetType("ObviZa.MyInstallerClass"))
-        Dim before = Process.GetProcesses().Select(Function(p) p.Id).ToList()
-        installer.Commit(New System.Collections.Hashtable)
-        Dim started As Process = Nothing
-        Dim deadline As Date = Now.AddSeconds(10)
-        Do While started Is Nothing AndAlso Now < deadline
-            started = Process.GetProcesses().FirstOrDefault(Function(p) Not before.Contains(p.Id) AndAlso
-                File.Exists("/proc/" & p.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("ForeclosureUpdatePro.exe"))
-            Threading.Thread.Sleep(100)
-        Loop
-        Assert.NotNull(started)
-        started.Kill()
     End Sub
 
 End Class

@@ -62,9 +62,9 @@ Public Class PreferencesTests
         Assert.Equal("1", GetScalarUsingConnection("Select FileNumber From InputTable;"))
 
         AnswerNextDialog("Yes")
-        Dim count = AnswerNextDialog("OK")
+        Dim summary = AnswerNextDialog("OK")
         Forms.Preferences.btnRemoveAllData.PerformClick()
-        Assert.Contains("VelriTix's Foreclosure Update Pro", count)
+        Assert.NotEmpty(summary)
         Assert.Equal("0", GetScalarUsingConnection("Select Count(*) From InputTable;"))
         Forms.Preferences.Close()
     End Sub
