@@ -51,6 +51,8 @@ Partial Public Class AdvancedSearch
 
         ' queryBuild returns the literal "CANCEL" when no query should run.
         If sqlStatement = "CANCEL" Then
+            flagLoadingRecView = False
+            Me.Cursor = Cursors.Default
             Exit Sub
         End If
 
@@ -85,6 +87,8 @@ Partial Public Class AdvancedSearch
         sqlStatement = modAdvancedCriteria.queryBuild()
 
         If sqlStatement = "CANCEL" Then
+            flagLoadingRecView = False
+            Me.Cursor = Cursors.Default
             Exit Sub
         End If
 
@@ -152,7 +156,7 @@ Partial Public Class AdvancedSearch
         ClearAllControls("bene")
     End Sub
 
-    Private Sub fldSubdivisions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fldSubdivisions_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles fldSubdivisions.KeyPress
         ClearAllControls("subdiv")
     End Sub
 

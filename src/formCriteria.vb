@@ -425,7 +425,7 @@ Friend Class formCriteria
             ' LoadASearch can find the entry with FindString.
             If propReportDate <> "" Then propReportDate = formatDate(propReportDate)
             If propZip <> "" And InStr(zipHoldStr, propZip) = 0 Then zipHoldStr = propZip & " " & zipHoldStr
-            If propCity <> "" And InStr(cityHoldStr, propCity) = 0 Then cityHoldStr = propCity & "|" & cityHoldStr
+            If propCity <> "" And InStr("|" & cityHoldStr, "|" & propCity & "|") = 0 Then cityHoldStr = propCity & "|" & cityHoldStr
             If propCounty <> "" And InStr(countyHoldStr, propCounty) = 0 Then countyHoldStr = propCounty & "|" & countyHoldStr
             If propTrustee <> "" And InStr(trusteeHoldStr, ";" & propTrustee & ";") = 0 Then trusteeHoldStr = trusteeHoldStr & propTrustee & ";"
             'Only records without a cancel date add to the list of report dates

@@ -46,6 +46,15 @@ Public Class AdvancedSearchTests
     End Sub
 
     <Fact>
+    Public Sub TypingASubdivisionEmptiesTheOtherBoxes()
+        OpenAdvancedSearch()
+        Forms.AdvancedSearch.fldOwnerLast.Text = "JON"
+        Dim box = Forms.AdvancedSearch.fldSubdivisions
+        box.GetType().GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs("D"c)})
+        Assert.Equal("", Forms.AdvancedSearch.fldOwnerLast.Text)
+    End Sub
+
+    <Fact>
     Public Sub EmptyOrHalfFilledFormRunsNoSearch()
         OpenAdvancedSearch()
         Assert.Equal("CANCEL", modAdvancedCriteria.queryBuild())

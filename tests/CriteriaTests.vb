@@ -103,6 +103,15 @@ Public Class CriteriaTests
     End Sub
 
     <Fact>
+    Public Sub ACityInsideALongerCityNameIsListedAndFindsItsRecord()
+        FreshInstall()
+        ImportRecords({"FileNumber=14-1003", "PropertyCity=SUN CITY WEST"}, {"FileNumber=14-1004", "PropertyCity=SUN CITY"})
+        OpenCriteria()
+        PickCity("SUN CITY")
+        Assert.Equal("20141004", SearchFinds())
+    End Sub
+
+    <Fact>
     Public Sub SearchSavedUnderATypedNameIsLoadedBack()
         OpenWithTwoRecords()
         SaveTempeSearch()
