@@ -341,8 +341,10 @@ errHandler:
             bClosedConnection = Not myOleDBConnection.State = ConnectionState.Closed
         End If
 
-        ' Choosing the live database file itself would rename it out from under the copy.
-        If strOpenFrom = strTempDB Then
+        ' Choosing the live database file itself would rename it out from under the copy. Mono's
+        ' file dialog gives the path with "/" where GetAppDataDir joins it with "\", so there the
+        ' path is also compared with "/".
+        If strOpenFrom = strTempDB Or (Type.GetType("Mono.Runtime") IsNot Nothing And strOpenFrom = strTempDB.Replace("\", "/")) Then
             MsgBox("DB Already Loaded!")
             Exit Sub
         End If

@@ -574,10 +574,12 @@ ImportCancelled:
             theDate = fieldValues(myImportFields.saleDate)
             If theDate <> "" Then theDate = formatDate(theDate)
             fieldValues(myImportFields.saleDate) = theDate
-            Dim myActionDate As Date
-            myActionDate = fieldValues(myImportFields.saleDate)
-            myActionDate = DateAdd(DateInterval.Day, -daysBack, myActionDate)
-            fieldValues(myImportFields.actionDate) = CDate(formatDate(CStr(myActionDate)))
+            If theDate <> "" Then
+                Dim myActionDate As Date
+                myActionDate = fieldValues(myImportFields.saleDate)
+                myActionDate = DateAdd(DateInterval.Day, -daysBack, myActionDate)
+                fieldValues(myImportFields.actionDate) = CDate(formatDate(CStr(myActionDate)))
+            End If
         End If
         MortgageAmtNum = CDbl(0)
         AssessedAmtNum = CDbl(0)

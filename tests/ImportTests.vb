@@ -56,6 +56,16 @@ Public Class ImportTests
         Assert.Equal("19871234567", myFuncs.fixMediumFee("871234567"))
     End Sub
 
+    ''' <summary>A row with no sale date gets no action date; the rest of the file imports.</summary>
+    <Fact>
+    Public Sub ImportOfARowWithNoSaleDateLeavesItsActionDateEmpty()
+        Prepare()
+        mydb.importAllCSVs({MakeIon("nodate", Header, Row("ACTIVE", "26-0001111", "R", ""), Row("ACTIVE", "26-0002222", "R", "12/31/2026"))})
+        Assert.Equal("File Successfully Imported! 2 Records Added. 0 Records could not be Added.", Forms.MeterDialogBox.lblMessage.Text)
+        Forms.MeterDialogBox.OK_Button.PerformClick()
+        Assert.Equal("1", GetScalarUsingConnection("Select Count(*) From InputTable Where FileNumber = '20260001111' And ActionDate Is Null;"))
+    End Sub
+
     ''' <summary>A known record is marked cancelled, an unknown cancellation is added, a repeat is a duplicate.</summary>
     <Fact>
     Public Sub ImportAppliesCancellationsAndCountsDuplicates()

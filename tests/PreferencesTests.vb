@@ -106,6 +106,21 @@ Public Class PreferencesTests
         mydb.CloseOleDBConnection()
     End Sub
 
+    ''' <summary>Load DB of the database already loaded answers with an alert and leaves it as it was.</summary>
+    <Fact>
+    Public Sub LoadDBOfTheLoadedDatabaseChangesNothing()
+        Prepare()
+        Global.ObviZa.My.Settings.LastBackupDBFolder = AppDataDir()
+        Forms.Preferences.Show()
+        AnswerNextDialog("Open")
+        AnswerNextDialog("OK")
+        Forms.Preferences.btnSwapDB.PerformClick()
+        Forms.Preferences.Close()
+        Assert.False(File.Exists(AppDataDir() & "Backup.UI.Foreclosures.mdb"))
+        Assert.Equal("3", GetScalarUsingConnection("Select Count(*) From InputTable;"))
+        mydb.CloseOleDBConnection()
+    End Sub
+
     <Fact>
     Public Sub ExportAsIonWritesTheRecordsEncoded()
         Dim folder As String = Prepare()
