@@ -31,6 +31,9 @@ Public Class formDataGrid
         InitializeComponent()
         MDIForm.MakeFormFit(Me)
         mydatagrid.Visible = False
+        ' Mono's grid removes the selected rows on the Delete key even when the KeyDown handler
+        ' has handled it, so there the grid's own removal is off and only the handler deletes.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then mydatagrid.AllowUserToDeleteRows = False
     End Sub
 
     Public Sub FormDatagrid_FormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
@@ -377,6 +380,21 @@ Public Class formDataGrid
         ' here.
         lastAnchorRow = curRowIndex
 
+    End Sub
+
+    ''' <summary>
+    ''' Mono's grid selects a row on a row-header click but, unlike Windows, leaves the current row
+    ''' where it was; there the clicked row is made current too, keeping the rows selected.
+    ''' </summary>
+    Private Sub mydatagrid_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles mydatagrid.MouseClick
+        Dim hit As DataGridView.HitTestInfo = mydatagrid.HitTest(e.X, e.Y)
+        If hit.Type = DataGridViewHitTestType.RowHeader And Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Dim picked As DataGridViewSelectedRowCollection = mydatagrid.SelectedRows
+            mydatagrid.CurrentCell = mydatagrid.Rows(hit.RowIndex).Cells(mydatagrid.CurrentCell.ColumnIndex)
+            For Each row As DataGridViewRow In picked
+                row.Selected = True
+            Next
+        End If
     End Sub
 
     ''' <summary>

@@ -113,6 +113,39 @@ Public Class GridTests
     End Sub
 
     <Fact>
+    Public Sub RowPickedByItsHeaderIsTheOneTheKeyAndTheButtonDelete()
+        InstallWithRecords()
+        Global.ObviZa.My.Settings.prefNoConfirmDelRec = False
+        OpenFromCriteria()
+        ClickRowHeader("20150040001")
+        Dim asked = AnswerNextDialog("No")
+        Raise("OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Assert.Contains("Are you sure you wish to delete that?", asked)
+        Assert.Equal(3, Grid.RowCount)
+        AnswerNextDialog("Yes")
+        Raise("OnKeyDown", New KeyEventArgs(Keys.Delete))
+        ClickRowHeader("2014012345")
+        AnswerNextDialog("Yes")
+        Forms.formDataGrid.btnDelete.PerformClick()
+        Forms.formDataGrid.SaveToolStripButton1.PerformClick()
+        Assert.Equal("SMITH", Stored("TrustorLast", "20140123456"))
+        Assert.Equal("1", GetScalarUsingConnection("Select Count(*) From InputTable"))
+        GoHome()
+    End Sub
+
+    ''' <summary>Down, up and click on the record's row header, as the mouse raises them.</summary>
+    Private Sub ClickRowHeader(ByVal fileNumber As String)
+        Dim header = Grid.GetRowDisplayRectangle(GridRowOf("FileNumber", fileNumber), False)
+        For Each mouseEvent In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            Raise(mouseEvent, New MouseEventArgs(MouseButtons.Left, 1, header.Left + 5, header.Top + 5, 0))
+        Next
+    End Sub
+
+    Private Sub Raise(ByVal method As String, ByVal args As EventArgs)
+        Grid.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {args})
+    End Sub
+
+    <Fact>
     Public Sub SetMailToShowsTheHiddenColumnAndFillsEveryRowWithTheAnswer()
         InstallWithRecords()
         Global.ObviZa.My.Settings.dataGridHiddenFields = " MailTo EstSalesEquity "
@@ -157,6 +190,20 @@ Public Class GridTests
         Assert.Contains(" TrustorLast ", Global.ObviZa.My.Settings.dataGridHiddenFields)
         Assert.False(Grid.Columns.Contains("TrustorLast"))
         Assert.True(Grid.Columns.Contains("Parcel"))
+        GoHome()
+    End Sub
+
+    <Fact>
+    Public Sub HiddenColumnsStayHiddenWhenTheSettingsAreReadBack()
+        InstallWithRecords()
+        Global.ObviZa.My.Settings.dataGridHiddenFields = " Beneficiary Trustee "
+        Global.ObviZa.My.Settings.Save()
+        Global.ObviZa.My.Settings.Reload()
+        OpenFromCriteria()
+        Assert.False(Grid.Columns.Contains("Beneficiary") OrElse Grid.Columns.Contains("Trustee"))
+        Forms.ChooseColumns.myLoad()
+        Dim box = Forms.ChooseColumns.chkLstBoxColumns
+        Assert.False(box.GetItemChecked(box.Items.IndexOf("Beneficiary")) OrElse box.GetItemChecked(box.Items.IndexOf("Trustee")))
         GoHome()
     End Sub
 

@@ -12,6 +12,14 @@ Namespace My
             Next
         End Sub
 
+        ''' <summary>
+        ''' Mono's settings reader gives a saved value back trimmed, so there the hidden-column list
+        ''' gets back the spaces that set off its first and last names.
+        ''' </summary>
+        Private Sub MySettings_SettingsLoaded(ByVal sender As Object, ByVal e As System.Configuration.SettingsLoadedEventArgs) Handles Me.SettingsLoaded
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then dataGridHiddenFields = " " & Trim(dataGridHiddenFields) & " "
+        End Sub
+
     End Class
 
 End Namespace
