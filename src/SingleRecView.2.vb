@@ -17,6 +17,8 @@ Partial Public Class SingleRecView
     Dim dtResults As New DataTable
     Dim myConnection As New OleDbConnection(gMyConnectionString)
     Dim myCB As New OleDbCommandBuilder
+    Dim shownRow As Object
+    Dim shownValues As New Dictionary(Of Object, Object)
 
     Public Sub New()
 
@@ -222,8 +224,23 @@ Partial Public Class SingleRecView
         dtFileDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", myBinding, "FileDate"))
         dtMortgageDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", myBinding, "MortgageDate"))
         dtSaleDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", myBinding, "SaleDate"))
-        dtSaleTime.DataBindings.Add(New System.Windows.Forms.Binding("Text", myBinding, "SaleTime"))
+        ' Mono's time picker takes as Text only its own time format (Windows parses the row's date and
+        ' time), so there the sale time is shown in that format, and an empty one as the current time.
+        Dim bindSaleTime As New System.Windows.Forms.Binding("Text", myBinding, "SaleTime")
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler bindSaleTime.Format, Sub(s, e) e.Value = CDate(If(IsDBNull(e.Value), Now, e.Value)).ToLongTimeString()
+        dtSaleTime.DataBindings.Add(bindSaleTime)
         On Error GoTo 0  'reset global error handler
+
+        ' Under Mono each field notes what it is filled with, so SaveToDB can tell the fields the user
+        ' changed, and is written only there: Mono's validation writes a field the user left alone,
+        ' where Windows' writes only a changed one.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            For Each fieldBinding As Binding In BindingContext(myBinding).Bindings
+                AddHandler fieldBinding.Format, AddressOf NoteShownValue
+                fieldBinding.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                fieldBinding.ReadValue()
+            Next
+        End If
 
         ' This marks the bindings as added; myLoad checks it before binding again.
         formDirty = True
@@ -248,6 +265,16 @@ Partial Public Class SingleRecView
     ''' </summary>
     Private Sub SaveToDB()
         Dim n As Integer
+        ' Mono's EndEdit writes no field into the row, where Windows' writes each field changed since
+        ' it was filled, so under Mono those fields are written here, while they still show the current
+        ' row. One that does not parse keeps the stored value.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso myBinding.Current Is shownRow Then
+            For Each fieldBinding As Binding In BindingContext(myBinding).Bindings
+                If nz(CallByName(fieldBinding.Control, fieldBinding.PropertyName, CallType.Get)) <> nz(shownValues(fieldBinding)) Then
+                    Try : fieldBinding.WriteValue() : Catch : End Try
+                End If
+            Next
+        End If
         myBinding.EndEdit()
         Try
 
@@ -257,6 +284,23 @@ Partial Public Class SingleRecView
 
         Catch ex As Exception
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono: notes the row and the value a field is filled with, as each field is filled.
+    ''' </summary>
+    Private Sub NoteShownValue(ByVal sender As Object, ByVal e As System.Windows.Forms.ConvertEventArgs)
+        shownRow = myBinding.Current
+        shownValues(sender) = e.Value
+    End Sub
+
+    ''' <summary>
+    ''' Mono's navigator moves at once, where Windows' first validates the field being edited, and Mono
+    ''' changes the current row before CurrentChanged while the fields still show the old one, so
+    ''' there the record is saved before the move.
+    ''' </summary>
+    Private Sub BindingNavigatorMove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveFirstItem1.Click, BindingNavigatorMovePreviousItem1.Click, BindingNavigatorMoveNextItem1.Click, BindingNavigatorMoveLastItem1.Click
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then SaveToDB()
     End Sub
 
 
@@ -429,7 +473,6 @@ Partial Public Class SingleRecView
             If .DialogResult = Windows.Forms.DialogResult.OK Then
                 If .gSaleDate <> dtSaleDate.Value Then
                     dtSaleDate.Value = .gSaleDate
-                    dtSaleDate.DataBindings("Value").WriteValue()
                 End If
 
                 If .gSaleTime <> dtSaleTime.Value Then
@@ -461,11 +504,6 @@ Partial Public Class SingleRecView
 
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        ' The Save button takes no focus, and Mono's EndEdit does not read the fields, so each
-        ' field writes its value first; one that does not parse keeps the stored value.
-        For Each fieldBinding As Binding In BindingContext(myBinding).Bindings
-            Try : fieldBinding.WriteValue() : Catch : End Try
-        Next
         SaveToDB()
     End Sub
 

@@ -6,11 +6,12 @@ Module GridRecords
 
     ''' <summary>
     ''' A fresh install holding one record per county: Maricopa "14-0123456" (stored as
-    ''' 20140123456), Pinal 2014012345 with no deed date, Pima 20150040001 with two parcels.
+    ''' 20140123456) with a sale time, Pinal 2014012345 with no deed date, Pima 20150040001 with two
+    ''' parcels.
     ''' </summary>
     Sub InstallWithRecords()
         FreshInstall()
-        ImportRecords({"FileNumber=14-0123456", "Parcel=123-45-678A", "MortgageFileNumber=061234567", "DeedFileNumber=20051234567", "DeedDate=05/06/2005", "TrustorLast=SMITH"},
+        ImportRecords({"FileNumber=14-0123456", "SaleTime=9:00 AM", "Parcel=123-45-678A", "MortgageFileNumber=061234567", "DeedFileNumber=20051234567", "DeedDate=05/06/2005", "TrustorLast=SMITH"},
                       {"County=PINAL", "FileNumber=2014012345", "Parcel=123456789", "MortgageFileNumber=2007054321", "TrustorLast=JONES"},
                       {"County=PIMA", "FileNumber=20150040001", "Parcel=987654321", "DeedFileNumber=20040123456", "DeedDate=07/08/2004", "TrustorLast=BROWN"})
         HelpDB.doQueryCmdUsingConnection("Update InputTable Set [TaxYear] = '2015', [MultiParcels] = '987654321:98765432A', [Latitude] = 32.2226, [Longitude] = -110.9747 Where [County] = 'PIMA'")

@@ -23,6 +23,21 @@ Public Class RecordViewTests
     End Sub
 
     <Fact>
+    Public Sub ShowsTheSaleTimeAndNextKeepsAnEdit()
+        InstallWithRecords()
+        OpenRecord("20140123456")
+        Assert.Equal("9:00:00 AM", View.dtSaleTime.Text)
+        View.fldSubdivision.Focus()
+        View.fldSubdivision.Text = "EDITED"
+        View.BindingNavigatorMoveNextItem1.PerformClick()
+        Assert.Equal("EDITED", Stored("Subdivision", "20140123456"))
+        ' The next record has no sale time, and a save leaves it without one.
+        View.btnSave.PerformClick()
+        Assert.Equal("2", GetScalarUsingConnection("Select Count(*) From InputTable Where [SaleTime] Is Null"))
+        GoHome()
+    End Sub
+
+    <Fact>
     Public Sub PostponedStoresTheNewSaleDate()
         InstallWithRecords()
         OpenRecord("20150040001")

@@ -9,7 +9,7 @@ Module Records
         Return New Dictionary(Of String, String) From {
             {"County", "MARICOPA"}, {"FileNumber", ""}, {"Status", "ACTIVE"},
             {"ReportDate", Format(Date.Today.AddDays(-3), "MM/dd/yyyy")}, {"FileDate", ""},
-            {"SaleDate", Format(Date.Today.AddDays(30), "MM/dd/yyyy")}, {"ActionDate", ""},
+            {"SaleDate", Format(Date.Today.AddDays(30), "MM/dd/yyyy")}, {"SaleTime", ""}, {"ActionDate", ""},
             {"CancelDate", ""}, {"DeedDate", ""}, {"MortgageDate", ""}, {"FhaVa", ""},
             {"PType", "R"}, {"PCode", "B"}, {"SalePlace", "CH"}, {"DeedFileNumber", ""},
             {"MortgageFileNumber", ""}, {"CancelFileNumber", ""}, {"MortgageAmount", "100000"},
