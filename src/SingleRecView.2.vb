@@ -67,14 +67,6 @@ Partial Public Class SingleRecView
         Me.Cursor = Cursors.Default
     End Sub
 
-    ''' <summary>
-    ''' Mono validates every field before the form closes, not only the one being edited, and an
-    ''' empty number field fails that, so there the close is let through as Windows lets it.
-    ''' </summary>
-    Private Sub SingleRecView_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Cancel = False
-    End Sub
-
     Private Sub SingleRecView_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Me.Cursor = Cursors.WaitCursor
         ' The save must come before the adapter and table are disposed below, or the last edits
