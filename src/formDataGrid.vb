@@ -143,7 +143,9 @@ Public Class formDataGrid
     Private Sub PerformDelete()
         If mydatagrid.SelectedRows.Count > 1 Then
             For Each row As DataGridViewRow In mydatagrid.SelectedRows
-                mydatagrid.Rows.Remove(row)
+                ' Mono's grid removes only its own row, where Windows' also removes the row's item
+                ' from the data source, so there the item is removed from the binding instead.
+                If Type.GetType("Mono.Runtime") IsNot Nothing Then bindingSource1.Remove(row.DataBoundItem) Else mydatagrid.Rows.Remove(row)
             Next
         Else
             bindingSource1.RemoveCurrent()

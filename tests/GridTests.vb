@@ -134,6 +134,22 @@ Public Class GridTests
         GoHome()
     End Sub
 
+    <Fact>
+    Public Sub SeveralRowsDeletedAtOnceLeaveTheDatabaseOnSave()
+        InstallWithRecords()
+        Global.ObviZa.My.Settings.prefNoConfirmDelRec = False
+        OpenFromCriteria()
+        ClickRowHeader("2014012345")
+        Grid.Rows(GridRowOf("FileNumber", "20150040001")).Selected = True
+        AnswerNextDialog("Yes")
+        Raise("OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Forms.formDataGrid.SaveToolStripButton1.PerformClick()
+        Assert.Equal(1, Grid.RowCount)
+        Assert.Equal("1", GetScalarUsingConnection("Select Count(*) From InputTable"))
+        Assert.Equal("SMITH", Stored("TrustorLast", "20140123456"))
+        GoHome()
+    End Sub
+
     ''' <summary>Down, up and click on the record's row header, as the mouse raises them.</summary>
     Private Sub ClickRowHeader(ByVal fileNumber As String)
         Dim header = Grid.GetRowDisplayRectangle(GridRowOf("FileNumber", fileNumber), False)
