@@ -15,6 +15,10 @@ Public Class MDIForm
         'set up interface
         ResetMenus(0, True)
         MinimumSize = calcMinimumSize(True)
+        ' When an inner form leaves the panel, Mono lets go of it as active control in the split
+        ' container but not in this window, and closing the next form would select it again here and
+        ' throw; there the panel becomes this window's active control instead.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler SplitContainer1.Panel2.ControlRemoved, Sub(s, e) If e.Control Is ActiveControl OrElse e.Control.Contains(ActiveControl) Then ActiveControl = SplitContainer1.Panel2
         ' Debugging mode is switched off and saved on every launch, so it never carries over into
         ' the next session.
         My.Settings.prefDebuggingMode = False
