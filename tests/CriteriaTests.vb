@@ -35,7 +35,8 @@ Public Class CriteriaTests
         Dim typer As New Timer With {.Interval = 50}
         AddHandler typer.Tick,
             Sub()
-                If Not Forms.CustomDialogBox.Visible Then Return
+                ' The same box asks "Overwrite?" first; only the question box shows txtAnswer.
+                If Not (Forms.CustomDialogBox.Visible AndAlso Forms.CustomDialogBox.txtAnswer.Visible) Then Return
                 typer.Stop()
                 Forms.CustomDialogBox.txtAnswer.Text = answer
                 Forms.CustomDialogBox.Button1.PerformClick()
