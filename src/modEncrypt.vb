@@ -14,8 +14,8 @@ Module modEncrypt
         Dim srIn As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(inPath, System.Text.Encoding.GetEncoding(1252))
         Dim swOut As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(outPath, False, System.Text.Encoding.GetEncoding(1252))
 
-        'calculate the shift amount for each character pos in cPass 
-        shiftString = getShiftString(cPass)
+        'calculate the shift amount for each character pos in the password, or in cPass when none is given
+        shiftString = getShiftString(IIf(password = "", cPass, password))
         varKey = Split(shiftString, ":")
         keyMax = UBound(varKey)
         keyPos = 0
@@ -73,8 +73,8 @@ Module modEncrypt
         Dim srIn As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(inPath, System.Text.Encoding.GetEncoding(1252))
         Dim swOut As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(outPath, False, System.Text.Encoding.GetEncoding(1252))
 
-        'calculate the shift amount for each character pos in cPass 
-        shiftString = getShiftString(cPass)
+        'calculate the shift amount for each character pos in the password, or in cPass when none is given
+        shiftString = getShiftString(IIf(password = "", cPass, password))
         varKey = Split(shiftString, ":")
         keyMax = UBound(varKey)
         keyPos = 0
@@ -109,7 +109,8 @@ Module modEncrypt
         Dim REC As String
 
         t = Asc(aChar) - shiftAmt
-        If t < 0 Then
+        ' ShiftCharacter wraps by 255, so 0 and 255 shift alike; text holds no 0, so it is read as 255.
+        If t <= 0 Then
             t = t + 255
         End If
         REC = Chr(t)
