@@ -12,6 +12,7 @@ Module regKeys
         If regKey Is Nothing Then regKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ForeclosureUpdatePro")
         If Not (regKey Is Nothing) Then
             regKey.SetValue("IsRunning", sRegValue)
+            regKey.Close()
         End If
     End Sub
 
@@ -21,6 +22,7 @@ Module regKeys
         If regKey Is Nothing Then regKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\ForeclosureUpdatePro")
         If Not (regKey Is Nothing) Then
             regKey.SetValue("IsImporting", sRegValue)
+            regKey.Close()
         End If
     End Sub
 
