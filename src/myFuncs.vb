@@ -204,8 +204,9 @@ Module myFuncs
             For i = 1 To epInstances
                 ' The first pass starts at the start phrase because e_B is still 0; each later
                 ' pass resumes just past the previous end match, so epInstances picks the Nth end
-                ' phrase after sPhrase.
+                ' phrase after sPhrase. A pass that finds none ends the search.
                 e_B = InStr(IIf(e_B < s_B, s_B, e_B + Len(ePhrase)), htmlSrcL, LCase(ePhrase))
+                If e_B = 0 Then Exit For
             Next
 
             s_E = Len(sPhrase) + 1
@@ -222,7 +223,8 @@ Module myFuncs
     ''' This overload returns the span from the start of sPhrase through the end of ePhrase, both
     ''' included. It reports their 1-based positions in SIndex and EIndex. For
     ''' "&lt;b&gt;Name&lt;/b&gt;" it returns all 11 characters, with SIndex 1 and EIndex 8. The
-    ''' indexes are left untouched when no end phrase is found.
+    ''' indexes are left untouched when no end phrase is found, and the text after sPhrase is
+    ''' returned, as by the overload above.
     ''' </summary>
     Public Function extractInfo(ByVal htmlSrc As String, ByVal sPhrase As String, ByVal ePhrase As String, _
     ByRef SIndex As Long, ByRef EIndex As Long, Optional ByVal epInstances As Long = 1) As String
@@ -234,6 +236,7 @@ Module myFuncs
         If s_B > 0 Then
             For i = 1 To epInstances
                 e_B = InStr(IIf(e_B < s_B, s_B, e_B + Len(ePhrase)), htmlSrcL, LCase(ePhrase))
+                If e_B = 0 Then Exit For
             Next
 
             s_E = Len(sPhrase)
@@ -243,7 +246,7 @@ Module myFuncs
                 SIndex = s_B
                 EIndex = e_B
             ElseIf e_B = 0 Then
-                d_e = Mid(htmlSrc, s_B + s_E - ePLen)
+                d_e = Mid(htmlSrc, s_B + s_E)
             End If
         End If
         Return d_e
@@ -301,8 +304,6 @@ Module myFuncs
     End Function
 
     Public Function NumbersOnly(ByVal someStr As String, Optional ByVal excludeChars As String = "")
-        excludeChars = ""
-
         'NumbersOnly is a function that the user passes a string to and gets only the numbers contained in that string
         Dim numstr As String = "0123456789."
         Dim tmpstr, newStr As String
@@ -310,7 +311,8 @@ Module myFuncs
         If someStr = "" Then Return ""
         newStr = ""
 
-        ' Only digits and periods are kept, so "$1,234.50" becomes "1234.50".
+        ' Only digits, periods and the characters of excludeChars are kept, so "$1,234.50" becomes
+        ' "1234.50".
         For i = 0 To someStr.Length - 1
             tmpstr = someStr(i)
             If numstr.Contains(tmpstr) Or excludeChars.Contains(tmpstr) Then newStr = newStr & tmpstr
@@ -321,12 +323,12 @@ Module myFuncs
     Public Function myTrim(ByVal somestr As String, Optional ByVal trimChar As String = " ") As String
         Dim retstr As String
         'MyTrim removes the trimChar parameter from the right and left ends of the somestr string.
-        If Len(somestr) < Len(trimChar) Then Return ""
+        If Len(somestr) < Len(trimChar) Then Return somestr
         retstr = somestr
         If Mid(retstr, 1, Len(trimChar)) = trimChar Then retstr = Mid(retstr, Len(trimChar) + 1)
         If retstr = "" Then Return ""
         ' Only one copy of trimChar is removed from each end: "--a--" trimmed by "-" gives "-a-".
-        If Mid(retstr, Len(retstr) - (Len(trimChar) - 1)) = trimChar Then retstr = Mid(retstr, 1, Len(retstr) - Len(trimChar))
+        If Right(retstr, Len(trimChar)) = trimChar Then retstr = Mid(retstr, 1, Len(retstr) - Len(trimChar))
         Return retstr
     End Function
 
