@@ -92,8 +92,9 @@ Module HandleHTTPRequest
                 latStr = myFuncs.extractInfo(latLonOnly, "<lat>", "</lat>", 1, False).Trim
                 lonStr = myFuncs.extractInfo(latLonOnly, "<lng>", "</lng>", 1, False).Trim
 
-                If IsNumeric(lonStr) Then longitude = CDbl(lonStr)
-                If IsNumeric(latStr) Then latitude = CDbl(latStr)
+                ' Val reads the geocoder's decimal point whatever the user's culture.
+                If IsNumeric(lonStr) Then longitude = Val(lonStr)
+                If IsNumeric(latStr) Then latitude = Val(latStr)
                 ' One positive coordinate is enough. Example: lat 39.8 with lng -89.6 gives True
                 ' because of the latitude alone. A result where both values are zero or negative
                 ' gives False.
@@ -130,7 +131,7 @@ Module HandleHTTPRequest
                                    longitude, latitude) Then
                 ' The row is matched on County and FileNumber, with single quotes doubled. The
                 ' update runs on its own connection.
-                HelpDB.doQueryCmdMakeConnection("Update [InputTable] Set [Latitude] = " & latitude & ", [Longitude] = " & longitude & " Where [County] = '" & Replace(propertyCounty, "'", "''") & "' And [FileNumber] = '" & Replace(fileNumber, "'", "''") & "';")
+                HelpDB.doQueryCmdMakeConnection("Update [InputTable] Set [Latitude] = " & latitude.ToString(Globalization.CultureInfo.InvariantCulture) & ", [Longitude] = " & longitude.ToString(Globalization.CultureInfo.InvariantCulture) & " Where [County] = '" & Replace(propertyCounty, "'", "''") & "' And [FileNumber] = '" & Replace(fileNumber, "'", "''") & "';")
 
             End If
         End If

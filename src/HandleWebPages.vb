@@ -41,7 +41,8 @@ Module HandleWebPages
 
         'put this location pointer in the map page
         z = "%lat,%long"
-        z = Replace(Replace(z, "%long", longitude), "%lat", latitude)
+        ' The map script reads the numbers with a decimal point, whatever the user's culture.
+        z = Replace(Replace(z, "%long", longitude.ToString(Globalization.CultureInfo.InvariantCulture)), "%lat", latitude.ToString(Globalization.CultureInfo.InvariantCulture))
         Return z
 
     End Function
@@ -76,6 +77,7 @@ Module HandleWebPages
         aFile = My.Resources.house_map_marker
         aFile.Save(zPath & "house_map_marker.png", _
                    System.Drawing.Imaging.ImageFormat.Png)
+        aFile.Dispose()
     End Sub
 
     Public Sub LoadForeclosureReport()

@@ -92,6 +92,8 @@ Module ModSRVReport
             MessageBox.Show("Could not print! " & vbCrLf & _
                             "Calling func: CreateSRVReport()" & vbCrLf & ex.Message)
         Finally
+            ' A report left open by an error is closed, so the next run can write the file again.
+            CloseReport()
             tblInput.Dispose()
             tblInput = Nothing
             mydb.CloseOleDBConnection()

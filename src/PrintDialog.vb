@@ -61,9 +61,8 @@ Public Class PrintDialog
    
 
     ''' <summary>
-    ''' The first two stages share one 60-second deadline. The last stage has no deadline and polls
-    ''' until the document is available. Exceptions are swallowed, and the loading flag is always
-    ''' cleared.
+    ''' The three stages share one 60-second deadline; the last polls until the document is
+    ''' available. Exceptions are swallowed, and the loading flag is always cleared.
     ''' </summary>
     Public Sub WaitForMe()
         gFlagLoadingWebPage = True
@@ -82,11 +81,12 @@ Public Class PrintDialog
                 If Now() > dDeadLine Then Exit Do
             Loop
             ' Third part pauses execution until the document can be read
-            ' The document may or may not be readable.  Will continue attempting until it is.
+            ' The document may or may not be readable.  Will continue attempting until it is, or until the deadline
             Dim pDoc
             Do
                 pDoc = Me.GetMyDoc
                 My.Application.DoEvents()
+                If Now() > dDeadLine Then Exit Do
             Loop While pDoc Is Nothing
             pDoc = Nothing
         Catch ex As Exception

@@ -78,7 +78,7 @@ Public Class ReportSetup
         ' InputBox returns "" on Cancel, so cancelling and entering an empty name both skip
         ' saving.
         If sName <> "" Then
-            success = AddReportConfiguration(CStr(sName), sFields)
+            success = AddReportConfiguration(sName, sFields)
             If success Then
                 FillPreconfiguredReports(CStr(sName))
             End If
@@ -248,11 +248,11 @@ Public Class ReportSetup
         GetFields = sFields
     End Function
 
-    Private Function AddReportConfiguration(ByVal sName As String, ByVal sFields As String) As Boolean
+    Private Function AddReportConfiguration(ByRef sName As String, ByVal sFields As String) As Boolean
         Dim strSql As String
 
         ' Quotes are stripped so the name needs no escaping in the statements below. The saved
-        ' name can therefore differ from the one typed.
+        ' name can therefore differ from the one typed; the caller gets it back to select it.
         sName = Replace(Replace(sName, "'", ""), """", "")
         If IsSearchADefault(sName) Then
             ' Returns False, so a default configuration is never overwritten and the caller skips
@@ -315,6 +315,7 @@ Public Class ReportSetup
             If ConfigName = selText Then select_report = current_report
             current_report = current_report + 1
         End While
+        dr.Close()
         ' Setting the index raises SelectedIndexChanged, which reloads the field lists for that
         ' configuration. If no name matched, it stays at -1 and the lists are left as they are.
         fldReportConfigs.SelectedIndex = select_report

@@ -34,9 +34,11 @@ Public Class formReportViewer
         End If
 
         ' After this the binding source and dataset are Nothing, so a closed instance cannot be
-        ' shown again.
-        myReportViewer.LocalReport.Dispose()            ' 11/18/2014
-        myReportViewer.Dispose()            ' Added 04/01/2012
+        ' shown again. There is no viewer when LoadReport made none.
+        If myReportViewer IsNot Nothing Then
+            myReportViewer.LocalReport.Dispose()            ' 11/18/2014
+            myReportViewer.Dispose()            ' Added 04/01/2012
+        End If
         myBindingSource.Dispose()
         myBindingSource = Nothing
         myDataSet.Dispose()
@@ -91,7 +93,7 @@ Public Class formReportViewer
             Me.Controls.Remove(myReportViewer)
             myReportViewer.LocalReport.Dispose()
             myReportViewer.Dispose()
-            myReportViewer = New ReportViewer
+            myReportViewer = Nothing
         End If
 
         ' Set up a datasource for the report to use (reportdatasource is just a

@@ -6,9 +6,8 @@ Public Class formShowQuery
 
 
     Private Sub btnCopyToClipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopyToClipboard.Click
-        ' Without the copy flag, the text is dropped from the clipboard when the application
-        ' exits.
-        Clipboard.SetDataObject(fldText.Text)
+        ' The copy flag keeps the text on the clipboard after the application exits.
+        Clipboard.SetDataObject(fldText.Text, True)
     End Sub
 
     Private Sub btnRefresh_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRefresh.Click

@@ -93,7 +93,7 @@ Public Class myWebBrowser
             Activate()
             gFlagLoadingWebPage = False
         Catch ex As Exception
-
+            gFlagLoadingWebPage = False
         End Try
     End Sub
 #Region "Waits and Frozeness"
@@ -102,7 +102,7 @@ Public Class myWebBrowser
     Public Sub WaitForMe()
         gFlagLoadingWebPage = True
         Dim myURL As String = ""
-        ' One 60-second deadline covers both wait loops, not 60 seconds each.
+        ' One 60-second deadline covers all three wait loops, not 60 seconds each.
         Dim somDateTimeout As Date = DateAdd(DateInterval.Second, 60, Now)
         btnLoading.Visible = True
         Try
@@ -125,6 +125,7 @@ Public Class myWebBrowser
                 Do
                     myHTMLDoc = GetMyDoc()
                     My.Application.DoEvents()
+                    If Now > somDateTimeout Then Exit Do
                 Loop Until (myHTMLDoc) IsNot Nothing
                 myHTMLDoc = Nothing
             End If
@@ -141,6 +142,7 @@ Public Class myWebBrowser
         Dim flagUnfrozen As Boolean
         Do
             My.Application.DoEvents()
+            flagUnfrozen = Not WebBrowser1.IsBusy
         Loop Until flagUnfrozen = True
     End Sub
 #End Region

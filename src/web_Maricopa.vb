@@ -83,6 +83,7 @@ Module web_Maricopa
                 mySel.SetAttribute("Checked", "True")
                 mySel.InvokeMember("Click", New Object() {"PNG"})
                 myWebBrowser.WaitForMe()
+                doc = myWebBrowser.WebBrowser1.Document
             End If
             mySel1 = doc.Links("ctl00_ContentPlaceHolder1_lnkPages")
             If mySel1 IsNot Nothing Then
@@ -93,7 +94,8 @@ Module web_Maricopa
                 CustomDialogBox.ShowDialog()
             End If
         Catch ex As Exception
-
+            CustomDialogBox.InitMyBox("Alert", "There is no document available for this file number.")
+            CustomDialogBox.ShowDialog()
         Finally
             mySel = Nothing
             doc = Nothing

@@ -31,7 +31,8 @@ Module web_Pinal
                 End If
             End With
         Catch ex As Exception
-
+            CustomDialogBox.InitMyBox("Alert", "There is no document available for this file number.")
+            CustomDialogBox.ShowDialog()
         End Try
     End Sub
 
@@ -68,6 +69,7 @@ Module web_Pinal
     End Sub
 
     Sub OpenPinalAssessorMap(parcelNum As String)
+        If Len(parcelNum) < 8 Then Exit Sub
         OpenPinalAssessor(parcelNum)
         myWebBrowser.Text = "Pinal Assessor Map: " & parcelNum
         ' This wait is needed because the direct path in OpenPinalAssessor returns without

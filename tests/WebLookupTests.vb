@@ -65,6 +65,17 @@ Public Class WebLookupTests
         Dim page As String = File.ReadAllText(view.myBrowser.Url.LocalPath)
         Assert.Contains("LatLng(32.2226,-110.9747)", page)
         Assert.Contains("MapTypeId.ROADMAP", page)
+        ' A culture with a decimal comma gives the map script the same numbers.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            view.tabContainer.SelectedIndex = 0
+            view.tabContainer.SelectedTab = view.tabMap
+            AwaitPage(view.myBrowser)
+            Assert.Contains("LatLng(32.2226,-110.9747)", File.ReadAllText(view.myBrowser.Url.LocalPath))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         GoHome()
     End Sub
 
