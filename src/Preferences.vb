@@ -24,6 +24,7 @@ Public Class Preferences
         btnImportCommercial.Checked = My.Settings.prefImportAllCommercial
         btnImportResidential.Checked = My.Settings.prefImportAllResidential
         btnRemoveOldRecs.Checked = My.Settings.prefAutoRemoveRecs
+        fldDaysAfterSale.Enabled = btnRemoveOldRecs.Checked
         btnShowPrintDialog.Checked = My.Settings.prefShowPrintDialog
         Call SetMapView()
     End Sub
@@ -55,12 +56,14 @@ Public Class Preferences
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        ' Defaults set by the reset below are dropped for the saved settings.
+        My.Settings.Reload()
         Me.Close()
     End Sub
 
     ''' <summary>
     ''' Only a Yes result resets anything. The defaults are set in memory and are not saved here, so
-    ''' they persist only if Save is clicked afterwards.
+    ''' they persist only if Save is clicked afterwards; Cancel reloads the saved settings.
     ''' </summary>
     Private Sub btnUseDefaultSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUseDefaultSettings.Click
         CustomDialogBox.InitMyBox("Confirm?", "Reset settings to default settings?", "", "Cancel", "Ok", 0, 2, False)
@@ -90,8 +93,8 @@ Public Class Preferences
     End Sub
 
     ''' <summary>
-    ''' This handles Click, so only user clicks change Enabled. Setting Checked from code, as
-    ''' LoadPrefs does, does not raise Click.
+    ''' This handles Click, so only user clicks change Enabled here. Setting Checked from code, as
+    ''' LoadPrefs does, does not raise Click, so LoadPrefs sets Enabled itself.
     ''' </summary>
     Private Sub btnRemoveOldRecs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveOldRecs.Click
         fldDaysAfterSale.Enabled = btnRemoveOldRecs.Checked
@@ -384,6 +387,15 @@ errHandler:
 errHandler:
         MsgBox("Unable to load database!" & vbCrLf & _
                     "[" & Err.Number & "]  " & Err.Description)
+
+        ' A load that fails once the live database is renamed away puts it back, and the
+        ' connection is opened again as it was.
+        If My.Computer.FileSystem.FileExists(strBackupDB) Then
+            Call CloseOleDBConnection()
+            If My.Computer.FileSystem.FileExists(strTempDB) Then My.Computer.FileSystem.DeleteFile(strTempDB)
+            My.Computer.FileSystem.RenameFile(strBackupDB, My.Computer.FileSystem.GetName(strTempDB))
+        End If
+        If bClosedConnection Then Call InitOleDBConnection()
 
     End Sub
 

@@ -263,18 +263,20 @@ Partial Public Class SingleRecView
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso myBinding.Current Is shownRow Then
             For Each fieldBinding As Binding In BindingContext(myBinding).Bindings
                 If nz(CallByName(fieldBinding.Control, fieldBinding.PropertyName, CallType.Get)) <> nz(shownValues(fieldBinding)) Then
-                    Try : fieldBinding.WriteValue() : Catch : End Try
+                    Try : fieldBinding.WriteValue() : fieldBinding.ReadValue() : Catch : End Try
                 End If
             Next
         End If
         myBinding.EndEdit()
         Try
 
-            ' Any exception from Update is swallowed, so callers carry on as if the save went
-            ' through.
+            ' A row that fails keeps its RowError (ContinueUpdateOnError), and the user is told of it
+            ' as of an exception from Update.
             n = dbAdapter.Update(dtResults)
+            If dtResults.HasErrors Then MsgBox("Unable to save changes!" & vbCrLf & dtResults.GetErrors()(0).RowError)
 
         Catch ex As Exception
+            MsgBox("Unable to save changes!" & vbCrLf & ex.Message)
         End Try
     End Sub
 
@@ -308,13 +310,10 @@ Partial Public Class SingleRecView
         ' "1234.50" and then 1234.5.
         Dim n As String = Replace(Replace(e.Value, "$", ""), ",", "")
 
+        ' A numeric amount, zero and negative ones too, replaces e.Value. Non-numeric text is left
+        ' exactly as typed for the binding's own conversion.
         If IsNumeric(n) Then
             destAmt = CType(n, Double)
-
-        End If
-        ' Only a positive amount replaces e.Value. Zero, negative or non-numeric text is left
-        ' exactly as typed for the binding's own conversion.
-        If destAmt > 0 Then
             e.Value = destAmt
         End If
     End Sub
@@ -443,8 +442,8 @@ Partial Public Class SingleRecView
 
         myDRV = TryCast(myBinding.Current, DataRowView)
         If myDRV IsNot Nothing Then
-            myParcel = myDRV("Parcel")
-            myCounty = myDRV("County")
+            myParcel = nz(myDRV("Parcel"))
+            myCounty = nz(myDRV("County"))
             ' With no parcel there is nothing to look up, so the assessor map is not opened.
             If myParcel = "" Then
                 Exit Sub

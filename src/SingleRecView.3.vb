@@ -10,7 +10,7 @@ Partial Public Class SingleRecView
   Inherits System.Windows.Forms.Form
 
   Private Function NeedsMaximized() As Boolean
-    Dim WorkingArea As System.Drawing.Rectangle = Screen.GetWorkingArea(Me.PointToScreen(New System.Drawing.Point(Me.Left, Me.Top)))
+    Dim WorkingArea As System.Drawing.Rectangle = Screen.GetWorkingArea(Me.PointToScreen(New System.Drawing.Point(0, 0)))
 
     ' True if either side falls short; a 1366×768 area maximizes because 768 < 900.
     Return WorkingArea.Size.Width < 1280 Or WorkingArea.Size.Height < 900

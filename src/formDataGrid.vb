@@ -77,7 +77,7 @@ Public Class formDataGrid
         If startOnRecNum <> "" Then
             ' Find returns -1 when no row holds that FileNumber.
             Dim bindPos As Integer = bindingSource1.Find("FileNumber", startOnRecNum)
-            If bindPos > 0 Then
+            If bindPos > -1 Then
                 mydatagrid.ClearSelection()
                 bindingSource1.Position = bindPos
                 mydatagrid.Rows(bindPos).Selected = True
@@ -296,7 +296,11 @@ Public Class formDataGrid
             ' Update writes changed, added and deleted rows of dtResults through the
             ' command-builder commands.
             Dim result As Integer = dbAdapter.Update(dtResults)
+            ' A row that fails keeps its RowError (ContinueUpdateOnError), and the user is told of it
+            ' as of an exception from Update.
+            If dtResults.HasErrors Then MsgBox("Unable to save changes!" & vbCrLf & dtResults.GetErrors()(0).RowError)
         Catch ex As Exception
+            MsgBox("Unable to save changes!" & vbCrLf & ex.Message)
         End Try
 
     End Sub
@@ -492,7 +496,8 @@ Public Class formDataGrid
 
         Dim iColumn As Integer = e.ColumnIndex
         Dim iRow As Integer = e.RowIndex
-        ' dtResults is indexed by the grid's own row and column numbers.
+        ' The value is read from the record the grid row shows, as sorting the grid reorders its
+        ' rows but not dtResults'. Its columns keep dtResults' order.
         Dim oldMyValue As Object = getDTValue(iRow, iColumn)
         ' Reset Cell Value and rebind to data source.
         mydatagrid.Rows(iRow).Cells(iColumn).Value = oldMyValue
@@ -557,7 +562,7 @@ Public Class formDataGrid
     End Function
 
     Private Function getDTValue(ByVal rowI As Integer, ByVal colI As Integer) As Object
-        Return (Me.dtResults.Rows(rowI)(colI))
+        Return (CType(mydatagrid.Rows(rowI).DataBoundItem, DataRowView).Row(colI))
     End Function
 
     Private Function getDTValue_ByKeys(ByVal colName As String, ByVal parcel As String, ByVal county As String) As Object

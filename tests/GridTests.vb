@@ -82,6 +82,36 @@ Public Class GridTests
     End Sub
 
     <Fact>
+    Public Sub ASaveTheDatabaseRefusesIsReported()
+        InstallWithRecords()
+        HelpDB.doQueryCmdUsingConnection("Insert Into InputTable (County, FileNumber) Values ('PINAL', '2014012346')")
+        OpenFromCriteria()
+        ' The file number of another Pinal record: the key clashes.
+        Grid.CurrentCell = Grid.Rows(GridRowOf("FileNumber", "2014012345")).Cells("FileNumber")
+        Grid.CurrentCell.Value = "2014012346"
+        Dim told = AnswerNextDialog("OK")
+        Forms.formDataGrid.SaveToolStripButton1.PerformClick()
+        Assert.NotEmpty(told)
+        Grid.CurrentCell.Value = "2014012345"
+        Forms.formDataGrid.SaveToolStripButton1.PerformClick()
+        GoHome()
+    End Sub
+
+    <Fact>
+    Public Sub AnUnreadableEntryInASortedGridKeepsItsRecordsValue()
+        InstallWithRecords()
+        OpenFromCriteria()
+        Grid.Sort(Grid.Columns("FileNumber"), System.ComponentModel.ListSortDirection.Descending)
+        Grid.CurrentCell = Grid.Rows(GridRowOf("FileNumber", "20140123456")).Cells("DeedDate")
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = "not a date"
+        Grid.EndEdit()
+        Forms.formDataGrid.SaveToolStripButton1.PerformClick()
+        Assert.Equal("1", GetScalarUsingConnection("Select Count(*) From InputTable Where [FileNumber] = '20140123456' And [DeedDate] = #05/06/2005#"))
+        GoHome()
+    End Sub
+
+    <Fact>
     Public Sub RowHeaderDoubleClickOpensThatRecordAndClosingReturnsToTheGrid()
         InstallWithRecords()
         OpenFromCriteria()

@@ -106,6 +106,25 @@ Public Class PreferencesTests
         mydb.CloseOleDBConnection()
     End Sub
 
+    ''' <summary>Load DB of a file another program holds leaves the database in place and its connection open.</summary>
+    <Fact>
+    Public Sub LoadDBOfAHeldFileKeepsTheDatabase()
+        Dim folder As String = Prepare()
+        File.Copy(AppDataDir() & "UI.Foreclosures.mdb", Path.Combine(folder, "UI.Foreclosures.mdb"))
+        mydb.InitOleDBConnection()
+        Forms.Preferences.Show()
+        Using held As New FileStream(Path.Combine(folder, "UI.Foreclosures.mdb"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            AnswerNextDialog("Open")
+            AnswerNextDialog("OK")
+            Forms.Preferences.btnSwapDB.PerformClick()
+        End Using
+        Forms.Preferences.Close()
+        Assert.True(File.Exists(AppDataDir() & "UI.Foreclosures.mdb"))
+        Assert.True(mydb.gIsConnectionOpen)
+        Assert.Equal("3", GetScalarUsingConnection("Select Count(*) From InputTable;"))
+        mydb.CloseOleDBConnection()
+    End Sub
+
     ''' <summary>Load DB of the database already loaded answers with an alert and leaves it as it was.</summary>
     <Fact>
     Public Sub LoadDBOfTheLoadedDatabaseChangesNothing()

@@ -38,6 +38,27 @@ Public Class RecordViewTests
     End Sub
 
     <Fact>
+    Public Sub AnEditTakenBackIsSavedAndARefusedSaveIsReported()
+        InstallWithRecords()
+        HelpDB.doQueryCmdUsingConnection("Insert Into InputTable (County, FileNumber) Values ('PINAL', '2014012346')")
+        OpenRecord("2014012345")
+        View.fldTrustorLast.Focus()
+        View.fldTrustorLast.Text = "EDITED"
+        View.btnSave.PerformClick()
+        View.fldTrustorLast.Text = "JONES"
+        View.btnSave.PerformClick()
+        Assert.Equal("JONES", Stored("TrustorLast", "2014012345"))
+        ' The file number of another Pinal record: the key clashes. Taken back, the record saves.
+        View.fldFileNumber.Text = "2014012346"
+        Dim told = AnswerNextDialog("OK")
+        View.btnSave.PerformClick()
+        Assert.NotEmpty(told)
+        View.fldFileNumber.Text = "2014012345"
+        View.btnSave.PerformClick()
+        GoHome()
+    End Sub
+
+    <Fact>
     Public Sub PostponedStoresTheNewSaleDate()
         InstallWithRecords()
         OpenRecord("20150040001")

@@ -39,6 +39,17 @@ Public Class WebLookupTests
     End Sub
 
     <Fact>
+    Public Sub AssessorMapLinkOfARecordWithNoParcelOpensNothing()
+        InstallWithRecords()
+        ImportRecords({"FileNumber=20140123457", "TrustorLast=GREEN"})
+        OpenRecord("20140123457")
+        Dim link As LinkLabel = Forms.SingleRecView.btnAssessorMap
+        link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        Assert.False(Browser.Visible)
+        GoHome()
+    End Sub
+
+    <Fact>
     Public Sub GridDoubleClicksOpenPinalAndPimaPages()
         InstallWithRecords()
         OpenFromCriteria()
