@@ -259,7 +259,8 @@ Partial Public Class SingleRecView
         Dim n As Integer
         ' Mono's EndEdit writes no field into the row, where Windows' writes each field changed since
         ' it was filled, so under Mono those fields are written here, while they still show the current
-        ' row. One that does not parse keeps the stored value.
+        ' row. One that does not parse keeps the stored value; one written is read back and noted
+        ' again, so a later edit back to its first value is written too.
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso myBinding.Current Is shownRow Then
             For Each fieldBinding As Binding In BindingContext(myBinding).Bindings
                 If nz(CallByName(fieldBinding.Control, fieldBinding.PropertyName, CallType.Get)) <> nz(shownValues(fieldBinding)) Then
