@@ -20,7 +20,7 @@ Module HelpDB
         myReader = myCmd.ExecuteReader(CommandBehavior.SchemaOnly)
 
         With myReader
-            If .FieldCount < 1 Then Return retval
+            If .FieldCount < 1 Then .Close() : Return retval
             ReDim retval(.FieldCount - 1)
 
             For i As Integer = 0 To .FieldCount - 1
@@ -28,6 +28,7 @@ Module HelpDB
                 retval(i) = fieldName
 
             Next
+            .Close()
         End With
 
         Return retval
@@ -165,6 +166,7 @@ Module HelpDB
                     Exit Do
                 End If
             Loop
+            Return True
 
         Catch ex As Exception
             Return False
@@ -252,7 +254,7 @@ Module HelpDB
     Public Sub debugPrintDataRow(ByVal myRow As DataRow)
         Dim myStr As String = ""
         For icol As Integer = 0 To myRow.ItemArray.GetLength(0) - 1
-            myStr = myStr & vbTab & nz(myRow.ItemArray(0)(icol).value, "NULL")
+            myStr = myStr & vbTab & nz(myRow.ItemArray(icol), "NULL")
         Next
 
     End Sub

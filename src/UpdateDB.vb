@@ -34,8 +34,9 @@ Module UpdateDB
 
     ''' <summary>
     ''' The order is: copy the template, read the old records, write the three tables, close both
-    ''' connections, rename the old file to a backup, then rename the new file into place. No
-    ''' version check is made here, so a direct call always runs the migration.
+    ''' connections, rename the old file to a backup, then rename the new file into place (at once
+    ''' when there is no old file). No version check is made here, so a direct call always runs the
+    ''' migration.
     ''' </summary>
     Public Sub Actually_UpdateDB()
         Dim myDBPath As String = GetAppDataDir() & "UI.Foreclosures.mdb"
@@ -62,6 +63,12 @@ Module UpdateDB
         End If
         LogIt("Line 162", "Copying `UI.ForUpgrading.mdb' to: " & upgradePath, "")
         My.Computer.FileSystem.CopyFile(upgradePath_start, upgradePath)
+        ' With no installed database (a first install) there is nothing to move, so the new one
+        ' takes its name.
+        If My.Computer.FileSystem.FileExists(myDBPath) = False Then
+            My.Computer.FileSystem.RenameFile(upgradePath, "UI.Foreclosures.mdb")
+            Exit Sub
+        End If
 
 
         '
@@ -91,6 +98,7 @@ Module UpdateDB
 
         Dim outCommand As OleDbCommand = outConnection.CreateCommand()
         outCommand.CommandText = "Delete * From InputTable;"
+        outCommand.ExecuteNonQuery()
         outCommand.Dispose()
         outCommand = Nothing
 
@@ -138,7 +146,7 @@ Module UpdateDB
     ''' Rows are first added to a typed DataTable and then written in one Update call. A
     ''' ConstraintException, such as a duplicate key, drops the row without counting it. Any other
     ''' exception counts the row as missed. recordsAdded counts rows the DataTable accepted, before
-    ''' Update runs.
+    ''' Update runs; when the move fails, it counts only the rows Update wrote.
     ''' </summary>
     Private Sub UpdateInputTable(ByRef outConnection As OleDbConnection, ByRef mydt As System.Data.DataTable, ByRef recordsAdded As Long, ByRef recordsMissed As Long)
 
@@ -178,6 +186,9 @@ Module UpdateDB
             outRow = Nothing
         Catch ex As Exception
             MsgBox("Crashed in InputTable.." & vbNewLine & ex.StackTrace.ToString)
+            ' Only the rows that Update wrote count as added; every other row is missed.
+            recordsAdded = outDT.Select("", "", DataViewRowState.Unchanged).Length
+            recordsMissed = mydt.Rows.Count - recordsAdded
         Finally
 
             ' mydt is ByRef, so the caller's table variable is also set to Nothing here.
@@ -288,6 +299,7 @@ Module UpdateDB
             ' Only user searches are moved. Rows with DefaultSearch true come from the new
             ' database as installed.
             outCommand.CommandText = "Delete * From SavedSearches Where [DefaultSearch] = false;"
+            outCommand.ExecuteNonQuery()
             outCommand.Dispose()
             outCommand = Nothing
             ' This reads from the old database through mydb. outConnection is the new one.
@@ -335,7 +347,7 @@ Module UpdateDB
         Catch ex As Exception
             MsgBox("Crashed in UpdateSavedSearches.." & vbNewLine & ex.StackTrace.ToString)
         Finally
-            savedSearchesDT.Dispose()
+            If savedSearchesDT IsNot Nothing Then savedSearchesDT.Dispose()
             savedSearchesDT = Nothing
             outDT.Dispose()
             outDT = Nothing
@@ -388,6 +400,7 @@ Module UpdateDB
             ' Rows with FlagDefault true are the new database's built-in layouts and are not
             ' copied from the old one.
             outCommand.CommandText = "Delete * From ReportConfig Where [FlagDefault] = false;"
+            outCommand.ExecuteNonQuery()
             outCommand.Dispose()
             outCommand = Nothing
             inDT = mydb.makeDataTable("Select * From ReportConfig Where [FlagDefault] = false;")
@@ -428,7 +441,7 @@ Module UpdateDB
         Catch ex As Exception
             MsgBox("Crashed in UpdateReportConfig.." & vbNewLine & ex.StackTrace.ToString)
         Finally
-            inDT.Dispose()
+            If inDT IsNot Nothing Then inDT.Dispose()
             inDT = Nothing
             outDT.Dispose()
             outDT = Nothing

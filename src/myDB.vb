@@ -130,12 +130,13 @@ Module mydb
         For I = 0 To fileNames.Length - 1
             sFileName = fileNames(I)
             ' The check is a case-insensitive ".ion" anywhere in the name. The first failing name
-            ' stops the rest of the batch, but files imported before it stay in the table.
+            ' stops the rest of the batch as a cancel does, so the cleanup below still runs; files
+            ' imported before it stay in the table.
             If InStr(sFileName.ToLower, ".ion") = 0 Then
                 aText = "Invalid File!" & vbCrLf & "Ion Foreclosures Update can only import in Ion Data Files (Those whose names end in .ION)" & vbCrLf & "Please select an Ion Data file and try again."
                 CustomDialogBox.InitMyBox("Invalid File Format!", aText, "", "", "Ok", 0, 3, False)
                 CustomDialogBox.ShowDialog()
-                Exit Sub
+                GoTo ImportCancelled
             End If
             Dim aName As String
             aName = My.Computer.FileSystem.GetName(sFileName)
@@ -252,8 +253,9 @@ ImportCancelled:
                     Try
                         currentRow = .ReadFields()
                     Catch ex As Exception
-                        Dim strEror = .LineNumber & ":" & vbTab & .ReadLine
-                        ' A line the parser cannot split is counted as missed and skipped.
+                        Dim strEror = .ErrorLineNumber & ":" & vbTab & .ErrorLine
+                        ' A line the parser cannot split is counted as missed and skipped; the parser
+                        ' has already moved past it.
                         gRecordsMissed += 1
                         Continue While
                     End Try
@@ -296,7 +298,8 @@ ImportCancelled:
 
         fileNumber = fieldValues(myImportFields.FileNumber)
         status = fieldValues(myImportFields.status)
-        cancelDate = fieldValues(myImportFields.CancelDate)
+        ' An empty cancel date leaves cancelDate at Nothing, which is written as Null.
+        If fieldValues(myImportFields.CancelDate) <> "" Then cancelDate = fieldValues(myImportFields.CancelDate)
         cancelFileNumber = fieldValues(myImportFields.CancelFileNumber)
         County = fieldValues(myImportFields.County)
 
@@ -308,7 +311,7 @@ ImportCancelled:
         Try
             Dim myDBCommand2 As New OleDbCommand(aSQL, myOleDBConnection)
             myDBCommand2.Parameters.AddWithValue("@CancelFileNumber", If(cancelFileNumber, ""))
-            myDBCommand2.Parameters.Add("@CancelDate", OleDbType.Date).Value = cancelDate
+            myDBCommand2.Parameters.Add("@CancelDate", OleDbType.Date).Value = IIf(cancelDate = Nothing, DBNull.Value, cancelDate)
             myDBCommand2.Parameters.AddWithValue("@Status", If(status, ""))
             myDBCommand2.Parameters.AddWithValue("@FileNumber", If(fileNumber, ""))
             myDBCommand2.Parameters.AddWithValue("@County", If(County, ""))
@@ -324,9 +327,9 @@ ImportCancelled:
                 Return (numRowsChanged > 0)
             End If
         Catch myDuplicate As OleDbException
-            ' This error code is counted as a duplicate; the function then returns False without
-            ' counting a miss.
-            If myDuplicate.ErrorCode = -2147467259 Then
+            ' Jet gives this error code for many failures, so only its duplicate-values message is
+            ' counted as a duplicate; the function then returns False without counting a miss.
+            If myDuplicate.ErrorCode = -2147467259 And InStr(myDuplicate.Message, "duplicate values") > 0 Then
                 'the record already exists
                 gRecordsDups += 1
                 Exit Function
@@ -392,7 +395,7 @@ ImportCancelled:
                 Return True
             End If
         Catch myDuplicate As OleDbException
-            If myDuplicate.ErrorCode = -2147467259 Then
+            If myDuplicate.ErrorCode = -2147467259 And InStr(myDuplicate.Message, "duplicate values") > 0 Then
                 'the record already exists
                 gRecordsDups += 1
                 Exit Function
@@ -480,8 +483,9 @@ ImportCancelled:
     Private Sub Action_RemoveOldRecs()
         If My.Settings.prefAutoRemoveRecs = False Then Exit Sub
         Dim daysBack As Double = My.Settings.prefDelRecsNumDays
-        ' Jet reads #...# date literals as month/day/year, hence the fixed MM/dd/yyyy pattern.
-        Dim cutoffDate As String = Format(DateAdd(DateInterval.Day, -1 * daysBack, Date.Today), "MM/dd/yyyy")
+        ' Jet reads #...# date literals as month/day/year, hence the fixed MM/dd/yyyy pattern; its
+        ' slashes are escaped so that no culture's date separator takes their place.
+        Dim cutoffDate As String = Format(DateAdd(DateInterval.Day, -1 * daysBack, Date.Today), "MM\/dd\/yyyy")
         MeterDialogBox.SetMeter(0, "Removing Outdated Records.." & vbCrLf & "(You Can Change this in Prefs)", "")
         Dim sqlDeleteOutdatedRecs As String = "Delete * From InputTable Where [SaleDate] < #" & cutoffDate & "#;"
         doQueryCmdUsingConnection(sqlDeleteOutdatedRecs, True)
@@ -676,9 +680,9 @@ ImportCancelled:
             Case "String"
                 retVal = """" & fieldVal.ToString & """"
             Case "DateTime"
-                ' " AM" and " PM" are removed, so a midnight value ending "12:00:00 AM" is written
-                ' ending "12:00:00".
-                retVal = Trim(Replace(Replace(fieldVal.ToString(), " AM", ""), " PM", ""))
+                ' Written in 24-hour time with no AM / PM marker, so 2:30 PM is written ending
+                ' "14:30:00" and midnight ending "0:00:00".
+                retVal = Format(fieldVal, "M/d/yyyy H:mm:ss")
             Case "Int16", "Decimal", "Double", "Int32"
                 retVal = fieldVal.ToString
             Case "Boolean"
@@ -686,7 +690,7 @@ ImportCancelled:
                 retVal = IIf(fieldVal.ToString = "False", 0, 1)
             ' Any other type gives an empty field.
             Case Else
-                Debugger.Break()
+                If Debugger.IsAttached Then Debugger.Break()
         End Select
         Return retVal
     End Function
@@ -739,6 +743,7 @@ ImportCancelled:
 
         Catch ex As OleDbException
             MsgBox("[" & Err.Number & "]  " & Err.Description)
+            myOLEDBAdapter.Dispose() : CloseOleDBConnection()
             Return False
         End Try
         myOLEDBAdapter.Dispose()

@@ -66,6 +66,16 @@ Public Class ImportTests
         Assert.Equal("1", GetScalarUsingConnection("Select Count(*) From InputTable Where FileNumber = '20260001111' And ActionDate Is Null;"))
     End Sub
 
+    ''' <summary>A line with an unbalanced quote is counted as missed; the line after it is still imported.</summary>
+    <Fact>
+    Public Sub ImportSkipsALineItCannotParseAndKeepsTheNext()
+        Prepare()
+        mydb.importAllCSVs({MakeIon("badline", Header, Row("ACTIVE", "26-0001111", "R", "12/30/2026"), Row("ACTIVE", "26-0002222", "R", "12/30/2026").Replace("""Maricopa"",", """Maricopa,"), Row("ACTIVE", "26-0003333", "R", "12/30/2026"))})
+        Assert.Equal("File Successfully Imported! 2 Records Added. 1 Records could not be Added.", Forms.MeterDialogBox.lblMessage.Text)
+        Forms.MeterDialogBox.OK_Button.PerformClick()
+        Assert.Equal("1", GetScalarUsingConnection("Select Count(*) From InputTable Where FileNumber = '20260003333';"))
+    End Sub
+
     ''' <summary>A known record is marked cancelled, an unknown cancellation is added, a repeat is a duplicate.</summary>
     <Fact>
     Public Sub ImportAppliesCancellationsAndCountsDuplicates()
@@ -78,6 +88,16 @@ Public Class ImportTests
         Forms.MeterDialogBox.OK_Button.PerformClick()
         Assert.Equal("CANCELLED|26-0009999|12/10/2026", GetScalarUsingConnection("Select Status & '|' & CancelFileNumber From InputTable Where FileNumber = '20260001111';") & "|" & Format(CDate(GetScalarUsingConnection("Select CancelDate From InputTable Where FileNumber = '20260001111';")), "MM/dd/yyyy"))
         Assert.Equal("3", GetScalarUsingConnection("Select Count(*) From InputTable;"))
+    End Sub
+
+    ''' <summary>A cancellation with no cancel date marks the record cancelled and leaves its cancel date empty.</summary>
+    <Fact>
+    Public Sub ImportOfACancellationWithNoCancelDateMarksTheRecord()
+        Prepare()
+        mydb.importAllCSVs({MakeIon("nocanceldate", Header, Row("ACTIVE", "26-0001111", "R", "12/30/2026"), Row("CANCELLED", "26-0001111", "R", "12/30/2026"))})
+        Assert.Equal("File Successfully Imported! 1 Records Added. 1 Records were Cancellations. 0 Records could not be Added.", Forms.MeterDialogBox.lblMessage.Text)
+        Forms.MeterDialogBox.OK_Button.PerformClick()
+        Assert.Equal("1", GetScalarUsingConnection("Select Count(*) From InputTable Where Status = 'CANCELLED' And CancelDate Is Null;"))
     End Sub
 
     ''' <summary>PCode comes from PropTypes; old sales go when the preference says so; unwanted types are skipped.</summary>
@@ -105,6 +125,20 @@ Public Class ImportTests
         mydb.importAllCSVs({csv})
         Assert.Contains("Invalid File Format!", shown)
         Assert.Equal("0", GetScalarUsingConnection("Select Count(*) From InputTable;"))
+    End Sub
+
+    ''' <summary>A file that is not .ion stops the batch, and the import still ends: cursor and importing flag reset.</summary>
+    <Fact>
+    Public Sub ImportStoppedByAFileThatIsNotIonStillEnds()
+        Prepare()
+        Dim csv As String = Path.Combine(Path.GetTempPath(), "plain.csv")
+        File.WriteAllLines(csv, {Header, Row("ACTIVE", "26-0002222", "R", "12/30/2026")})
+        AnswerNextDialog("Ok")
+        mydb.importAllCSVs({MakeIon("before", Header, Row("ACTIVE", "26-0001111", "R", "12/30/2026")), csv})
+        Assert.Equal(Cursors.Default, Forms.MDIForm.Cursor)
+        Assert.Equal("False", Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\ForeclosureUpdatePro").GetValue("IsImporting"))
+        Forms.MeterDialogBox.OK_Button.PerformClick()
+        Assert.Equal("1", GetScalarUsingConnection("Select Count(*) From InputTable;"))
     End Sub
 
 End Class

@@ -33,4 +33,37 @@ Public Class UpgradeTests
         mydb.CloseOleDBConnection()
     End Sub
 
+    ''' <summary>An older database without SavedSearches and ReportConfig tables is upgraded all the same.</summary>
+    <Fact>
+    Public Sub StartUpgradesAnOlderDatabaseLackingSavedSearchesAndReportConfig()
+        MakeOlderDatabase()
+        HelpDB.doQueryCmdUsingConnection("Drop Table SavedSearches;")
+        HelpDB.doQueryCmdUsingConnection("Drop Table ReportConfig;")
+        mydb.CloseOleDBConnection()
+        AnswerNextDialog("OK")
+        AnswerNextDialog("OK")
+        UpdateOnInstall.IsUserInstalled()
+        Assert.Equal("Finished upgrading DB to new version! 1 Records Added. 0 Records could not be Added.", Forms.MeterDialogBox.lblMessage.Text)
+        Forms.MeterDialogBox.OK_Button.PerformClick()
+        Assert.False(UpdateDB.DoesDBNeedUpdate())
+        Assert.Equal("1|1", GetScalarUsingConnection("Select Count(*) From SavedSearches;") & "|" & GetScalarUsingConnection("Select Count(*) From ReportConfig;"))
+        mydb.CloseOleDBConnection()
+    End Sub
+
+    ''' <summary>When the records cannot all be moved, those not written are counted as not added.</summary>
+    <Fact>
+    Public Sub StartUpgradeCountsTheRecordsItCouldNotMove()
+        MakeOlderDatabase()
+        For Each statement As String In {"Alter Table InputTable Drop Column BldgSquareFeet;", "Alter Table InputTable Add Column BldgSquareFeet Text;",
+                                         "Insert Into InputTable (County, FileNumber, BldgSquareFeet) Values ('Maricopa', '20260002222', '1,850');"}
+            HelpDB.doQueryCmdUsingConnection(statement)
+        Next
+        mydb.CloseOleDBConnection()
+        AnswerNextDialog("OK")
+        UpdateOnInstall.IsUserInstalled()
+        Assert.Equal("Finished upgrading DB to new version! 0 Records Added. 2 Records could not be Added.", Forms.MeterDialogBox.lblMessage.Text)
+        Forms.MeterDialogBox.OK_Button.PerformClick()
+        mydb.CloseOleDBConnection()
+    End Sub
+
 End Class
