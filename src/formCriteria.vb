@@ -304,8 +304,8 @@ Friend Class formCriteria
         tStr = fldMinBldg.Text
         tStr = Replace(tStr, ",", "")
         ' Example: "12,500" becomes "12500", then "12,500" again. Commas are put back on every
-        ' Leave.
-        fldMinBldg.Text = FormatNumber(tStr, 0)
+        ' Leave. Empty or non-numeric text is left as it is; the query then has no size filter.
+        If IsNumeric(tStr) Then fldMinBldg.Text = FormatNumber(tStr, 0)
 
     End Sub
 
@@ -318,7 +318,7 @@ Friend Class formCriteria
 
         tStr = fldMinLot.Text
         tStr = Replace(tStr, ",", "")
-        fldMinLot.Text = FormatNumber(tStr, 0)
+        If IsNumeric(tStr) Then fldMinLot.Text = FormatNumber(tStr, 0)
 
     End Sub
 
@@ -345,9 +345,11 @@ Friend Class formCriteria
 
         tStr = fldValueMax.Text
         ' Example: "$1,000,000" becomes "1000000", and FormatCurrency with no decimals turns it
-        ' back into "$1,000,000" in the current culture's currency format.
-        tStr = Replace(Replace(Replace(tStr, "$", ""), ",", ""), ".", "")
-        fldValueMax.Text = FormatCurrency(tStr, 0)
+        ' back into "$1,000,000" in the current culture's currency format. Cents are rounded to
+        ' whole dollars. Empty or non-numeric text is left as it is; the query then has no amount
+        ' filter.
+        tStr = Replace(Replace(tStr, "$", ""), ",", "")
+        If IsNumeric(tStr) Then fldValueMax.Text = FormatCurrency(tStr, 0)
 
     End Sub
     Private Sub fldValueMin_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fldValueMin.GotFocus
@@ -358,8 +360,8 @@ Friend Class formCriteria
         Dim tStr As String
 
         tStr = fldValueMin.Text
-        tStr = Replace(Replace(Replace(tStr, "$", ""), ",", ""), ".", "")
-        fldValueMin.Text = FormatCurrency(tStr, 0)
+        tStr = Replace(Replace(tStr, "$", ""), ",", "")
+        If IsNumeric(tStr) Then fldValueMin.Text = FormatCurrency(tStr, 0)
 
     End Sub
 
@@ -426,7 +428,7 @@ Friend Class formCriteria
             If propReportDate <> "" Then propReportDate = formatDate(propReportDate)
             If propZip <> "" And InStr(zipHoldStr, propZip) = 0 Then zipHoldStr = propZip & " " & zipHoldStr
             If propCity <> "" And InStr("|" & cityHoldStr, "|" & propCity & "|") = 0 Then cityHoldStr = propCity & "|" & cityHoldStr
-            If propCounty <> "" And InStr(countyHoldStr, propCounty) = 0 Then countyHoldStr = propCounty & "|" & countyHoldStr
+            If propCounty <> "" And InStr("|" & countyHoldStr, "|" & propCounty & "|") = 0 Then countyHoldStr = propCounty & "|" & countyHoldStr
             If propTrustee <> "" And InStr(trusteeHoldStr, ";" & propTrustee & ";") = 0 Then trusteeHoldStr = trusteeHoldStr & propTrustee & ";"
             'Only records without a cancel date add to the list of report dates
             If cancelDate = "" Then
@@ -652,7 +654,7 @@ saveSearch:
         selectionsString = IIf(btnInterested.Checked, "I", "") & IIf(btnActive.Checked, "A", "") & IIf(btnMailTo.Checked, "M", "") & IIf(btnCourthouse.Checked, "C", "") &
             IIf(btnTrusteeOffice.Checked, "T", "") & IIf(btnMultiParcel.Checked, "P", "") & IIf(btnPool.Checked, "H", "")
         propCodeString = IIf(btnResidential.Checked, "R", "") & IIf(btnCommercial.Checked, "C", "")
-        equityPercent = IIf(IsNumeric(fldEquityPercent.Text), fldEquityPercent.Text, "")
+        equityPercent = IIf(IsNumeric(fldEquityPercent.Text), fldEquityPercent.Text, "NULL")
 
         propTypeString = queryPropTypes(True)
 
@@ -664,21 +666,21 @@ saveSearch:
         actionDateTo = formatDate(dtActionTo.Value)
 
         tmpValueFrom = fldValueMin.Text
-        ' Strips "$", "," and "." so the formatted text becomes digits. Example: "$250,000"
-        ' becomes "250000".
-        tmpValueFrom = Replace(Replace(Replace(tmpValueFrom, "$", ""), ",", ""), ".", "")
-        tmpValueFrom = IIf(IsNumeric(tmpValueFrom), tmpValueFrom, "")
+        ' Strips "$" and "," so the formatted text becomes a number. Example: "$250,000"
+        ' becomes "250000". Empty or non-numeric text is stored as NULL.
+        tmpValueFrom = Replace(Replace(tmpValueFrom, "$", ""), ",", "")
+        tmpValueFrom = IIf(IsNumeric(tmpValueFrom), tmpValueFrom, "NULL")
 
         tmpValueTo = fldValueMax.Text
-        tmpValueTo = Replace(Replace(Replace(tmpValueTo, "$", ""), ",", ""), ".", "")
-        tmpValueTo = IIf(IsNumeric(tmpValueTo), tmpValueTo, "")
+        tmpValueTo = Replace(Replace(tmpValueTo, "$", ""), ",", "")
+        tmpValueTo = IIf(IsNumeric(tmpValueTo), tmpValueTo, "NULL")
 
         bldgMinSq = fldMinBldg.Text
         bldgMinSq = Replace(bldgMinSq, ",", "")
-        bldgMinSq = IIf(IsNumeric(bldgMinSq), bldgMinSq, "")
+        bldgMinSq = IIf(IsNumeric(bldgMinSq), bldgMinSq, "NULL")
         lotMinsq = fldMinLot.Text
         lotMinsq = Replace(lotMinsq, ",", "")
-        lotMinsq = IIf(IsNumeric(lotMinsq), lotMinsq, "")
+        lotMinsq = IIf(IsNumeric(lotMinsq), lotMinsq, "NULL")
 
         TrusteeName = fldTrustees.Text
 
@@ -846,7 +848,7 @@ insertSearch:
                                       nz(reader("Selections"), Nothing), nz(reader("PropCodes"), Nothing), nz(reader("PropType"), Nothing), _
                                       nz(reader("SaleFrom"), Nothing), nz(reader("SaleTo"), Nothing), _
                                       nz(reader("ActionSelected"), False), nz(reader("ActionFrom"), Nothing), nz(reader("ActionTo"), Nothing), _
-                                      nz(reader("ValueFrom"), Nothing), CDbl(reader("ValueTo")), _
+                                      nz(reader("ValueFrom"), Nothing), nz(reader("ValueTo"), Nothing), _
                                       nz(reader("Zips"), Nothing), nz(reader("Cities"), Nothing), nz(reader("EquityPercent"), Nothing), _
                                       nz(reader("Trustee"), Nothing), _
                                       nz(reader("BldgMinSqFeet"), Nothing), nz(reader("LotMinSqFeet"), Nothing), nz(reader("ReportDate"), Nothing))
@@ -929,8 +931,9 @@ insertSearch:
 
         fldEquityPercent.Text = equityPercent
 
-        fldValueMin.Text = FormatCurrency(ValueFrom, 0)
-        fldValueMax.Text = FormatCurrency(ValueTo, 0)
+        ' A box saved empty is stored as NULL and comes back as "", which is shown as it was.
+        fldValueMin.Text = If(IsNumeric(ValueFrom), FormatCurrency(ValueFrom, 0), "")
+        fldValueMax.Text = If(IsNumeric(ValueTo), FormatCurrency(ValueTo, 0), "")
 
         ' Cleared first so only the saved values end up selected. Saved zips or cities no longer
         ' in the list are skipped.
@@ -950,8 +953,8 @@ insertSearch:
 
         fldTrustees.Text = Trustee
 
-        fldMinBldg.Text = FormatNumber(BldgMinSqFeet, 0)
-        fldMinLot.Text = FormatNumber(LotMinSqFeet, 0)
+        fldMinBldg.Text = If(IsNumeric(BldgMinSqFeet), FormatNumber(BldgMinSqFeet, 0), "")
+        fldMinLot.Text = If(IsNumeric(LotMinSqFeet), FormatNumber(LotMinSqFeet, 0), "")
 
         'select the date
         If (searchName = cSavedFormSearch Or SavedSearch = cNoSearchSelected) And IsDate(repDate) Then

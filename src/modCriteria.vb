@@ -175,13 +175,12 @@ Module modCriteria
 
     Function queryBldg() As String
         Dim bldg_str As String = formCriteria.fldMinBldg.Text
-        ' Commas are stripped so "1,500" becomes 1500. CLng throws on empty or non-numeric text,
-        ' so the field must hold a number.
+        ' Commas are stripped so "1,500" becomes 1500.
         bldg_str = Replace(bldg_str, ",", "")
 
-        ' Zero or less means no size filter. The comparison is strictly greater than the entered
-        ' value.
-        If CLng(bldg_str) > 0 Then
+        ' Zero or less, empty or non-numeric text means no size filter. The comparison is strictly
+        ' greater than the entered value.
+        If IsNumeric(bldg_str) AndAlso CLng(bldg_str) > 0 Then
             Return Replace(qryBldgSqFt, "%bsf%", bldg_str)
         Else : Return ""
         End If
@@ -191,7 +190,7 @@ Module modCriteria
         Dim lot_str As String = formCriteria.fldMinLot.Text
         lot_str = Replace(lot_str, ",", "")
 
-        If CLng(lot_str) > 0 Then
+        If IsNumeric(lot_str) AndAlso CLng(lot_str) > 0 Then
             Return Replace(qryLotSqFt, "%lsf%", lot_str)
         Else : Return ""
         End If
@@ -311,15 +310,13 @@ Module modCriteria
         Dim strMax As String = formCriteria.fldValueMax.Text
         Dim qrystr As String
 
-        ' "$250,000" becomes 250000. Periods are removed as well, so the text is passed on as
-        ' whole digits.
+        ' "$250,000" becomes 250000. A period stays the decimal point, so "250000.50" keeps its
+        ' cents.
         strMin = Replace(strMin, "$", "")
         strMin = Replace(strMin, ",", "")
-        strMin = Replace(strMin, ".", "")
 
         strMax = Replace(strMax, "$", "")
         strMax = Replace(strMax, ",", "")
-        strMax = Replace(strMax, ".", "")
 
         ' If either bound is not numeric, the whole amount filter is dropped.
         If Not (IsNumeric(strMin) And IsNumeric(strMax)) Then

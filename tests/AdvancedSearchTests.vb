@@ -68,6 +68,16 @@ Public Class AdvancedSearchTests
         Forms.AdvancedSearch.btnDatagrid.PerformClick()
         Assert.Contains(seen, Function(t) t.Contains("did not return any records"))
         Assert.Equal("advancedsearch", Forms.MDIForm.formLoadedInForm)
+
+        ' A click on the emptied form runs nothing and leaves it as it was: closing it shows the
+        ' splash screen again.
+        Forms.AdvancedSearch.fldOwnerLast.Text = ""
+        Forms.AdvancedSearch.btnDatagrid.PerformClick()
+        Assert.Equal(Cursors.Default, Forms.AdvancedSearch.Cursor)
+        Forms.AdvancedSearch.btnSingleRecView.PerformClick()
+        Assert.Equal(Cursors.Default, Forms.AdvancedSearch.Cursor)
+        Forms.AdvancedSearch.Close()
+        Assert.Equal("splashscreen", Forms.MDIForm.formLoadedInForm)
     End Sub
 
 End Class

@@ -22,6 +22,12 @@ Public Class CriteriaTests
         Forms.formCriteria.fldCities.SetSelected(Forms.formCriteria.fldCities.Items.IndexOf(city), True)
     End Sub
 
+    ''' <summary>Types text into the box and leaves it, as a user who then clicks elsewhere.</summary>
+    Private Shared Sub TypeAndLeave(ByVal box As TextBox, ByVal text As String)
+        box.Text = text
+        box.GetType().GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
     Friend Shared Function FoundFileNumbers() As String
         Return String.Join(",", mydb.dtCriteria.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("FileNumber"))).OrderBy(Function(n) n))
     End Function
@@ -105,10 +111,33 @@ Public Class CriteriaTests
     <Fact>
     Public Sub ACityInsideALongerCityNameIsListedAndFindsItsRecord()
         FreshInstall()
+        Forms.MDIForm.fCriteria_TimesLoaded = 0
         ImportRecords({"FileNumber=14-1003", "PropertyCity=SUN CITY WEST"}, {"FileNumber=14-1004", "PropertyCity=SUN CITY"})
         OpenCriteria()
         PickCity("SUN CITY")
         Assert.Equal("20141004", SearchFinds())
+    End Sub
+
+    <Fact>
+    Public Sub AnAmountBoundKeepsItsCents()
+        OpenWithTwoRecords()
+        HelpDB.doQueryCmdMakeConnection("Update InputTable Set MortgageAmount = 150000.5 Where FileNumber = '20141002';")
+        Forms.formCriteria.fldValueMin.Text = "150000.25"
+        Assert.Equal("20141002", SearchFinds())
+        TypeAndLeave(Forms.formCriteria.fldValueMin, "150000.25")
+        Assert.Equal("$150,000", Forms.formCriteria.fldValueMin.Text)
+    End Sub
+
+    <Fact>
+    Public Sub MistypedNumberBoxesSetNoFilter()
+        OpenWithTwoRecords()
+        Dim c = Forms.formCriteria
+        ' A shifted digit key gets past the boxes' key filter: "15)" instead of "150".
+        For Each box In {c.fldMinBldg, c.fldMinLot, c.fldValueMin, c.fldValueMax}
+            TypeAndLeave(box, "15)")
+            Assert.Equal("15)", box.Text)
+        Next
+        Assert.Equal("20141001,20141002", SearchFinds())
     End Sub
 
     <Fact>
@@ -170,10 +199,20 @@ Public Class CriteriaTests
         c.dtSaleTo.Value = Date.Today.AddDays(60)
         c.btnResidential.Checked = False
         c.btnSFR.Checked = True
+        c.fldValueMax.Text = ""
+        c.fldMinBldg.Text = ""
+        c.fldEquityPercent.Text = ""
+        ' Closes the alert that a failed save of the form state would show.
+        Dim alert As New Timer With {.Interval = 50}
+        AddHandler alert.Tick, Sub() If Forms.CustomDialogBox.Visible Then Forms.CustomDialogBox.Close()
+        alert.Start()
         c.Close()
+        alert.Stop()
 
         OpenCriteria()
         c = Forms.formCriteria
+        Assert.Equal("", c.fldValueMax.Text)
+        Assert.Equal("", c.fldMinBldg.Text)
         Assert.Equal("Tempe only", c.fldSavedSearches.Text)
         Assert.Equal("PINAL", c.fldCounties.Text)
         Assert.Equal(reportDate, c.fldReports.Text)
