@@ -323,7 +323,7 @@ Public Class MDIForm
     End Sub
     Private Sub mnuPrint_Click(sender As System.Object, e As System.EventArgs) Handles mnuPrint.Click
         flagMainMenuNav = True
-        ' The hosted form's own handler closes it (and the other view) before the print menu opens.
+        ResetAllForms()
         If formLoadedInForm = "formdatagrid" Then
             formDataGrid.btnNext_Click(sender, e)
         ElseIf formLoadedInForm = "singlerecview" Then

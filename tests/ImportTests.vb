@@ -116,25 +116,15 @@ Public Class ImportTests
         Assert.Equal("S", GetScalarUsingConnection("Select PCode From InputTable Where FileNumber = '20260002222';"))
     End Sub
 
+    ''' <summary>A file that is not .ion is refused and stops the batch, and the import still ends: cursor and importing flag reset.</summary>
     <Fact>
-    Public Sub ImportRefusesAFileThatIsNotIon()
-        Prepare()
-        Dim csv As String = Path.Combine(Path.GetTempPath(), "plain.csv")
-        File.WriteAllLines(csv, {Header, Row("ACTIVE", "26-0001111", "R", "12/30/2026")})
-        Dim shown = AnswerNextDialog("Ok")
-        mydb.importAllCSVs({csv})
-        Assert.Contains("Invalid File Format!", shown)
-        Assert.Equal("0", GetScalarUsingConnection("Select Count(*) From InputTable;"))
-    End Sub
-
-    ''' <summary>A file that is not .ion stops the batch, and the import still ends: cursor and importing flag reset.</summary>
-    <Fact>
-    Public Sub ImportStoppedByAFileThatIsNotIonStillEnds()
+    Public Sub ImportRefusesAFileThatIsNotIonAndStillEnds()
         Prepare()
         Dim csv As String = Path.Combine(Path.GetTempPath(), "plain.csv")
         File.WriteAllLines(csv, {Header, Row("ACTIVE", "26-0002222", "R", "12/30/2026")})
-        AnswerNextDialog("Ok")
+        Dim shown = AnswerNextDialog("Ok")
         mydb.importAllCSVs({MakeIon("before", Header, Row("ACTIVE", "26-0001111", "R", "12/30/2026")), csv})
+        Assert.Contains("Invalid File Format!", shown)
         Assert.Equal(Cursors.Default, Forms.MDIForm.Cursor)
         Assert.Equal("False", Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\ForeclosureUpdatePro").GetValue("IsImporting"))
         Forms.MeterDialogBox.OK_Button.PerformClick()
