@@ -650,13 +650,13 @@ saveSearch:
         'Get the variables on the form
         countyString = Mid(fldCounties.Text, 1, 3)
         ' Each letter must match the InStr checks in LoadASearch. Pool is H here. This C for
-        ' Courthouse is separate from the C in propCodeString.
+        ' Courthouse is separate from the C in propTypeString.
         selectionsString = IIf(btnInterested.Checked, "I", "") & IIf(btnActive.Checked, "A", "") & IIf(btnMailTo.Checked, "M", "") & IIf(btnCourthouse.Checked, "C", "") &
             IIf(btnTrusteeOffice.Checked, "T", "") & IIf(btnMultiParcel.Checked, "P", "") & IIf(btnPool.Checked, "H", "")
-        propCodeString = IIf(btnResidential.Checked, "R", "") & IIf(btnCommercial.Checked, "C", "")
+        propTypeString = IIf(btnResidential.Checked, "R", "") & IIf(btnCommercial.Checked, "C", "")
         equityPercent = IIf(IsNumeric(fldEquityPercent.Text), fldEquityPercent.Text, "NULL")
 
-        propTypeString = queryPropTypes(True)
+        propCodeString = queryPropTypes(True)
 
         saleDateFrom = formatDate(dtSaleFrom.Value)
         saleDateTo = formatDate(dtSaleTo.Value)
@@ -733,10 +733,10 @@ insertSearch:
         ' The propType column gets the R/C parent letters and PropCodes gets the
         ' queryPropTypes(True) string. LoadASearch reads PropType into PropTypes and PropCodes
         ' into Propcodes, so the pair is read back the same way round.
-        myOLEDBCommand.Parameters.AddWithValue("@propType", propCodeString)
+        myOLEDBCommand.Parameters.AddWithValue("@propType", propTypeString)
         myOLEDBCommand.Parameters.AddWithValue("@Zips", zipList)
         myOLEDBCommand.Parameters.AddWithValue("@Cities", cityList)
-        myOLEDBCommand.Parameters.AddWithValue("@PropCodes", propTypeString)
+        myOLEDBCommand.Parameters.AddWithValue("@PropCodes", propCodeString)
         myOLEDBCommand.Parameters.AddWithValue("@SavedSearch", CStr(mySearchName))
         myOLEDBCommand.Parameters.AddWithValue("@Trustee", TrusteeName)
         'Fire the answer away.
