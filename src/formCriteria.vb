@@ -194,38 +194,38 @@ Friend Class formCriteria
 
     Private Sub lblToggleCities_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lblToggleCities.Click
         Dim index As Short
-        Dim qS As Boolean
+        Dim selectAll As Boolean
 
         'If it is say Select All then turn them all of
         'if they are NOT all selected, then we will turn them all on
         If lblToggleCities.Text = "Select All" Then
             lblToggleCities.Text = "Select None"
-            qS = True
+            selectAll = True
         Else
             lblToggleCities.Text = "Select All"
         End If
 
         For index = 0 To fldCities.Items.Count - 1
-            Me.fldCities.SetSelected(index, qS)
+            Me.fldCities.SetSelected(index, selectAll)
         Next
 
     End Sub
 
     Private Sub lblToggleZips_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lblToggleZips.Click
         Dim index As Short
-        Dim qS As Boolean
+        Dim selectAll As Boolean
 
         'If it is say Select All then turn them all of
         'if they are NOT all selected, then we will turn them all on
         If lblToggleZips.Text = "Select All" Then
             lblToggleZips.Text = "Select None"
-            qS = True
+            selectAll = True
         Else
             lblToggleZips.Text = "Select All"
         End If
 
         For index = 0 To fldZipCodes.Items.Count - 1
-            Me.fldZipCodes.SetSelected(index, qS)
+            Me.fldZipCodes.SetSelected(index, selectAll)
         Next
 
     End Sub
@@ -563,7 +563,7 @@ Friend Class formCriteria
 
             'Get the answer and delete the existing item if it is not default
             Dim msg As String
-            Dim multiSelect As MsgBoxResult 'Enum of MsgBoxResults.
+            Dim overwriteChoice As MsgBoxResult 'Enum of MsgBoxResults.
 
 
             msg = "Do you wish to overwrite your old search or make a new search?"
@@ -571,13 +571,13 @@ Friend Class formCriteria
 
             'msgbox displays the options and returns a MsgBoxResults as an integer
             CustomDialogBox.InitMyBox("Overwrite?", msg, "Cancel", "New Search", "Overwrite", 0, 3, False)
-            multiSelect = CustomDialogBox.ShowDialog()
-            If multiSelect = MsgBoxResult.Yes Then
+            overwriteChoice = CustomDialogBox.ShowDialog()
+            If overwriteChoice = MsgBoxResult.Yes Then
                 ' Passing False removes the row even when it is a default search. The re-insert
                 ' below keeps isDefault, so an overwritten default stays a default.
                 deleteSavedSearchByName(nameOfSearchWIP, False)
                 My.Application.DoEvents()
-            ElseIf multiSelect = MsgBoxResult.No Then
+            ElseIf overwriteChoice = MsgBoxResult.No Then
                 'they want to do a new save search
                 GoTo getNewName
             Else
@@ -635,7 +635,7 @@ saveSearch:
         Dim flagUseActionDate As Boolean
         Dim propTypeString, propCodeString As String
         Dim equityPercent As String
-        Dim actionDateForm, actionDateTo As String
+        Dim actionDateFrom, actionDateTo As String
         Dim saleDateFrom, saleDateTo As String
         Dim tmpValueFrom As String
         Dim tmpValueTo As String
@@ -662,7 +662,7 @@ saveSearch:
         saleDateTo = formatDate(dtSaleTo.Value)
 
         flagUseActionDate = btnUseActionDate.Checked
-        actionDateForm = formatDate(dtActionFrom.Value)
+        actionDateFrom = formatDate(dtActionFrom.Value)
         actionDateTo = formatDate(dtActionTo.Value)
 
         tmpValueFrom = fldValueMin.Text
@@ -708,7 +708,7 @@ saveSearch:
                                         " VALUES " &
                                         "(?, ?, ?, ?, " &
                                         "#" & saleDateFrom & "#, #" & saleDateTo & "#, " & tmpValueFrom & ", " & tmpValueTo & ", ?, ?, " & isDefaultSearch &
-                                         ", ?, " & equityPercent & "," & flagUseActionDate & ",# " & actionDateForm & "#, #" & actionDateTo & "#, ?, " &
+                                         ", ?, " & equityPercent & "," & flagUseActionDate & ",# " & actionDateFrom & "#, #" & actionDateTo & "#, ?, " &
                                           "?, " & bldgMinSq & ", " & lotMinsq & ", " & reportDate & ");"
 
 
