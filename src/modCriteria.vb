@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 
 Module modCriteria
-    Private SelectedFlag As Boolean
+    Private InterestedFlag As Boolean
     Private ActiveFlag As Boolean
     Private CancelFlag As Boolean
     Private MailToFlag As Boolean
@@ -16,7 +16,7 @@ Module modCriteria
 
     Private actionSelectedFlag As Boolean
 
-    Private Const qrySelected As String =       "([RS].Interested = TRUE)"
+    Private Const qryInterested As String =     "([RS].Interested = TRUE)"
     Private Const qryMultiParcel As String =    "([RS].ParcelCount > 1)"
     Private Const qryActive As String =         "([RS].Status = 'ACTIVE')"
     Private Const qryCancelled As String =      "([RS].Status = 'CANCELLED')"
@@ -50,10 +50,10 @@ Module modCriteria
         Dim qrystr As String = Replace(qryPortionBase, "includeFields", includePt)
 
         ' flag critera
-        If SelectedFlag Then
+        If InterestedFlag Then
             ' Each ticked flag adds its fixed clause, ANDed with the rest, so every ticked option
             ' narrows the result.
-            whereclause = addQueryArg(whereclause, qrySelected, "AND", True)
+            whereclause = addQueryArg(whereclause, qryInterested, "AND", True)
         End If
 
         If ActiveFlag Then
@@ -138,7 +138,7 @@ Module modCriteria
         ' CheckState.Unchecked is 0, so an indeterminate box counts as ticked here.
         MailToFlag = IIf(formCriteria.btnMailTo.CheckState <> 0, True, False)
         MultiParcelFlag = IIf(formCriteria.btnMultiParcel.CheckState <> 0, True, False)
-        SelectedFlag = IIf(formCriteria.btnInterested.CheckState <> 0, True, False)
+        InterestedFlag = IIf(formCriteria.btnInterested.CheckState <> 0, True, False)
         ActiveFlag = IIf(formCriteria.btnActive.CheckState <> 0, True, False)
         ' Status is never left open: an unticked Active box selects cancelled rows, so one of the
         ' two status clauses is always added.
@@ -202,35 +202,35 @@ Module modCriteria
     ''' letters are returned joined, e.g. "BCDH" plus "AI".
     ''' </summary>
     Function queryPropTypes(Optional ByVal flagJustLetters As Boolean = False) As String
-        Dim flagTotalUseTakes As Boolean = True
+        Dim flagBothGroupsTakeAll As Boolean = True
 
         Dim theCodes As String()
 
-        Dim resCodes() As String = _
+        Dim resBoxNames() As String = _
             {"btnSFR", "btnCondo", "btn24Plex", "btnMobile"}
 
         ' do residential codes 
         Dim resPortion As String
         If formCriteria.btnResidential.Checked Then
-            ' Each letter in "BCDH" pairs by position with resCodes, so the two must stay the same
+            ' Each letter in "BCDH" pairs by position with resBoxNames, so the two must stay the same
             ' length and order.
-            resPortion = doSqlPart_QryPropTypes(flagJustLetters, True, resCodes, "BCDH")
+            resPortion = doSqlPart_QryPropTypes(flagJustLetters, True, resBoxNames, "BCDH")
         Else
-            resPortion = doSqlPart_QryPropTypes(flagJustLetters, False, resCodes, "BCDH")
-            flagTotalUseTakes = False
+            resPortion = doSqlPart_QryPropTypes(flagJustLetters, False, resBoxNames, "BCDH")
+            flagBothGroupsTakeAll = False
         End If
 
-        Dim commCodes() As String = _
+        Dim commBoxNames() As String = _
             {"btnVacant", "btnApartment", "btnIndustrial", "btnAgricultural", "btnOther"}
 
         ' do commercial codes
-        theCodes = commCodes
+        theCodes = commBoxNames
         Dim commPortion As String
         If formCriteria.btnCommercial.Checked Then
             commPortion = doSqlPart_QryPropTypes(flagJustLetters, True, theCodes, "AEFGI")
         Else
             commPortion = doSqlPart_QryPropTypes(flagJustLetters, False, theCodes, "AEFGI")
-            flagTotalUseTakes = False
+            flagBothGroupsTakeAll = False
         End If
 
         If flagJustLetters Then
@@ -238,7 +238,7 @@ Module modCriteria
         End If
 
         ' Both groups were forced to take everything, so a filter would exclude nothing.
-        If flagTotalUseTakes Then Return ""
+        If flagBothGroupsTakeAll Then Return ""
 
         Dim tempStr As String
         ' Example: Residential unticked with only SFR ticked, and Commercial unticked with Vacant
@@ -250,33 +250,33 @@ Module modCriteria
 
 
     ''' <summary>
-    ''' Builds an OR list of PCode tests for the checkboxes named in pCodes, using the letter at the
+    ''' Builds an OR list of PCode tests for the checkboxes named in pBoxNames, using the letter at the
     ''' same position in pLetters.
     ''' </summary>
     Private Function doSqlPart_QryPropTypes(ByVal flagJustLetters As Boolean, ByVal flagForceTake As Boolean, _
-                                            ByVal pCodes As String(), ByVal pLetters As String) As String
-        Dim ptCode As String = ""
+                                            ByVal pBoxNames As String(), ByVal pLetters As String) As String
+        Dim boxName As String = ""
         Dim ptLetter As String = ""
 
         Dim ctrl As CheckBox
         Dim foundCtrls As Object
 
         Dim sqlPortion As String = ""
-        Dim sqlParcel As String = ""
-        For CTR = 0 To pCodes.Length - 1
-            ptCode = pCodes(CTR)
+        Dim pcodeClause As String = ""
+        For CTR = 0 To pBoxNames.Length - 1
+            boxName = pBoxNames(CTR)
             ptLetter = pLetters.Chars(CTR)
             ' The search includes nested containers. Element 0 is read directly, so every name in
-            ' pCodes must exist as a CheckBox on formCriteria.
-            foundCtrls = formCriteria.Controls.Find(ptCode, True)
+            ' pBoxNames must exist as a CheckBox on formCriteria.
+            foundCtrls = formCriteria.Controls.Find(boxName, True)
             ctrl = foundCtrls(0)
             ' Only a fully checked box counts here, unlike the CheckState <> 0 test used for the
             ' flags.
             If ctrl.CheckState = CheckState.Checked Or flagForceTake Then
 
                 If Not flagJustLetters Then
-                    sqlParcel = "([RS].[PCode] = '" & ptLetter & "')"
-                    sqlPortion = addQueryArg(sqlPortion, sqlParcel, "OR", True)
+                    pcodeClause = "([RS].[PCode] = '" & ptLetter & "')"
+                    sqlPortion = addQueryArg(sqlPortion, pcodeClause, "OR", True)
                 Else
                     sqlPortion = IIf(Len(sqlPortion) > 0, sqlPortion & ptLetter, ptLetter)
                 End If
@@ -417,11 +417,11 @@ Module modCriteria
         Dim qryStr As String
         Dim noCountyStr As String = ""
         Const oneCounty_qryPortion As String = "([RS].County = '%SCounty%')"
-        Dim postStr As String
-        postStr = formCriteria.fldCounties.Text
+        Dim countyStr As String
+        countyStr = formCriteria.fldCounties.Text
         ' Only one county can be filtered. Empty text means any county.
-        If postStr <> "" Then
-            qryStr = Replace(oneCounty_qryPortion, "%SCounty%", Replace(postStr, "'", "''"))
+        If countyStr <> "" Then
+            qryStr = Replace(oneCounty_qryPortion, "%SCounty%", Replace(countyStr, "'", "''"))
         Else
             qryStr = noCountyStr
         End If
@@ -434,17 +434,17 @@ Module modCriteria
         Dim tempStr As String = ""
         Dim tempStr2 As String = ""
         Dim tempstr3 As String
-        Dim varSTR As String = ""
+        Dim reportDateStr As String = ""
         Dim strSUB As String = ""
 
         If formCriteria.fldReports.SelectedIndex = -1 Then Return ""
 
         ' The item text goes between # signs as a date literal without quote escaping. The "<All
         ' Dates>" entry means no report date filter.
-        varSTR = formCriteria.fldReports.Items(formCriteria.fldReports.SelectedIndex)
+        reportDateStr = formCriteria.fldReports.Items(formCriteria.fldReports.SelectedIndex)
 
-        If varSTR <> "" And varSTR <> "<All Dates>" Then
-            tempStr = Replace(reportQry, "SUB", varSTR)
+        If reportDateStr <> "" And reportDateStr <> "<All Dates>" Then
+            tempStr = Replace(reportQry, "SUB", reportDateStr)
         End If
 
         If tempStr <> "" Then tempStr2 = tempStr
