@@ -86,17 +86,17 @@ Public Class ChooseColumns
         End With
     End Sub
     Private Sub sortColumns()
-        Dim sortFirstColumns As String = " PCode Latitude Longitude EstSalesEquity "
+        Dim unlistedColumns As String = " PCode Latitude Longitude EstSalesEquity "
         Dim tempString As String
 
         With Me.sortBox
-            ' The list is built once per form instance. The four names in sortFirstColumns are
+            ' The list is built once per form instance. The four names in unlistedColumns are
             ' left out, so they never appear in the saved hidden list.
             If (sortBox.Items.Count = 0) Then
                 .Visible = False
                 .Sorted = True
                 For Each tempString In formDataGrid.gAllColumns
-                    If (InStr(sortFirstColumns, " " & tempString & " ") = 0) Then
+                    If (InStr(unlistedColumns, " " & tempString & " ") = 0) Then
                         sortBox.Items.Add(tempString)
 
                     End If
@@ -130,10 +130,10 @@ Public Class ChooseColumns
 
     End Sub
 
-    Private Sub colToggleVisible(ByVal ColName As String, ByVal hideFlag As Boolean)
+    Private Sub colToggleVisible(ByVal ColName As String, ByVal visibleFlag As Boolean)
         Dim colIndex As Integer
         colIndex = formDataGrid.getColumnIndex(ColName)
-        formDataGrid.mydatagrid.Columns(colIndex).Visible = hideFlag
+        formDataGrid.mydatagrid.Columns(colIndex).Visible = visibleFlag
     End Sub
 
 End Class

@@ -125,10 +125,10 @@ Module modAdvancedCriteria
     End Function
 
     Private Function queryPropAddress() As String
-        Dim streetNum_str As String = AdvancedSearch.fldPropAddress.Text
+        Dim address_str As String = AdvancedSearch.fldPropAddress.Text
 
-        If streetNum_str <> "" Then
-            Return "([PropertyAddress] Like '" & Replace(streetNum_str, "'", "''") & "%')"
+        If address_str <> "" Then
+            Return "([PropertyAddress] Like '" & Replace(address_str, "'", "''") & "%')"
         Else : Return ""
         End If
     End Function
