@@ -42,11 +42,7 @@ Module modAdvancedCriteria
 
         whereclause = IIf(whereclause <> "", " WHERE " & whereclause, "")
 
-        Dim str As String
-
-        str = Replace(qrystr & whereclause, "[RS]", mydb.tableName)
-
-        Return str
+        Return Replace(qrystr & whereclause, "[RS]", mydb.tableName)
     End Function
 
     Private Function queryFileNum() As String

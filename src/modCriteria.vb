@@ -157,9 +157,7 @@ Module modCriteria
    
     Function getIncludeFields() As String
 
-        Dim fld As String = "*"
-
-        Return fld
+        Return "*"
     End Function
 
     Function queryTrustees() As String
@@ -204,8 +202,6 @@ Module modCriteria
     Function queryPropTypes(Optional ByVal flagJustLetters As Boolean = False) As String
         Dim flagBothGroupsTakeAll As Boolean = True
 
-        Dim theCodes As String()
-
         Dim resBoxNames() As String = _
             {"btnSFR", "btnCondo", "btn24Plex", "btnMobile"}
 
@@ -224,12 +220,11 @@ Module modCriteria
             {"btnVacant", "btnApartment", "btnIndustrial", "btnAgricultural", "btnOther"}
 
         ' do commercial codes
-        theCodes = commBoxNames
         Dim commPortion As String
         If formCriteria.btnCommercial.Checked Then
-            commPortion = doSqlPart_QryPropTypes(flagJustLetters, True, theCodes, "AEFGI")
+            commPortion = doSqlPart_QryPropTypes(flagJustLetters, True, commBoxNames, "AEFGI")
         Else
-            commPortion = doSqlPart_QryPropTypes(flagJustLetters, False, theCodes, "AEFGI")
+            commPortion = doSqlPart_QryPropTypes(flagJustLetters, False, commBoxNames, "AEFGI")
             flagBothGroupsTakeAll = False
         End If
 
@@ -457,14 +452,12 @@ Module modCriteria
 
     Private Function queryEquityPercent() As String
         Dim strEP As String = formCriteria.fldEquityPercent.Text
-        Dim tempString As String
 
         If IsNumeric(strEP) Then
             ' A zero or non-numeric equity percent means no filter. The text is inserted as typed,
             ' so "12.5" gives >= 12.5.
             If CDbl(strEP) <> 0 Then
-                tempString = Replace(qryEquityPercent, "%ep%", strEP)
-                Return tempString
+                Return Replace(qryEquityPercent, "%ep%", strEP)
             End If
         End If
 
