@@ -6,8 +6,8 @@ Module ModSRVReport
     Const MapHeight As Integer = 300
 
     Private sw As StreamWriter
-    Private dPath As String = "" ' path for copy of original file
-    Private sPath As String = "" ' path for copy with replacement values
+    Private templateCopyPath As String = "" ' path for copy of original file
+    Private reportPath As String = "" ' path for copy with replacement values
 
     Public Sub CreateSRVReport(Optional ByVal certainRecNum As String = "")
         mydb.InitOleDBConnection()
@@ -15,8 +15,8 @@ Module ModSRVReport
         'Print StopReport(s) for all list or one record
         Dim r As Integer
         Dim recN As Integer
-        Dim lNav As Double
-        Dim rNav As Double
+        Dim longitude As Double
+        Dim latitude As Double
         Dim mapName As String
         Dim fileName As String
         Dim sQry As String
@@ -58,11 +58,10 @@ Module ModSRVReport
                 ' Cancel is checked before building a report and again before printing it.
                 If PrintDialog.gFlagUserCancelled Then Exit For
                 InitReport()
-                ' Fills lNav and rNav by reference; MakeReport receives them as longitude and
-                ' latitude.
-                Call HandleHTTPRequest.GetGeocodingInfo(tblInput.Rows(r), lNav, rNav)
-                MakeReport(tblInput, r, mapName, lNav, rNav)
-                ' Same path InitReport uses for sPath, so the browser shows the file just written.
+                ' Fills longitude and latitude by reference.
+                Call HandleHTTPRequest.GetGeocodingInfo(tblInput.Rows(r), longitude, latitude)
+                MakeReport(tblInput, r, mapName, longitude, latitude)
+                ' Same path InitReport uses for reportPath, so the browser shows the file just written.
                 fileName = myFiles.getTempFolderPath() & "SRVReport.htm"
 
                 ' The writer must be closed before the browser loads the file, or the output may
@@ -116,10 +115,10 @@ Module ModSRVReport
     ''' output file.
     ''' </summary>
     Private Sub InitReport()
-        dPath = myFiles.getTempFolderPath() & "SRVReportOutline.htm"
-        sPath = myFiles.getTempFolderPath() & "SRVReport.htm"
-        My.Computer.FileSystem.CopyFile(myFiles.getHTMLPath("SRVReport.htm"), dPath, True)
-        sw = New StreamWriter(sPath)
+        templateCopyPath = myFiles.getTempFolderPath() & "SRVReportOutline.htm"
+        reportPath = myFiles.getTempFolderPath() & "SRVReport.htm"
+        My.Computer.FileSystem.CopyFile(myFiles.getHTMLPath("SRVReport.htm"), templateCopyPath, True)
+        sw = New StreamWriter(reportPath)
     End Sub
 
     ''' <summary>
@@ -134,7 +133,7 @@ Module ModSRVReport
 
     ''' <summary>
     ''' Fills each &lt;%Name%&gt; placeholder in the template with values from row currRow and
-    ''' writes the result to sPath. InitReport must run first.
+    ''' writes the result to reportPath. InitReport must run first.
     ''' </summary>
     Private Sub MakeReport(ByRef myTable As DataTable, ByVal currRow As Integer, ByVal mapName As String, ByVal longitude As Double, ByVal latitude As Double)
 
@@ -145,8 +144,8 @@ Module ModSRVReport
         Dim newValue As String
         Dim lineVal As String
 
-        ' Reads the template copy made by InitReport, not sPath, which is the file being written.
-        Using sr As New StreamReader(dPath)
+        ' Reads the template copy made by InitReport, not reportPath, which is the file being written.
+        Using sr As New StreamReader(templateCopyPath)
             Do While Not sr.EndOfStream
                 lineVal = sr.ReadLine()
                 i = 1
