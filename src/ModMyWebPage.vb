@@ -173,15 +173,15 @@ Module ModMyWebPage
     Public Function calcExactLinesInTable(ByRef myElems() As String, Optional showDebug As Boolean = False) As Double
         Dim tempLongest, currWidInLines, longestInYTotalInPx As Double
         Dim bigFlag As Boolean
-        Dim tstole, numLines, tempLongestInLines As Integer
-        Dim pancakeTotRows As Integer = 0
+        Dim totalLines, numLines, tempLongestInLines As Integer
+        Dim fullRowCount As Integer = 0
         numLines = 0
         tempLongestInLines = 1
         tempLongest = 0.0
         longestInYTotalInPx = 0.0
-        For del As Integer = 0 To myElems.Length - 1
+        For i As Integer = 0 To myElems.Length - 1
 
-            Dim t1 As String = myElems(del)
+            Dim t1 As String = myElems(i)
             ' The trailing "M" keeps an empty field from measuring as zero height, so every cell
             ' counts at least one line.
             t1 = t1 & "M"
@@ -199,7 +199,7 @@ Module ModMyWebPage
                 longestInYTotalInPx = longestInYTotalInPx + tempLongest
                 tempLongest = 0.0
                 tempLongestInLines += 1
-                pancakeTotRows += 1
+                fullRowCount += 1
                 numLines = 0
                 bigFlag = False
             End If
@@ -209,7 +209,7 @@ Module ModMyWebPage
             longestInYTotalInPx = longestInYTotalInPx + tempLongest
         End If
 
-        tstole = longestInYTotalInPx / 17.125
+        totalLines = longestInYTotalInPx / 17.125
         ' The result is in pixels, not lines.
         Return longestInYTotalInPx
     End Function
@@ -229,8 +229,8 @@ Module ModMyWebPage
         Dim rowCounter, colCounter As Integer
         rowCounter = 0
         colCounter = 0
-        For para As Integer = 0 To myElems.Length - 1
-            myTable(rowCounter, colCounter) = myElems(para)
+        For i As Integer = 0 To myElems.Length - 1
+            myTable(rowCounter, colCounter) = myElems(i)
             colCounter += 1
             If colCounter > 3 Then
                 rowCounter += 1
