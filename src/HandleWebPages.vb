@@ -115,7 +115,7 @@ Module HandleWebPages
         Dim zDestinFile As String
         Dim zLine As String
         Dim zHeaderPixelSize As Integer
-        Dim zNumber As Integer
+        Dim zNumRows As Integer
         Dim zWrapSize As Integer
 
         zSourceFile = myFiles.getTempFolderPath & "indexOutline.htm"
@@ -124,8 +124,8 @@ Module HandleWebPages
         My.Computer.FileSystem.CopyFile(myFiles.getHTMLPath("index.htm"), zSourceFile, True)
 
         'calculate the size of the header table.
-        zNumber = ModMyWebPage.CalcNumRows(zFields.Length)
-        zHeaderPixelSize = ModMyWebPage.calcNumPixels(zNumber)
+        zNumRows = ModMyWebPage.CalcNumRows(zFields.Length)
+        zHeaderPixelSize = ModMyWebPage.calcNumPixels(zNumRows)
         'calculate the table header/data wrap fix size.  
         'the size of 1 filled table cell - plus buffer.
         zWrapSize = zHeaderPixelSize - 14

@@ -225,13 +225,13 @@ Public Class ReportSetup
         dr = Nothing
 
         ' Populate combined fields list
-        Dim FN2 As String
+        Dim combinedName As String
         fldCombined.Items.Clear()
         ' Combined names already in the selected list are left out here. FillAllFields has just
         ' cleared that list, so only Select All or a later load can remove more of them.
-        For Each FN2 In gCombFields
-            If Not fldSelectedFields.Items.Contains(FN2) Then
-                fldCombined.Items.Add(FN2)
+        For Each combinedName In gCombFields
+            If Not fldSelectedFields.Items.Contains(combinedName) Then
+                fldCombined.Items.Add(combinedName)
             End If
         Next
     End Sub

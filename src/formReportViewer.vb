@@ -45,7 +45,7 @@ Public Class formReportViewer
         myDataSet = Nothing
     End Sub
 
-    Private Sub mainForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub formReportViewer_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' Fill this table with the information to be used to make reports - generic report fields.
         myDataSet = New UIForeclosuresDataSet
 

@@ -70,7 +70,7 @@ Module web_Maricopa
         myWebBrowser.WaitForMe()
         Dim mySel As HtmlElement
         Dim doc As HtmlDocument
-        Dim mySel1 As HtmlElement
+        Dim pagesLink As HtmlElement
         Try
             doc = myWebBrowser.WebBrowser1.Document
             If doc Is Nothing Then Exit Sub
@@ -85,9 +85,9 @@ Module web_Maricopa
                 myWebBrowser.WaitForMe()
                 doc = myWebBrowser.WebBrowser1.Document
             End If
-            mySel1 = doc.Links("ctl00_ContentPlaceHolder1_lnkPages")
-            If mySel1 IsNot Nothing Then
-                Dim targetUrl As String = mySel1.GetAttribute("href")
+            pagesLink = doc.Links("ctl00_ContentPlaceHolder1_lnkPages")
+            If pagesLink IsNot Nothing Then
+                Dim targetUrl As String = pagesLink.GetAttribute("href")
                 myWebBrowser.NavigateMe(targetUrl)
             Else
                 CustomDialogBox.InitMyBox("Alert", "There is no document available for this file number.")
@@ -99,7 +99,7 @@ Module web_Maricopa
         Finally
             mySel = Nothing
             doc = Nothing
-            mySel1 = Nothing
+            pagesLink = Nothing
         End Try
     End Sub
 

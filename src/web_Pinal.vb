@@ -55,10 +55,10 @@ Module web_Pinal
     Sub OpenPinalAssessorIndirectly(parcelNum As String)
         myWebBrowser.NavigateMe(BuildAssessorIndirectURL(parcelNum))
         myWebBrowser.WaitForMe()
-        Dim query As String = myWebBrowser.WebBrowser1.Document.Body.InnerText
+        Dim pageText As String = myWebBrowser.WebBrowser1.Document.Body.InnerText
         ' Takes the count between "returned" and "results" and clicks through only when it is
         ' exactly 1. Otherwise the results list stays open.
-        Dim result As String = Trim(extractInfo(query, "returned", "results", 1))
+        Dim result As String = Trim(extractInfo(pageText, "returned", "results", 1))
         If result = "1" Then
             Dim myCtl As HtmlElement = myWebBrowser.GetControlByTag("A", "href",
                                         "lblTooltip", False)
