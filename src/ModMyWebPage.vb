@@ -145,12 +145,12 @@ Module ModMyWebPage
                 mailStr1 = nz(gReader("CurrentOwnerFirst"))
                 mailStr2 = " "
                 mailStr3 = nz(gReader("CurrentOwnerLast"))
-                strCombined = CStr(Trim(mailStr1 & mailStr2 & mailStr3))
+                strCombined = Trim(mailStr1 & mailStr2 & mailStr3)
             Case "Trustor"
                 mailStr1 = nz(gReader("TrustorFirst"))
                 mailStr2 = " "
                 mailStr3 = nz(gReader("TrustorLast"))
-                strCombined = CStr(Trim(mailStr1 & mailStr2 & mailStr3))
+                strCombined = Trim(mailStr1 & mailStr2 & mailStr3)
             Case Else
         End Select
         ' When every part was empty only separators remain; the cell then gets "&nbsp;" like an

@@ -208,7 +208,7 @@ Public Class ReportSetup
         Dim targetFieldBox As ListBox = CType(IIf(useSelectedFieldInstead, fldSelectedFields, fldAllFields), ListBox)
 
         For i = 0 To dr.FieldCount - 1
-            sFieldName = dr.GetName(i).ToString()
+            sFieldName = dr.GetName(i)
             ' This is a substring test on "County,FileNumber", so any column whose name is part of
             ' that text, such as "County" or "Number", is also forced into the selected list.
             If InStr("County,FileNumber", sFieldName) > 0 AndAlso Not useSelectedFieldInstead Then
