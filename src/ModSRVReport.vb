@@ -192,11 +192,9 @@ Module ModSRVReport
         Dim mailZip As String
         Dim mailState As String
         Dim rData As DataRow
-        Dim param As String
         rtn = ""
         rData = myTable.Rows(currRow)
-        param = fName
-        Select Case param
+        Select Case fName
             'Begin User generated control references
             Case "<%AddressHeader%>"
                 rtn = _

@@ -282,10 +282,7 @@ Public Class ReportSetup
         End If
 
         ' Only a flag equal to "True" marks a default. Any other value counts as not default.
-        Dim retDefault = CBool(IIf(HelpDB.nz(sTemp, False) = "True", True, False))
-
-
-        Return retDefault
+        Return CBool(IIf(HelpDB.nz(sTemp, False) = "True", True, False))
 
     End Function
 
