@@ -136,7 +136,7 @@ Module HandleWebPages
                 zLine = sr.ReadLine
                 If InStr(zLine, "<%userTitle%>") > 0 Then 'REMOVE TITLE IF DEFAULT OR REPLACE WITH NEW USER CREATED TITLE
                     Dim zTitle As String = My.Forms.ReportSetup.gUserReportTitle
-                    zLine = Replace(zLine, "<%userTitle%>", IIf(zTitle <> "-- Default Report --", zTitle, ""))
+                    zLine = Replace(zLine, "<%userTitle%>", IIf(zTitle <> ReportSetup.cDefaultReport, zTitle, ""))
                 End If
                 If InStr(zLine, "<%numRecords%>") > 0 Then 'PUT NUMBER OF RECORDS
                     ModMyWebPage.OpenMyData()

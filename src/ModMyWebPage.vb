@@ -69,7 +69,7 @@ Module ModMyWebPage
             ' The break is written after this table, so the table that crosses the limit stays on
             ' the current page.
             If exLinesAllTbls > 1040 - (exLinesSinglTbl) Then 'IE9 cuts off at 1050 sq
-                strPage += "</div><div class=""printDiv"" style=""page-break-before:always;"">" & vbCrLf
+                strPage += DivPageSep & vbCrLf
                 colKnt = 0
                 LineKnt = numLinesPerPage
                 counter = counter + 1

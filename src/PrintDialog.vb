@@ -115,8 +115,7 @@ Public Class PrintDialog
         Try
             Dim status As SHDocVw.OLECMDF = Me.myWebBrowser.QueryStatusWB(SHDocVw.OLECMDID.OLECMDID_PRINT)
             If Err.Number = 0 Then
-                ' Bit 2 of OLECMDF is OLECMDF_ENABLED.
-                If status And 2 Then
+                If status And SHDocVw.OLECMDF.OLECMDF_ENABLED Then
                     If Not firstTime Then
                         Me.myWebBrowser.ExecWB(SHDocVw.OLECMDID.OLECMDID_PRINT, SHDocVw.OLECMDEXECOPT.OLECMDEXECOPT_DONTPROMPTUSER, CShort(2), 0) 'straight print, no prompt.
                         PrintMe_AxWebBrowserMethod = True

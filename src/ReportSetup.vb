@@ -8,7 +8,7 @@ Public Class ReportSetup
     ''' </summary>
     Public gStrFields As String = "|CurrentOwner|FullMailingAddress|FullPropertyAddress|FullTrusteeAddress|MailingAddress2|PropertyAddress2|Trustor|TrusteeAddress2|FullBeneficiaryAddress|BeneficiaryAddress2|"
     Public gUserReportTitle As String = ""
-    Private Const cDefaultReport As String = "-- Default Report --"
+    Public Const cDefaultReport As String = "-- Default Report --"
 
     Private Sub ReportSetup_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
 
