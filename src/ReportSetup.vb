@@ -8,7 +8,7 @@ Public Class ReportSetup
     ''' </summary>
     Public gStrFields As String = "|CurrentOwner|FullMailingAddress|FullPropertyAddress|FullTrusteeAddress|MailingAddress2|PropertyAddress2|Trustor|TrusteeAddress2|FullBeneficiaryAddress|BeneficiaryAddress2|"
     Public gUserReportTitle As String = ""
-    Private Const cDefaultReport As String = "-- Default Report --"
+    Public Const cDefaultReport As String = "-- Default Report --"
 
     Private Sub ReportSetup_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
 
@@ -208,7 +208,7 @@ Public Class ReportSetup
         Dim targetFieldBox As ListBox = CType(IIf(useSelectedFieldInstead, fldSelectedFields, fldAllFields), ListBox)
 
         For i = 0 To dr.FieldCount - 1
-            sFieldName = dr.GetName(i).ToString()
+            sFieldName = dr.GetName(i)
             ' This is a substring test on "County,FileNumber", so any column whose name is part of
             ' that text, such as "County" or "Number", is also forced into the selected list.
             If InStr("County,FileNumber", sFieldName) > 0 AndAlso Not useSelectedFieldInstead Then
@@ -225,13 +225,13 @@ Public Class ReportSetup
         dr = Nothing
 
         ' Populate combined fields list
-        Dim FN2 As String
+        Dim combinedName As String
         fldCombined.Items.Clear()
         ' Combined names already in the selected list are left out here. FillAllFields has just
         ' cleared that list, so only Select All or a later load can remove more of them.
-        For Each FN2 In gCombFields
-            If Not fldSelectedFields.Items.Contains(FN2) Then
-                fldCombined.Items.Add(FN2)
+        For Each combinedName In gCombFields
+            If Not fldSelectedFields.Items.Contains(combinedName) Then
+                fldCombined.Items.Add(combinedName)
             End If
         Next
     End Sub
@@ -282,10 +282,7 @@ Public Class ReportSetup
         End If
 
         ' Only a flag equal to "True" marks a default. Any other value counts as not default.
-        Dim retDefault = CBool(IIf(HelpDB.nz(sTemp, False) = "True", True, False))
-
-
-        Return retDefault
+        Return CBool(IIf(HelpDB.nz(sTemp, False) = "True", True, False))
 
     End Function
 
