@@ -49,9 +49,9 @@ Partial Public Class SingleRecView
         End If
 
         ' Binding a control property that is already bound throws, so bindForm runs only while
-        ' formDirty is False. bindForm sets it True, and FormClosed clears it so the next open
+        ' flagFieldsBound is False. bindForm sets it True, and FormClosed clears it so the next open
         ' rebinds.
-        If Not formDirty Then
+        If Not flagFieldsBound Then
             Call bindForm()
         End If
 
@@ -72,7 +72,7 @@ Partial Public Class SingleRecView
         ' The save must come before the adapter and table are disposed below, or the last edits
         ' would be lost.
         SaveToDB()
-        formDirty = False
+        flagFieldsBound = False
         MDIForm.RemoveForm_FormsLoaded(Me.Name)
         myBinding.Dispose()
         dbAdapter.Dispose()
@@ -235,7 +235,7 @@ Partial Public Class SingleRecView
         End If
 
         ' This marks the bindings as added; myLoad checks it before binding again.
-        formDirty = True
+        flagFieldsBound = True
 
     End Sub
 
@@ -299,13 +299,13 @@ Partial Public Class SingleRecView
     End Sub
 
 
-    Private Sub bindMortgageAmt_Format(ByVal sender As Object, ByVal e As System.Windows.Forms.ConvertEventArgs) Handles bindEstEquity.Format, bindMortgageAmt.Format, bindAssessorFCV.Format, bindDeedSalePrice.Format, bindCompValue.Format, bindEstSalesEquity.Format
+    Private Sub bindAmount_Format(ByVal sender As Object, ByVal e As System.Windows.Forms.ConvertEventArgs) Handles bindEstEquity.Format, bindMortgageAmt.Format, bindAssessorFCV.Format, bindDeedSalePrice.Format, bindCompValue.Format, bindEstSalesEquity.Format
         ' A null amount is shown as zero. "C" uses the current culture's currency format, so
         ' 1234.5 shows as "$1,234.50" under en-US.
         e.Value = Format(CDbl(nz(e.Value, 0.0)), "C")
     End Sub
 
-    Private Sub bindMortgageAmt_Parse(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ConvertEventArgs) Handles bindEstEquity.Parse, bindMortgageAmt.Parse, bindAssessorFCV.Parse, bindDeedSalePrice.Parse, bindCompValue.Parse, bindEstSalesEquity.Parse
+    Private Sub bindAmount_Parse(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ConvertEventArgs) Handles bindEstEquity.Parse, bindMortgageAmt.Parse, bindAssessorFCV.Parse, bindDeedSalePrice.Parse, bindCompValue.Parse, bindEstSalesEquity.Parse
         Dim destAmt As Double
         ' The currency symbol and thousands separators are stripped, so "$1,234.50" becomes
         ' "1234.50" and then 1234.5.
@@ -394,16 +394,16 @@ Partial Public Class SingleRecView
         Dim myLng As Double
         Dim myUrl As String
         Dim myDRV As DataRowView
-        Dim drEquity As DataRow
+        Dim drRecord As DataRow
 
         ' This also runs on every record change. Geocoding and map loading happen only while the
         ' map tab is showing, so other tabs cost no web request.
         If tabContainer.SelectedTab.Name = "tabMap" Then
             myDRV = TryCast(myBinding.Current, DataRowView)
             If myDRV IsNot Nothing Then
-                drEquity = myDRV.Row
-                If drEquity IsNot Nothing Then
-                    HandleHTTPRequest.GetGeocodingInfo(drEquity, myLat, myLng)
+                drRecord = myDRV.Row
+                If drRecord IsNot Nothing Then
+                    HandleHTTPRequest.GetGeocodingInfo(drRecord, myLat, myLng)
                     myUrl = HandleWebPages.LoadGoogleMap(myLat, myLng)
                     myBrowser.Navigate(myUrl)
                 End If
@@ -417,13 +417,13 @@ Partial Public Class SingleRecView
         Dim myLng As Double
         Dim myUrl As String
         Dim myDRV As DataRowView
-        Dim drEquity As DataRow
+        Dim drRecord As DataRow
 
         myDRV = TryCast(myBinding.Current, DataRowView)
         If myDRV IsNot Nothing Then
-            drEquity = myDRV.Row
-            If drEquity IsNot Nothing Then
-                HandleHTTPRequest.GetGeocodingInfo(drEquity, myLat, myLng)
+            drRecord = myDRV.Row
+            If drRecord IsNot Nothing Then
+                HandleHTTPRequest.GetGeocodingInfo(drRecord, myLat, myLng)
                 myUrl = HandleWebPages.LoadGoogleMap(myLat, myLng)
                 myWebBrowser.Show()
                 myWebBrowser.WindowState = FormWindowState.Maximized

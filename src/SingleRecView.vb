@@ -23,7 +23,7 @@ Partial Class SingleRecView
     Private components As System.ComponentModel.IContainer
 
     'next group is for the form
-    Private formDirty As Boolean   'flags form as dirty if values changed, used to see if save is needed and avoids needless saves...
+    Private flagFieldsBound As Boolean   'set once bindForm has bound the fields, cleared on FormClosed
 
     'for the myBinding stuff...
 
