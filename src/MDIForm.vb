@@ -73,7 +73,7 @@ Public Class MDIForm
         End If
     End Sub
 
-    Private Sub Form1_SizeChanged(sender As Object, e As System.EventArgs) Handles Me.SizeChanged
+    Private Sub MDIForm_SizeChanged(sender As Object, e As System.EventArgs) Handles Me.SizeChanged
         ' Static, so it keeps the last state between events and starts as the state at the first
         ' call.
         Static mostRecentWindowState As FormWindowState = WindowState
@@ -425,6 +425,6 @@ Public Class MDIForm
 End Class
 
 ' Menu sets of MDIForm.ResetMenus, named by the form that shows them.
-Public Enum formsLoadedArrayIndices
+Public Enum MenuSet
     DataGridView = 4
 End Enum

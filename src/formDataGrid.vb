@@ -38,7 +38,7 @@ Public Class formDataGrid
 
     Public Sub FormDatagrid_FormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Me.Cursor = Cursors.WaitCursor
-        MDIForm.ResetMenus(formsLoadedArrayIndices.DataGridView, True)
+        MDIForm.ResetMenus(MenuSet.DataGridView, True)
         gIsLoaded = True
         mydatagrid.Visible = True
     End Sub
