@@ -233,7 +233,7 @@ Public Class Preferences
     ''' on entry, it is closed again so the caller's state is kept.
     ''' </summary>
     Private Sub FillReports()
-        Dim strWhereClause, strReportDate As String
+        Dim strReportDates, strReportDate As String
         Dim bClosedConnection As Boolean = False
 
         If myOleDBConnection IsNot Nothing Then
@@ -246,7 +246,7 @@ Public Class Preferences
         Dim myOleDBCommand1 As New OleDb.OleDbCommand("Select Distinct [ReportDate],[CancelDate] From InputTable Order By [ReportDate];", myOleDBConnection)
         Dim myOleDBDataReader As OleDb.OleDbDataReader
         myOleDBDataReader = myOleDBCommand1.ExecuteReader
-        strWhereClause = ""
+        strReportDates = ""
         strReportDate = ""
         Dim strCancelDate As String = ""
         While myOleDBDataReader.Read
@@ -254,7 +254,7 @@ Public Class Preferences
             strCancelDate = nz(myOleDBDataReader("CancelDate"), Nothing)
             If IsDate(strReportDate) And strCancelDate = "" Then
                 strReportDate = formatDate(strReportDate)
-                strWhereClause = strWhereClause & IIf(Len(strWhereClause) > 0, ";", "") & strReportDate
+                strReportDates = strReportDates & IIf(Len(strReportDates) > 0, ";", "") & strReportDate
             End If
         End While
 
@@ -266,7 +266,7 @@ Public Class Preferences
 
         ' Dates are joined with ";" and then split. Two dates give two items, while an empty
         ' string splits into one blank item.
-        Dim strReports() As String = Split(strWhereClause, ";")
+        Dim strReports() As String = Split(strReportDates, ";")
         For Each strReportDate In strReports
             fldReports.Items.Add(strReportDate)
         Next strReportDate
@@ -322,7 +322,7 @@ errHandler:
 
     Private Sub btnSwapDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSwapDB.Click
         Dim strCurDir As String = myFiles.GetAppDataDir()
-        Dim strTempDB As String = strCurDir & "UI.Foreclosures.mdb"
+        Dim strLiveDB As String = strCurDir & "UI.Foreclosures.mdb"
         Dim strBackupDB As String = strCurDir & "Backup.UI.Foreclosures.mdb"
 
         Dim strOpenFrom As String = ""
@@ -339,15 +339,15 @@ errHandler:
             End If
         End With
 
-        Dim bClosedConnection As Boolean = False
+        Dim bOpenConnection As Boolean = False
         If myOleDBConnection IsNot Nothing Then
-            bClosedConnection = Not myOleDBConnection.State = ConnectionState.Closed
+            bOpenConnection = Not myOleDBConnection.State = ConnectionState.Closed
         End If
 
         ' Choosing the live database file itself would rename it out from under the copy. Mono's
         ' file dialog gives the path with "/" where GetAppDataDir joins it with "\", so there the
         ' path is also compared with "/".
-        If strOpenFrom = strTempDB Or (Type.GetType("Mono.Runtime") IsNot Nothing And strOpenFrom = strTempDB.Replace("\", "/")) Then
+        If strOpenFrom = strLiveDB Or (Type.GetType("Mono.Runtime") IsNot Nothing And strOpenFrom = strLiveDB.Replace("\", "/")) Then
             MsgBox("DB Already Loaded!")
             Exit Sub
         End If
@@ -368,9 +368,9 @@ errHandler:
                 Call CloseOleDBConnection()
 
                 'Rename the current DB to a temp file
-                .RenameFile(strTempDB, .GetName(strBackupDB))
+                .RenameFile(strLiveDB, .GetName(strBackupDB))
 
-                .CopyFile(strOpenFrom, strTempDB)
+                .CopyFile(strOpenFrom, strLiveDB)
 
                 Call FillReports()
 
@@ -378,7 +378,7 @@ errHandler:
 
             Call UpdateDB.UpdateDBOnInstall()
 
-            If bClosedConnection Then Call InitOleDBConnection()
+            If bOpenConnection Then Call InitOleDBConnection()
 
         End If
 
@@ -392,10 +392,10 @@ errHandler:
         ' connection is opened again as it was.
         If My.Computer.FileSystem.FileExists(strBackupDB) Then
             Call CloseOleDBConnection()
-            If My.Computer.FileSystem.FileExists(strTempDB) Then My.Computer.FileSystem.DeleteFile(strTempDB)
-            My.Computer.FileSystem.RenameFile(strBackupDB, My.Computer.FileSystem.GetName(strTempDB))
+            If My.Computer.FileSystem.FileExists(strLiveDB) Then My.Computer.FileSystem.DeleteFile(strLiveDB)
+            My.Computer.FileSystem.RenameFile(strBackupDB, My.Computer.FileSystem.GetName(strLiveDB))
         End If
-        If bClosedConnection Then Call InitOleDBConnection()
+        If bOpenConnection Then Call InitOleDBConnection()
 
     End Sub
 
@@ -419,9 +419,9 @@ errHandler:
         End If
 
 
-        Dim bClosedConnection As Boolean = False
+        Dim bOpenConnection As Boolean = False
         If myOleDBConnection IsNot Nothing Then
-            bClosedConnection = Not myOleDBConnection.State = ConnectionState.Closed
+            bOpenConnection = Not myOleDBConnection.State = ConnectionState.Closed
         End If
 
         Call InitOleDBConnection()
@@ -460,7 +460,7 @@ errHandler:
 
         Call CloseOleDBConnection()
 
-        If bClosedConnection Then
+        If bOpenConnection Then
             Call InitOleDBConnection()
         End If
 
