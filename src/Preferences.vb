@@ -294,8 +294,6 @@ Public Class Preferences
 
         If strSaveTo <> "" Then
 
-            Dim strDestination As String = strSaveTo
-
             If Not My.Computer.FileSystem.FileExists(strSourceFile) Then
                 CustomDialogBox.InitMyBox("Alert!", "No DB exists for which to backup!" & vbCrLf & _
                                           "Looking for: " & vbTab & "UI.Foreclosures.mdb", "", "", "OK", 0, 3, False)
@@ -305,7 +303,7 @@ Public Class Preferences
                 ' handler from running on success.
                 On Error GoTo errHandler
                 ' True overwrites an existing file at the chosen destination.
-                My.Computer.FileSystem.CopyFile(strSourceFile, strDestination, True)
+                My.Computer.FileSystem.CopyFile(strSourceFile, strSaveTo, True)
                 My.Settings.LastBackupDBFolder = My.Computer.FileSystem.GetParentPath(strSaveTo)
                 My.Settings.Save()
             End If

@@ -256,7 +256,6 @@ Partial Public Class SingleRecView
     ''' the current one.
     ''' </summary>
     Private Sub SaveToDB()
-        Dim n As Integer
         ' Mono's EndEdit writes no field into the row, where Windows' writes each field changed since
         ' it was filled, so under Mono those fields are written here, while they still show the current
         ' row. One that does not parse keeps the stored value; one written is read back and noted
@@ -273,7 +272,7 @@ Partial Public Class SingleRecView
 
             ' A row that fails keeps its RowError (ContinueUpdateOnError), and the user is told of it
             ' as of an exception from Update.
-            n = dbAdapter.Update(dtResults)
+            dbAdapter.Update(dtResults)
             If dtResults.HasErrors Then MsgBox("Unable to save changes!" & vbCrLf & dtResults.GetErrors()(0).RowError)
 
         Catch ex As Exception
@@ -306,7 +305,6 @@ Partial Public Class SingleRecView
     End Sub
 
     Private Sub bindAmount_Parse(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ConvertEventArgs) Handles bindEstEquity.Parse, bindMortgageAmt.Parse, bindAssessorFCV.Parse, bindDeedSalePrice.Parse, bindCompValue.Parse, bindEstSalesEquity.Parse
-        Dim destAmt As Double
         ' The currency symbol and thousands separators are stripped, so "$1,234.50" becomes
         ' "1234.50" and then 1234.5.
         Dim n As String = Replace(Replace(e.Value, "$", ""), ",", "")
@@ -314,8 +312,7 @@ Partial Public Class SingleRecView
         ' A numeric amount, zero and negative ones too, replaces e.Value. Non-numeric text is left
         ' exactly as typed for the binding's own conversion.
         If IsNumeric(n) Then
-            destAmt = CType(n, Double)
-            e.Value = destAmt
+            e.Value = CType(n, Double)
         End If
     End Sub
 

@@ -250,7 +250,6 @@ Public Class formDataGrid
         ' rebound. The single space left behind keeps the neighbours delimited, e.g. " A MailTo B
         ' " becomes " A B ". If the column is still absent after rebinding, nothing is changed.
         If i = -1 Then
-            Dim temp As Object = My.Settings.dataGridHiddenFields
             My.Settings.dataGridHiddenFields = Replace(My.Settings.dataGridHiddenFields, " MailTo ", " ")
             My.Settings.Save()
             bindTable()
@@ -295,7 +294,7 @@ Public Class formDataGrid
         Try
             ' Update writes changed, added and deleted rows of dtResults through the
             ' command-builder commands.
-            Dim result As Integer = dbAdapter.Update(dtResults)
+            dbAdapter.Update(dtResults)
             ' A row that fails keeps its RowError (ContinueUpdateOnError), and the user is told of it
             ' as of an exception from Update.
             If dtResults.HasErrors Then MsgBox("Unable to save changes!" & vbCrLf & dtResults.GetErrors()(0).RowError)
@@ -569,13 +568,11 @@ Public Class formDataGrid
         If colName = "" Or parcel = "" Or county = "" Then Return Nothing
         Dim results() As DataRow
         Try
-            Dim temp As Object
             ' Single quotes are doubled so parcel or county values containing apostrophes stay
             ' inside the filter literal.
             results = dtResults.Select("[Parcel]='" & Replace(parcel, "'", "''") & "' And [County]='" & Replace(county, "'", "''") & "'")
             ' When no row matches, results(0) throws and the catch returns Nothing.
-            temp = results(0)(colName)
-            getDTValue_ByKeys = temp
+            getDTValue_ByKeys = results(0)(colName)
         Catch
             getDTValue_ByKeys = Nothing
             Exit Function
