@@ -37,7 +37,7 @@ Partial Class formDataGrid
         Me.btnDelete = New System.Windows.Forms.ToolStripButton()
         Me.SaveToolStripButton1 = New System.Windows.Forms.ToolStripButton()
         Me.toolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.btnSelectColumn = New System.Windows.Forms.ToolStripButton()
         Me.btnSetMailTo = New System.Windows.Forms.ToolStripButton()
         Me.btnSetActionDate = New System.Windows.Forms.ToolStripButton()
@@ -72,7 +72,7 @@ Partial Class formDataGrid
         Me.BindingNavigator1.DeleteItem = Nothing
         Me.BindingNavigator1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.BindingNavigator1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.BindingNavigator1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem1, Me.BindingNavigatorMovePreviousItem1, Me.BindingNavigatorSeparator3, Me.BindingNavigatorPositionItem1, Me.BindingNavigatorSeparator4, Me.BindingNavigatorMoveNextItem1, Me.BindingNavigatorMoveLastItem1, Me.BindingNavigatorSeparator5, Me.BindingNavigatorCountItem, Me.toolStripSeparator6, Me.btnDelete, Me.SaveToolStripButton1, Me.toolStripSeparator5, Me.ToolStripButton1, Me.btnSelectColumn, Me.btnSetMailTo, Me.btnSetActionDate})
+        Me.BindingNavigator1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem1, Me.BindingNavigatorMovePreviousItem1, Me.BindingNavigatorSeparator3, Me.BindingNavigatorPositionItem1, Me.BindingNavigatorSeparator4, Me.BindingNavigatorMoveNextItem1, Me.BindingNavigatorMoveLastItem1, Me.BindingNavigatorSeparator5, Me.BindingNavigatorCountItem, Me.toolStripSeparator6, Me.btnDelete, Me.SaveToolStripButton1, Me.toolStripSeparator5, Me.ToolStripSeparator2, Me.btnSelectColumn, Me.btnSetMailTo, Me.btnSetActionDate})
         Me.BindingNavigator1.Location = New System.Drawing.Point(0, 0)
         Me.BindingNavigator1.MoveFirstItem = Me.BindingNavigatorMoveFirstItem1
         Me.BindingNavigator1.MoveLastItem = Me.BindingNavigatorMoveLastItem1
@@ -184,11 +184,11 @@ Partial Class formDataGrid
         Me.toolStripSeparator5.Name = "toolStripSeparator5"
         Me.toolStripSeparator5.Size = New System.Drawing.Size(6, 25)
         '
-        'ToolStripButton1
+        'ToolStripSeparator2
         '
-        Me.ToolStripButton1.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(6, 25)
+        Me.ToolStripSeparator2.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
         '
         'btnSelectColumn
         '
@@ -274,7 +274,7 @@ Partial Class formDataGrid
     Friend WithEvents toolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents toolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuHideColumns As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents btnSelectColumn As System.Windows.Forms.ToolStripButton
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
