@@ -58,7 +58,7 @@ Partial Public Class AdvancedSearch
 
         debugWrap(sqlStatement)
         ' A False result means no records matched, so this form stays open for new criteria.
-        flagSuccess = mydb.make3rdTable(sqlStatement)
+        flagSuccess = mydb.fillCriteriaTable(sqlStatement)
 
         If flagSuccess = True Then
             ' The form closes before the next view opens, so FormClosed removes it and resets the
@@ -94,7 +94,7 @@ Partial Public Class AdvancedSearch
 
 
         debugWrap(sqlStatement)
-        flagSuccess = mydb.make3rdTable(sqlStatement)
+        flagSuccess = mydb.fillCriteriaTable(sqlStatement)
 
 
         If flagSuccess = True Then

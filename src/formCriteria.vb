@@ -44,7 +44,7 @@ Friend Class formCriteria
         commandString = "Select " & fields & " From " & tableName & " Order By [ReportDate];"
 
         'make the cached table of this one field
-        make2ndTable(commandString)
+        fillReportsTable(commandString)
         fillSavedSearches()
         getZipsAndCities()
 
@@ -140,7 +140,7 @@ Friend Class formCriteria
         debugWrap(strSQL)
 
         ' A False result shows the alert and keeps this form open.
-        If make3rdTable(strSQL) Then
+        If fillCriteriaTable(strSQL) Then
 
             ' Closing runs formCriteria_FormClosed, which saves the current criteria under
             ' cSavedFormSearch before the grid opens.
@@ -168,7 +168,7 @@ Friend Class formCriteria
 
         'execute the query and sort it by the property address
         debugWrap(strSQL)
-        If make3rdTable(strSQL) Then
+        If fillCriteriaTable(strSQL) Then
             Me.Close()
             MDIForm.OpenNewForm(SingleRecView)
             SingleRecView.myLoad(False)

@@ -696,7 +696,7 @@ ImportCancelled:
     End Function
 
 
-    Public Sub make2ndTable(ByVal queryStr As String)
+    Public Sub fillReportsTable(ByVal queryStr As String)
         ' This local adapter shadows the module field. It reads myOleDBConnection's connection
         ' string, so that connection must exist, and it opens its own connection to fill the
         ' table.
@@ -729,7 +729,7 @@ ImportCancelled:
     ''' Returns False when the query fails or returns no rows. dtCriteria holds the result and is
     ''' later read by fillMailingTableFromRS.
     ''' </summary>
-    Public Function make3rdTable(ByVal queryStr As String) As Boolean
+    Public Function fillCriteriaTable(ByVal queryStr As String) As Boolean
 
         makeCriteriaQuery(queryStr)
         queryStr = gQryStrCriteria

@@ -40,7 +40,7 @@ Public Class AdvancedSearchTests
             Next
             field.Key.Text = field.Value
             If field.Key Is a.fldBook Then a.fldMap.Text = "45"
-            Assert.True(mydb.make3rdTable(modAdvancedCriteria.queryBuild()), field.Key.Name)
+            Assert.True(mydb.fillCriteriaTable(modAdvancedCriteria.queryBuild()), field.Key.Name)
             Assert.Equal("20143001", CriteriaTests.FoundFileNumbers())
         Next
     End Sub

@@ -33,7 +33,7 @@ Public Class CriteriaTests
     End Function
 
     Private Shared Function SearchFinds() As String
-        Return If(mydb.make3rdTable(modCriteria.queryBuild()), FoundFileNumbers(), "")
+        Return If(mydb.fillCriteriaTable(modCriteria.queryBuild()), FoundFileNumbers(), "")
     End Function
 
     ''' <summary>Types answer into the next question box ("Save As?") and clicks Save.</summary>

@@ -11,7 +11,7 @@ Public Class PrintTests
         FreshInstall()
         ImportRecords(records)
         If afterImport <> "" Then HelpDB.doQueryCmdMakeConnection(afterImport)
-        mydb.make3rdTable("Select * From [InputTable] Order By [FileNumber]")
+        mydb.fillCriteriaTable("Select * From [InputTable] Order By [FileNumber]")
         ShowMainWindow()
         ' A print menu left open by an earlier test keeps its choices, so a new one is opened.
         Forms.formPrint.Close()
