@@ -84,8 +84,8 @@ Module UpdateDB
         Dim iCount As Long = myDT.Rows.Count
         ' The meter is shown only when there are records to move, and the finish message below
         ' uses the same flag.
-        Dim bowShowMeter As Boolean = iCount > 0
-        If bowShowMeter = True Then
+        Dim showMeter As Boolean = iCount > 0
+        If showMeter = True Then
             MeterDialogBox.InitMyBox("Foreclosure Update Pro- Upgrading DB..", "", "Moving your old data into a newer DB!", iCount)
             MeterDialogBox.Show()
             MeterDialogBox.MyLoad(True)
@@ -136,7 +136,7 @@ Module UpdateDB
         Dim strFinishMessage As String = "Finished upgrading DB to new version! %sub1 Records Added. %sub2 Records could not be Added."
         ' The Long counts are converted to text by the String Replace overload.
         strFinishMessage = strFinishMessage.Replace("%sub1", recordsAdded).Replace("%sub2", recordsMissed)
-        If bowShowMeter = True Then
+        If showMeter = True Then
             MeterDialogBox.CallMeterFinished(strFinishMessage)
         End If
 
@@ -150,11 +150,11 @@ Module UpdateDB
     ''' </summary>
     Private Sub UpdateInputTable(ByRef outConnection As OleDbConnection, ByRef mydt As System.Data.DataTable, ByRef recordsAdded As Long, ByRef recordsMissed As Long)
 
-        Dim inAdapter As New UIForeclosuresDataSetTableAdapters.InputTableTableAdapter
+        Dim outAdapter As New UIForeclosuresDataSetTableAdapters.InputTableTableAdapter
         ' The adapter is pointed at the upgrading database, so Update writes into the new file and
         ' not the old one.
-        inAdapter.Connection.ConnectionString = mydb.GetUpgradingConnectionString
-        inAdapter.ClearBeforeFill = True
+        outAdapter.Connection.ConnectionString = mydb.GetUpgradingConnectionString
+        outAdapter.ClearBeforeFill = True
 
         Dim outDT As New UIForeclosuresDataSet.InputTableDataTable
         Try
@@ -180,7 +180,7 @@ Module UpdateDB
 
                 MeterDialogBox.SetMeter(iCount, "", "")
             Next
-            inAdapter.Update(outDT)
+            outAdapter.Update(outDT)
             '
 
             outRow = Nothing
@@ -196,8 +196,8 @@ Module UpdateDB
             mydt = Nothing
             outDT.Dispose()
             outDT = Nothing
-            inAdapter.Dispose()
-            inAdapter = Nothing
+            outAdapter.Dispose()
+            outAdapter = Nothing
         End Try
     End Sub
     ''' <summary>
@@ -287,9 +287,9 @@ Module UpdateDB
 #Region "UpdateSavedSearches"
     Private Sub UpdateSavedSearches(ByRef outConnection As OleDbConnection)
 
-        Dim inAdapter As New UIForeclosuresDataSetTableAdapters.SavedSearchesTableAdapter
-        inAdapter.Connection.ConnectionString = mydb.GetUpgradingConnectionString()
-        inAdapter.ClearBeforeFill = False
+        Dim outAdapter As New UIForeclosuresDataSetTableAdapters.SavedSearchesTableAdapter
+        outAdapter.Connection.ConnectionString = mydb.GetUpgradingConnectionString()
+        outAdapter.ClearBeforeFill = False
 
         Dim savedSearchesDT As DataTable = Nothing
         Dim outDT As New UIForeclosuresDataSet.SavedSearchesDataTable
@@ -339,7 +339,7 @@ Module UpdateDB
 
                     MeterDialogBox.SetMeter(lSavedSearchesCount, "", "")
                 Next
-                inAdapter.Update(outDT)
+                outAdapter.Update(outDT)
                 '
 
                 outRow = Nothing
@@ -351,8 +351,8 @@ Module UpdateDB
             savedSearchesDT = Nothing
             outDT.Dispose()
             outDT = Nothing
-            inAdapter.Dispose()
-            inAdapter = Nothing
+            outAdapter.Dispose()
+            outAdapter = Nothing
         End Try
     End Sub
     Private Function MakeNewRow_SavedSearches(ByVal inRow As DataRow, ByRef outTable As DataTable) As DataRow
@@ -388,9 +388,9 @@ Module UpdateDB
 #Region "Report Configurations"
     Private Sub UpdateReportConfig(ByRef outConnection As OleDbConnection)
 
-        Dim inAdapter As New UIForeclosuresDataSetTableAdapters.ReportConfigTableAdapter
-        inAdapter.Connection.ConnectionString = mydb.GetUpgradingConnectionString
-        inAdapter.ClearBeforeFill = False
+        Dim outAdapter As New UIForeclosuresDataSetTableAdapters.ReportConfigTableAdapter
+        outAdapter.Connection.ConnectionString = mydb.GetUpgradingConnectionString
+        outAdapter.ClearBeforeFill = False
 
         Dim inDT As DataTable = Nothing
         Dim outDT As New UIForeclosuresDataSet.ReportConfigDataTable
@@ -408,7 +408,7 @@ Module UpdateDB
             outDT.TableName = "ReportConfig"
             outDT.Clear()
             Dim lReportConfigCount As Long
-            Dim intTotalSavedSearches As Integer
+            Dim intTotalReportConfigs As Integer
             Dim intTotalMissed As Integer
             If iCount > 0 Then
                 MeterDialogBox.SetMeter(0, "Updating Saved Report Configurations..", "")
@@ -424,7 +424,7 @@ Module UpdateDB
                     Try
 
                         outDT.Rows.Add(outRow)
-                        intTotalSavedSearches += 1
+                        intTotalReportConfigs += 1
                     Catch ex2 As System.Data.ConstraintException
 
                     Catch ex As Exception
@@ -433,7 +433,7 @@ Module UpdateDB
 
                     MeterDialogBox.SetMeter(lReportConfigCount, "", "")
                 Next
-                inAdapter.Update(outDT)
+                outAdapter.Update(outDT)
                 '
 
                 outRow = Nothing
@@ -445,8 +445,8 @@ Module UpdateDB
             inDT = Nothing
             outDT.Dispose()
             outDT = Nothing
-            inAdapter.Dispose()
-            inAdapter = Nothing
+            outAdapter.Dispose()
+            outAdapter = Nothing
         End Try
     End Sub
 
