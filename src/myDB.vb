@@ -347,8 +347,8 @@ ImportCancelled:
     ''' EquityPercent is added from the computed value when the header lacks it.
     ''' </summary>
     Function writeEntireRecSet(ByRef fieldNames As Object, ByRef fieldValues As Object, ByVal flagIncrementCancel As Boolean) As Boolean
-        Dim vals As New StringBuilder()
-        Dim vlus As New StringBuilder()
+        Dim columnList As New StringBuilder()
+        Dim valueList As New StringBuilder()
         Dim paramValues As New List(Of Object)
         Dim hasEquityPercent As Boolean = False
         Dim I As Integer
@@ -361,22 +361,22 @@ ImportCancelled:
                 Return False
             End If
             If InStr(aName, "EquityPercent") > 0 Then hasEquityPercent = True
-            If I > 0 Then vals.Append(", ")
-            vals.Append("[" & aName & "]")
+            If I > 0 Then columnList.Append(", ")
+            columnList.Append("[" & aName & "]")
         Next
         For I = 0 To UBound(fieldValues)
-            If I > 0 Then vlus.Append(", ")
-            vlus.Append("?")
+            If I > 0 Then valueList.Append(", ")
+            valueList.Append("?")
             paramValues.Add(fieldValues(I))
         Next
         ' If the file has its own EquityPercent column, its value is used and the computed one is
         ' dropped.
         If hasEquityPercent = False Then
-            vals.Append(", [EquityPercent]")
-            vlus.Append(", ?")
+            columnList.Append(", [EquityPercent]")
+            valueList.Append(", ?")
             paramValues.Add(myImportFields.EquityPercent)
         End If
-        Dim aSQL As String = "INSERT INTO " & tableName & " (" & vals.ToString() & ") VALUES (" & vlus.ToString() & ");"
+        Dim aSQL As String = "INSERT INTO " & tableName & " (" & columnList.ToString() & ") VALUES (" & valueList.ToString() & ");"
 
         Try
             Dim myDBCommand2 As New OleDbCommand(aSQL, myOleDBConnection)
@@ -500,7 +500,7 @@ ImportCancelled:
     Public Sub AlterFieldsToAlter(ByVal fieldValues As Object, ByVal flagSetActionDate As Boolean, ByVal daysBack As Integer)
         Dim theDate As String
         Dim fileNumber As String
-        Dim ZippedFileNumber As String
+        Dim deedFileNumber As String
         Dim mortgageFileNumber As String
         Dim propType As String
         Dim salePlace As String
@@ -544,11 +544,11 @@ ImportCancelled:
             fieldValues(myImportFields.mortgageFileNumber) = fixMediumFee(mortgageFileNumber)
         End If
 
-        ZippedFileNumber = fieldValues(myImportFields.deedFileNum)
-        If InStr(ZippedFileNumber, "-") > 0 Then
-            fieldValues(myImportFields.deedFileNum) = fShortToLongFee(ZippedFileNumber)
+        deedFileNumber = fieldValues(myImportFields.deedFileNum)
+        If InStr(deedFileNumber, "-") > 0 Then
+            fieldValues(myImportFields.deedFileNum) = fShortToLongFee(deedFileNumber)
         Else
-            fieldValues(myImportFields.deedFileNum) = fixMediumFee(ZippedFileNumber)
+            fieldValues(myImportFields.deedFileNum) = fixMediumFee(deedFileNumber)
         End If
 
 
@@ -769,7 +769,7 @@ ImportCancelled:
     ''' address and city-state-zip. Unused slots stay " ".
     ''' </summary>
     Function fillMailingTableFromRS() As Boolean
-        Dim myTextField As Short
+        Dim labelPosition As Short
         Dim addressString As String
         Dim address1String As String
         Dim cityStateZip As String
@@ -794,7 +794,7 @@ ImportCancelled:
         Dim myCounter As Integer
         Dim numMailRows As Integer
 
-        myTextField = 1
+        labelPosition = 1
         addressString = " "
         valsToAdd = {" ", " ", " ", " ", " ", " ", " ", " ", " ", " ", " ", " "}
 
@@ -868,8 +868,8 @@ ImportCancelled:
                     postNetString = ""
                 End Try
 
-                ' myTextField cycles 1, 2, 3 to pick the left, middle or right label.
-                Select Case myTextField
+                ' labelPosition cycles 1, 2, 3 to pick the left, middle or right label.
+                Select Case labelPosition
                     Case 1
                         valsToAdd(0) = postNetString
                         valsToAdd(1) = ownersSelectedString
@@ -889,12 +889,12 @@ ImportCancelled:
 
 
                 ' A row is written only after its third label; the buffer is then reset to blanks.
-                If myTextField >= 3 Then
+                If labelPosition >= 3 Then
                     mailingLabelsWriteRecord(mailingLabelsTable, valsToAdd)
                     valsToAdd = New Object() {" ", " ", " ", " ", " ", " ", " ", " ", " ", " ", " ", " "}
-                    myTextField = 1
+                    labelPosition = 1
                 Else
-                    myTextField += 1
+                    labelPosition += 1
                 End If
                 crntRow = Nothing
             Next
@@ -902,7 +902,7 @@ ImportCancelled:
 
             ' This writes the last, partly filled row, if there is one; nothing reaches the
             ' database until the Update call.
-            If myTextField > 1 Then mailingLabelsWriteRecord(mailingLabelsTable, valsToAdd)
+            If labelPosition > 1 Then mailingLabelsWriteRecord(mailingLabelsTable, valsToAdd)
             myMailingAdapter.Update(mailingLabelsTable)
             isFilled = True
         End If
