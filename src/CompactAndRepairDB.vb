@@ -29,7 +29,7 @@ Public Module CompactAndRepairDB
 
     Public Sub CompactMyDB(Optional ByVal flagQuitting As Boolean = False)
         Dim oldSize As Double
-        Dim ccompact_thread As System.Threading.Thread
+        Dim compactThread As System.Threading.Thread
         Dim WasOpen As Boolean
         If Not myOleDBConnection Is Nothing Then
             ' Remember whether the connection was open so it can be reopened at the end; it is
@@ -56,14 +56,14 @@ Public Module CompactAndRepairDB
             ' Engine Type 5 writes the copy in Jet 4.x format.
             destStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=""" & tempPath & """;" & "Jet OLEDB:Engine Type=5;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
             flagCompactFailed = False
-            ccompact_thread = New System.Threading.Thread(AddressOf ActuallyCompactDB)
+            compactThread = New System.Threading.Thread(AddressOf ActuallyCompactDB)
             ' Set before the thread starts, so DoMeter cannot miss a compact that ends at once.
             flagCompacting = True
-            ccompact_thread.Start()
+            compactThread.Start()
             ' Pumps messages on this thread until the compact ends, fails or the meter dialog is
             ' hidden, then waits for the thread, so the copy below reads a finished file.
             DoMeter()
-            ccompact_thread.Join()
+            compactThread.Join()
             MeterDialogBox.SetMeter(MeterDialogBox.myMaxMeter, "", "")
             If flagCancelled Or flagCompactFailed Then
                 MeterDialogBox.CallMeterFinished("Compact " & IIf(flagCancelled, "Cancelled", "Failed") & ". Original DB will be left intact. Press 'Ok' to continue.")

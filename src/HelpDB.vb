@@ -216,7 +216,7 @@ Module HelpDB
     ''' Every value becomes an uppercase text literal with apostrophes and commas removed; an empty
     ''' value becomes NULL. Example: {"o'brien, jr", ""} gives "('OBRIEN JR', NULL)".
     ''' </summary>
-    Public Function makeValuForInsertSQL(ByVal fieldValues As Object) As String
+    Public Function makeValuesForInsertSQL(ByVal fieldValues As Object) As String
         Dim fValue, fieldValuelist As String
         fieldValuelist = ""
         For Each fValue In fieldValues
