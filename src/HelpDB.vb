@@ -24,7 +24,7 @@ Module HelpDB
             ReDim retval(.FieldCount - 1)
 
             For i As Integer = 0 To .FieldCount - 1
-                fieldName = .GetName(i).ToString()
+                fieldName = .GetName(i)
                 retval(i) = fieldName
 
             Next

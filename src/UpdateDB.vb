@@ -185,7 +185,7 @@ Module UpdateDB
 
             outRow = Nothing
         Catch ex As Exception
-            MsgBox("Crashed in InputTable.." & vbNewLine & ex.StackTrace.ToString)
+            MsgBox("Crashed in InputTable.." & vbNewLine & ex.StackTrace)
             ' Only the rows that Update wrote count as added; every other row is missed.
             recordsAdded = outDT.Select("", "", DataViewRowState.Unchanged).Length
             recordsMissed = mydt.Rows.Count - recordsAdded
@@ -345,7 +345,7 @@ Module UpdateDB
                 outRow = Nothing
             End If
         Catch ex As Exception
-            MsgBox("Crashed in UpdateSavedSearches.." & vbNewLine & ex.StackTrace.ToString)
+            MsgBox("Crashed in UpdateSavedSearches.." & vbNewLine & ex.StackTrace)
         Finally
             If savedSearchesDT IsNot Nothing Then savedSearchesDT.Dispose()
             savedSearchesDT = Nothing
@@ -439,7 +439,7 @@ Module UpdateDB
                 outRow = Nothing
             End If
         Catch ex As Exception
-            MsgBox("Crashed in UpdateReportConfig.." & vbNewLine & ex.StackTrace.ToString)
+            MsgBox("Crashed in UpdateReportConfig.." & vbNewLine & ex.StackTrace)
         Finally
             If inDT IsNot Nothing Then inDT.Dispose()
             inDT = Nothing
