@@ -46,8 +46,7 @@ Module HelpDB
             Return NullValue
         End If
 
-        Dim retval As String = value
-        Return retval
+        Return value
 
     End Function
     ''' <summary>

@@ -253,7 +253,6 @@ ImportCancelled:
                     Try
                         currentRow = .ReadFields()
                     Catch ex As Exception
-                        Dim strEror = .ErrorLineNumber & ":" & vbTab & .ErrorLine
                         ' A line the parser cannot split is counted as missed and skipped; the parser
                         ' has already moved past it.
                         gRecordsMissed += 1
