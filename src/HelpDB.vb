@@ -24,7 +24,7 @@ Module HelpDB
             ReDim retval(.FieldCount - 1)
 
             For i As Integer = 0 To .FieldCount - 1
-                fieldName = .GetName(i).ToString()
+                fieldName = .GetName(i)
                 retval(i) = fieldName
 
             Next
@@ -46,8 +46,7 @@ Module HelpDB
             Return NullValue
         End If
 
-        Dim retval As String = value
-        Return retval
+        Return value
 
     End Function
     ''' <summary>
@@ -216,7 +215,7 @@ Module HelpDB
     ''' Every value becomes an uppercase text literal with apostrophes and commas removed; an empty
     ''' value becomes NULL. Example: {"o'brien, jr", ""} gives "('OBRIEN JR', NULL)".
     ''' </summary>
-    Public Function makeValuForInsertSQL(ByVal fieldValues As Object) As String
+    Public Function makeValuesForInsertSQL(ByVal fieldValues As Object) As String
         Dim fValue, fieldValuelist As String
         fieldValuelist = ""
         For Each fValue In fieldValues
