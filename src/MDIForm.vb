@@ -42,7 +42,7 @@ Public Class MDIForm
     Private Sub MDIForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim sArgs As String()
         '=====
-        UpdateOnInstall.IsUserInstalled()
+        UpdateOnInstall.EnsureUserInstalled()
         ' The whole command line is taken as one path once its surrounding quotes are trimmed, and
         ' it is imported before the window is shown.
         If Command() <> "" Then

@@ -5,7 +5,7 @@
 ''' </summary>
 Module UpdateOnInstall
 
-    Public Sub IsUserInstalled()
+    Public Sub EnsureUserInstalled()
         My.Computer.FileSystem.CreateDirectory(GetAppDataDir())
         For Each shippedFile As String In My.Computer.FileSystem.GetFiles(GetDataStorageDir())
             Dim userFile As String = GetAppDataDir() & System.IO.Path.GetFileName(shippedFile)

@@ -15,7 +15,7 @@ Module TestSupport
         mydb.CloseOleDBConnection()
         If Directory.Exists(AppDataDir()) Then Directory.Delete(AppDataDir(), True)
         mydb.initMyDatabase()
-        UpdateOnInstall.IsUserInstalled()
+        UpdateOnInstall.EnsureUserInstalled()
     End Sub
 
     ''' <summary>
