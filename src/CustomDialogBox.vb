@@ -5,7 +5,7 @@ Public Class CustomDialogBox
     ''' answer Cancel, No and Yes; an empty text hides its button. n adds that many pixels to the
     ''' height of the message (e.g. 180 for a long one). k is the button (1 to 3) that has the focus
     ''' and that Enter presses, 0 for none. dontAsk shows the "don't ask again" box, read back as
-    ''' bDNAChecked.
+    ''' DontAskChecked.
     ''' </summary>
     Sub InitMyBox(ByVal title As String, ByVal message As String, Optional ByVal text1 As String = "", Optional ByVal text2 As String = "", Optional ByVal text3 As String = "OK", Optional ByVal n As Integer = 0, Optional ByVal k As Integer = 0, Optional ByVal dontAsk As Boolean = False)
         SetUpBox(title, message, text1, text2, text3, n, k)
@@ -54,7 +54,7 @@ Public Class CustomDialogBox
         End If
     End Sub
 
-    ReadOnly Property bDNAChecked() As Boolean
+    ReadOnly Property DontAskChecked() As Boolean
         Get
             Return chkDontAsk.Checked
         End Get

@@ -484,7 +484,7 @@ Partial Public Class SingleRecView
             End If
             ' When the box's check option is set on a Yes answer, the preference is saved and
             ' later deletes skip the prompt.
-            If CustomDialogBox.bDNAChecked Then
+            If CustomDialogBox.DontAskChecked Then
                 My.Settings.prefNoConfirmDelRec = True
                 My.Settings.Save()
             End If

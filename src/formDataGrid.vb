@@ -125,7 +125,7 @@ Public Class formDataGrid
             CustomDialogBox.InitMyBox("Prompt", "Are you sure you wish to delete that?", "Cancel", "No", "Yes", 0, 1, True)
             CustomDialogBox.ShowDialog()
             If CustomDialogBox.DialogResult = Windows.Forms.DialogResult.Yes Then
-                If CustomDialogBox.bDNAChecked Then
+                If CustomDialogBox.DontAskChecked Then
                     My.Settings.prefNoConfirmDelRec = True
                     My.Settings.Save()
                 End If
