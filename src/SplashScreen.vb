@@ -5,7 +5,7 @@ Public NotInheritable Class SplashScreen
     MDIForm.RemoveForm_FormsLoaded(Me.Name)
   End Sub
 
-  Private Sub SplashScreen1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+  Private Sub SplashScreen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
     ' Clears the designer placeholder text.
     lblRegistrationINFO.Text = ""
     ' The year comes from today's date on each load, replacing the designer's fixed year.
