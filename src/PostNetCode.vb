@@ -31,7 +31,7 @@ ErrHandler:
                             ByVal Address As String) As String
         Dim PNCfullCode As String           'PostNet-Code-Full-Code
         Dim PNCzipCode As String            'Zip Code for PostNet Code
-        Dim PNCzipPlusFour As String        'Zip-Code + last 4 characters
+        Dim PNCdeliveryPoint As String      'last 2 digits of the address number
         Dim PNCmerge As String
         Dim X As Integer
 
@@ -51,15 +51,15 @@ ErrHandler:
         If X <= Len(Address) Then
             ' Takes the last two digits of the leading number, so "1234 Main St" gives "34". A
             ' one-digit number gives only one digit.
-            PNCzipPlusFour = Right(Val(Mid(Address, X)), 2)
+            PNCdeliveryPoint = Right(Val(Mid(Address, X)), 2)
         Else
-            PNCzipPlusFour = ""
+            PNCdeliveryPoint = ""
         End If
 
         If Len(PNCzipCode) = 5 Then
             PNCmerge = PNCzipCode
         Else
-            PNCmerge = PNCzipCode & PNCzipPlusFour
+            PNCmerge = PNCzipCode & PNCdeliveryPoint
         End If
 
         PNCfullCode = PNCmerge & MD_PostNetCorrection(PNCmerge)
