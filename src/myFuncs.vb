@@ -349,11 +349,11 @@ Module myFuncs
         Dim i As Integer
         i = InStr(recNum, "-")
         If (i > 0) Then
-            twoDigit = CStr(Mid(recNum, 1, i - 1))
+            twoDigit = Mid(recNum, 1, i - 1)
             ' A two-digit year below 50 becomes 20xx, otherwise 19xx: "14-123" gives "2014123" and
             ' "87-55" gives "198755". Numbers with no dash come back unchanged.
             fourDigit = IIf(CInt(twoDigit) < 50, "20", "19")
-            recNum = fourDigit & twoDigit & CStr(Mid(recNum, i + 1))
+            recNum = fourDigit & twoDigit & Mid(recNum, i + 1)
         End If
         fShortToLongFee = recNum
     End Function
