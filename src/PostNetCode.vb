@@ -29,7 +29,6 @@ ErrHandler:
 
     Function MD_PostNetCode(ByVal PostalCode As String, _
                             ByVal Address As String) As String
-        Dim PNCfullCode As String           'PostNet-Code-Full-Code
         Dim PNCzipCode As String            'Zip Code for PostNet Code
         Dim PNCdeliveryPoint As String      'last 2 digits of the address number
         Dim PNCmerge As String
@@ -62,14 +61,11 @@ ErrHandler:
             PNCmerge = PNCzipCode & PNCdeliveryPoint
         End If
 
-        PNCfullCode = PNCmerge & MD_PostNetCorrection(PNCmerge)
-
-        Return PNCfullCode
+        Return PNCmerge & MD_PostNetCorrection(PNCmerge)
 
     End Function
 
     Private Function MD_PostNetCorrection(ByVal PostNetCode As String) As String
-        Dim CorrectionNumber As String
         Dim PostalCodeTotal As Integer
         Dim PostNetLine As Integer
 
@@ -87,9 +83,7 @@ ErrHandler:
         ' A sum already divisible by 10 gives 10 here, which must become 0 to stay one digit.
         If PostNetLine = 10 Then PostNetLine = 0
 
-        CorrectionNumber = PostNetLine
-
-        Return CorrectionNumber
+        Return PostNetLine
     End Function
 
     Private Sub MD_PostFIM()

@@ -56,13 +56,11 @@ Module modEncrypt
     End Function
     Public Function ShiftCharacter(ByVal aChar As String, ByVal shiftAmt As Integer) As String
         Dim t As Integer
-        Dim REC As String
         t = Asc(aChar) + shiftAmt
         If t > 255 Then
             t = t - 255
         End If
-        REC = Chr(t)
-        Return REC
+        Return Chr(t)
     End Function
 
     Public Sub DeShiftFile(ByVal inPath As String, ByVal outPath As String, ByVal password As String)
@@ -106,15 +104,13 @@ Module modEncrypt
     End Function
     Public Function UnShiftCharacter(ByVal aChar As String, ByVal shiftAmt As Integer) As String
         Dim t As Integer
-        Dim REC As String
 
         t = Asc(aChar) - shiftAmt
         ' ShiftCharacter wraps by 255, so 0 and 255 shift alike; text holds no 0, so it is read as 255.
         If t <= 0 Then
             t = t + 255
         End If
-        REC = Chr(t)
-        Return REC
+        Return Chr(t)
     End Function
     Private Function getShiftString(ByVal shiftPattern As String) As String
         Dim aChar As Char

@@ -15,8 +15,7 @@ Module myFiles
     Private Declare Function URLDownloadToFile Lib "urlmon" Alias "URLDownloadToFileA" (ByVal pCaller As Int32, ByVal szURL As String, ByVal szFileName As String, ByVal dwReserved As Int32, ByVal lpfnCB As Int32) As Int32
 
     Public Sub GetFile(ByRef filePath As String, ByRef fileURL As String)
-        Dim x As Integer
-        x = URLDownloadToFile(0, fileURL, filePath, 0, 0)
+        URLDownloadToFile(0, fileURL, filePath, 0, 0)
     End Sub
 
 

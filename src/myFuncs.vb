@@ -45,8 +45,6 @@ Module myFuncs
         Dim lth, iRet As Integer
         Dim sTemp As String
         Dim sTempWTh As String
-        Dim iReturn As Integer
-        iReturn = 1
         sTemp = Space(MAX_PATH)
         sTempWTh = Space(MAX_PATH)
         lth = GetClassName(hwnd, sTemp, MAX_PATH)
@@ -58,7 +56,7 @@ Module myFuncs
         If InStr(sTempWTh, gSeekName) > 0 Then
             gFoundWindow = hwnd
         End If
-        Return iReturn
+        Return 1
     End Function
 
     Function fEnumWindows()
@@ -75,8 +73,7 @@ Module myFuncs
     End Function
 
     Public Function CloseWindow(ByVal hwnd As Integer)
-        Dim returnVal = SendMessage(hwnd, WM_CLOSE, 0, 0)
-        Return returnVal
+        Return SendMessage(hwnd, WM_CLOSE, 0, 0)
     End Function
 
     Public Sub centerForm(ByRef Form2Center As Object)
@@ -113,13 +110,11 @@ Module myFuncs
 
     Public Function formatDate(ByVal ddate As String) As String
         ' CDate parses with the current culture and throws on text it cannot read as a date.
-        Dim tmpStr = CDate(ddate)
-        Return Format(tmpStr, "MM/dd/yyyy")
+        Return Format(CDate(ddate), "MM/dd/yyyy")
     End Function
 
     Public Function formatLongDate(ByVal ddate As String) As String
-        Dim tmpStr = CDate(ddate)
-        Return Format(tmpStr, "MMM dd, yyyy")
+        Return Format(CDate(ddate), "MMM dd, yyyy")
     End Function
 
     Public Sub PauseProgram(ByVal nSecs As Double)
@@ -254,14 +249,11 @@ Module myFuncs
 
     'FirstWord returns the first word in a sentence, or the whole Value if it has no space
     Function FirstWord(ByVal someStr As String) As String
-        Dim tmpstr As String = ""
         If someStr Is Nothing Then Return ""
         If someStr.IndexOf(" ") = -1 Then Return someStr
         ' IndexOf is 0-based and Mid is 1-based, so the space's index is exactly the length of the
         ' word before it.
-        tmpstr = Mid(someStr, 1, someStr.IndexOf(" "))
-
-        FirstWord = tmpstr
+        Return Mid(someStr, 1, someStr.IndexOf(" "))
     End Function
 
     Public Function LastWord(ByVal somestr As String) As String
@@ -375,15 +367,11 @@ Module myFuncs
     End Function
 
     Public Function GetHTMLColor_byNETColor(ByVal netColor As System.Drawing.Color) As String
-        Dim returnStr As String
-        returnStr = System.Drawing.ColorTranslator.ToHtml(netColor)
-        Return returnStr
+        Return System.Drawing.ColorTranslator.ToHtml(netColor)
     End Function
 
     Public Function IsOSWindows7() As Boolean
-        Dim tempStr As String
-        tempStr = My.Computer.Info.OSFullName
-        Return tempStr.Contains("Windows 7")
+        Return My.Computer.Info.OSFullName.Contains("Windows 7")
     End Function
 
 End Module
