@@ -400,8 +400,8 @@ Partial Public Class SingleRecView
             If myDRV IsNot Nothing Then
                 drRecord = myDRV.Row
                 If drRecord IsNot Nothing Then
-                    HandleHTTPRequest.GetGeocodingInfo(drRecord, myLat, myLng)
-                    myUrl = HandleWebPages.LoadGoogleMap(myLat, myLng)
+                    HandleHTTPRequest.GetGeocodingInfo(drRecord, myLng, myLat)
+                    myUrl = HandleWebPages.LoadGoogleMap(myLng, myLat)
                     myBrowser.Navigate(myUrl)
                 End If
             End If
@@ -420,8 +420,8 @@ Partial Public Class SingleRecView
         If myDRV IsNot Nothing Then
             drRecord = myDRV.Row
             If drRecord IsNot Nothing Then
-                HandleHTTPRequest.GetGeocodingInfo(drRecord, myLat, myLng)
-                myUrl = HandleWebPages.LoadGoogleMap(myLat, myLng)
+                HandleHTTPRequest.GetGeocodingInfo(drRecord, myLng, myLat)
+                myUrl = HandleWebPages.LoadGoogleMap(myLng, myLat)
                 myWebBrowser.Show()
                 myWebBrowser.WindowState = FormWindowState.Maximized
                 Try
